@@ -1,0 +1,185 @@
+Imports AddinExpress
+Imports AddinExpress.MSO
+Imports AddinExpress.XL
+Imports DataCharts.Funs
+Imports DevExpress.XtraEditors
+Imports Excel = Microsoft.Office.Interop.Excel
+Imports EO.WebBrowser
+Imports System.Globalization
+
+Partial Public Class AddinModule
+    Inherits ADXAddinModule
+
+#Region "图表1 柱状图"
+    Private Sub ChartsMaker_Bar_A()
+        Try
+            ' The loops below use this count as the last column index, which only holds if row 4
+            ' has no blank cells from column A to the last series.
+            Dim ColNum As Integer = ExcelApp.WorksheetFunction.CountA(Sheet.Range("4:4")) '匹配数据所在列    
+            processWin = New processWin()
+            processWin.Show()
+            processWin.ProgressBar.Minimum = 0
+            processWin.ProgressBar.Maximum = DataNum
+            Dim o As String
+
+            Dim s As String
+            Dim t As String
+            Dim y As String
+            Dim z As String
+            Dim aa As String
+            Dim ab As String
+            Dim ac As String
+            Dim ad As String
+            Dim ae As String
+            Dim af As String
+            Dim ag As String
+            Dim ah As String
+            Dim ai As String
+            Dim aj As String
+            Dim ak As String
+            legendtmpStr = ""
+            For i As Integer = 3 To ColNum
+                ' These same row-4 cells name each series, so the legend entries line up with the
+                ' series.
+                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, i).Value) & "'"
+            Next
+
+            ' Drops the leading comma. With no series columns the string is empty, Right gets -1
+            ' and throws, and the error box is shown.
+            ad = Right(legendtmpStr, legendtmpStr.Length - 1)
+            ad = String.Concat("legend: {show : ", LegendShow, " , data:[", ad, "],selectedMode: '", LegendSelectType, "',x: '", Legend_PosX, "',y: '", Legend_PosY,
+                               "',orient: '", Legend_PosType, "',padding: ", LegendPadding, ",itemWidth: ", LegendWidth, ",itemHeight: ", LegendHeight, ",itemGap: ", LegendGap, ",textStyle: {fontSize: ", LegendFontSize, "}},")
+
+            s = ""
+            For i As Integer = 5 To DataNum
+                s = s & ",'" & JsText(Sheet.Cells(i, 2).Value) & "'"
+            Next
+            ' Row 4 is the header, so data rows run from 5 to DataNum. With fewer than one data
+            ' row this also throws.
+            s = Right(s, Len(s) - 1)
+            ' Auto mode leaves out min, max and splitNumber so ECharts chooses the axis range
+            ' itself.
+            If xAxis_AutoValue Then
+                s = String.Concat("xAxis: [{type: 'category',position: '", xAxis_Pos, "',name: '", xAxis_Name, "',data : [", s, "],nameTextStyle: {fontSize: ", xAxis_NameSize, "},
+            boundaryGap: ", xAxis_Gap, ",axisTick: {show: ", xAxis_TickShow, "},axisLine: {show: ", xAxis_LineShow, ",lineStyle: {width: ", xAxis_LineWidth, "}},
+            axisLabel: {show: ", xAxis_LableShow, ",interval: ", xAxis_LableGap, ",rotate: ", xAxis_LableAngle, ",margin: ", xAxis_LLGap, ",textStyle: {fontSize: ", xAxis_LableFontSize,
+                       "}},
+            splitLine: {show: ", xAxis_GridShow, ",lineStyle: {width: ", xAxis_GridWidth, ",type: '", xAxis_GridType, "'}},splitArea: {show: ", xAxis_RegionShow, "}}],")
+            Else
+                s = String.Concat("xAxis: [{type: 'category',position: '", xAxis_Pos, "',name: '", xAxis_Name, "',min: ", xAxis_MinValue, ",max: ", xAxis_MaxValue, ",splitNumber: ", xAxis_SplitNum, ",data : [", s, "],nameTextStyle: {fontSize: ", xAxis_NameSize, "},
+            boundaryGap: ", xAxis_Gap, ",axisTick: {show: ", xAxis_TickShow, "},axisLine: {show: ", xAxis_LineShow, ",lineStyle: {width: ", xAxis_LineWidth, "}},
+            axisLabel: {show: ", xAxis_LableShow, ",interval: ", xAxis_LableGap, ",rotate: ", xAxis_LableAngle, ",margin: ", xAxis_LLGap, ",textStyle: {fontSize: ", xAxis_LableFontSize,
+                       "}},
+            splitLine: {show: ", xAxis_GridShow, ",lineStyle: {width: ", xAxis_GridWidth, ",type: '", xAxis_GridType, "'}},splitArea: {show: ", xAxis_RegionShow, "}}],")
+            End If
+            If yAxis_AutoValue Then
+                t = String.Concat("yAxis: [{type: 'value',position: '", yAxis_Pos, "',name: '", yAxis_Name, "',
+            nameTextStyle: {fontSize: ", yAxis_NameSize, "},boundaryGap: ", yAxis_Gap, ",axisTick: {show: ", yAxis_TickShow, "},axisLine: {show: ", yAxis_LineShow, ",lineStyle: {width: ", yAxis_LineWidth,
+                       "}},
+            axisLabel: {show: ", yAxis_LableShow, ",interval: ", yAxis_LableGap, ",rotate: ", yAxis_LableAngle, ",margin: ", yAxis_LLGap, ",textStyle: {fontSize: ", yAxis_LableFontSize, "}},
+            splitLine: {show: ", yAxis_GridShow, ",lineStyle: {width: ", yAxis_GridWidth, ",type: '", yAxis_GridType, "'}},splitArea: {show: ", yAxis_RegionShow, "}}],")
+            Else
+                t = String.Concat("yAxis: [{type: 'value',position: '", yAxis_Pos, "',name: '", yAxis_Name, "',min: ", yAxis_MinValue, ",max: ", yAxis_MaxValue, ",splitNumber: ", yAxis_SplitNum, ",
+            nameTextStyle: {fontSize: ", yAxis_NameSize, "},boundaryGap: ", yAxis_Gap, ",axisLine: {show: ", yAxis_LineShow, ",lineStyle: {width: ", yAxis_LineWidth, "}},
+            axisLabel: {show: ", yAxis_LableShow, ",interval: ", yAxis_LableGap, ",rotate: ", yAxis_LableAngle, ",margin: ", yAxis_LLGap, ",textStyle: {fontSize: ", yAxis_LableFontSize, "}},
+            splitLine: {show: ", yAxis_GridShow, ",lineStyle: {width: ", yAxis_GridWidth, ",type: '", yAxis_GridType, "'}},splitArea: {show: ", yAxis_RegionShow, "}}],")
+            End If
+
+            ' Series that share the same stack name are piled on top of each other.
+            If stackShowB Then
+                ai = "stack: '总量',"
+            Else
+                ai = ""
+            End If
+            If AreaShow Then
+                ah = "areaStyle: {normal: {}},"
+            Else
+                ah = ""
+            End If
+
+            aj = ""
+            For i As Integer = 3 To ColNum
+                ak = ""
+                For j As Integer = 5 To DataNum
+                    ' Uses the displayed text, so cell formatting decides the output: 3.5 stays a
+                    ' number, while "1,234" or "12%" fails the invariant parse and goes in as a
+                    ' quoted string.
+                    ak = ak & "," & JsValue(Sheet.Cells((j), i).text)
+                    ' Lets the progress window repaint and other UI events run while the cells are
+                    ' read one at a time.
+                    Application.DoEvents()
+                Next
+
+                processWin.ProgressBar.Value = i
+                ak = Right(ak, ak.Length - 1)
+                aj = String.Concat(aj, ",
+{type:'", ChartTypeB, "',", ai, "itemStyle: {normal: {label: {textStyle: {fontSize: ", LableFontSize, "},show: ", DataLableShow, ",position: '", DataLablePos, "'}}},
+            name:'", JsText(Sheet.Cells(4, i).text), "', barGap: '", Bar_DisTong, "%',barCategoryGap: '", DisBTong, "%',barWidth: ", BarWidth, ",data:[", ak, "]}")
+                Application.DoEvents()
+            Next
+            aj = Right(aj, aj.Length - 1)
+            y = String.Concat("series : [
+", aj, "]")
+            aa = String.Concat("title: {show: ", TitleShow, ", text: '", JsText(Sheet.Range("A1").Text), "',subtext: '", JsText(Sheet.Range("B2").Text), "',x: '", Title_PosX, "', y: '", Title_PosY, "',padding: ", TitlePadding, ",itemGap: ", TitleItemGap, ",textStyle: {
+            fontSize: ", TitleTextSize, "},subtextStyle: {fontSize: ", TitleSubTextSize, "}},")
+            ab = String.Concat("grid: {y: '", View_LeftUpY, "%', x: '", View_LeftUpX, "%',x2: '", View_RightBottomX, "%',y2: '", View_RightBottomY, "%'},")
+            ac = String.Concat("toolbox: {show : ", ToolShow, ",orient: '", Tool_PosType, "',x: '", Tool_PosX, "',y: '", Tool_PosY, "',feature : {dataZoom: {show: ", ToolZoom, "},magicType : {show: ", ToolMagic,
+                               ", type: ['line', 'bar', 'stack', 'tiled']},restore : {show: ", ToolRestore, "}}},")
+            ' Two sliders are built, one on x axis 0 and one on y axis 0, and both are toggled by
+            ' ZoomShow.
+            ae = String.Concat("dataZoom: [{show: ", ZoomShow, ",type: 'slider',xAxisIndex: 0},{show: ", ZoomShow, ",type: 'slider',yAxisIndex: 0}],") '放大缩小
+            ag = String.Concat("animationDuration : ", AnimationTime, ", animationEasing: '", AnimationType, "',animation: ", InitialAnimation, ",")
+            If VisualMapShow Then
+                ' Any type other than "continuous" falls through to piecewise.
+                If VisualMapType = "continuous" Then
+                    af = String.Concat("visualMap: {show: ", VisualMapShow, ",type: 'continuous',calculable: true,min: ", VisualMapMinValue, ",max: ", VisualMapMaxValue,
+                                       ",text:['", VisualMapTopLabel, "','", VisualMapBottomLabel, "']},")
+                Else
+                    af = String.Concat("visualMap: {show: ", VisualMapShow, ",type: 'piecewise',min: ", VisualMapMinValue, ",max: ", VisualMapMaxValue, ",splitNumber: ", VisualMapSplitNum, "},")
+                End If
+            Else
+                ' When the colour scale is off, the option has no visualMap key at all.
+                af = ""
+            End If
+            ' Every fragment except the series ends with a comma, so they join into one object
+            ' literal. The series block goes last because it has no trailing comma.
+            z = String.Concat("option = {", aa, ac, ad, ab, ae, af, ag, "tooltip: {trigger: 'axis'},", s, t, y, "};")
+            ' The myChart text runs first, then the option is assigned and passed to setOption in
+            ' a single script.
+            o = String.Concat(myChart, z, "myChart.setOption(option); ")
+            ' Keeps the last generated script.
+            strHtmlCode = o
+
+            If Btn_ChartWin.Pressed Then
+                ChartWin.WebBrowser.EvalScript(o) '在EO.WebBrowser中，前端JS控件名要改为myChart才能正确生成图表
+            Else
+                ChartsPane.WebBrowser.EvalScript(o) '在EO.WebBrowser中，前端JS控件名要改为myChart才能正确生成图表
+            End If
+
+            processWin.Close()
+        Catch ex As Exception
+            processWin.Close()
+            MsgBox("Error: " & vbCrLf & ex.Message)
+        End Try
+    End Sub
+
+    Private Shared Function JsText(ByVal value As Object) As String
+        ' A Nothing or DBNull cell becomes an empty JS string.
+        If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
+        ' Backslashes must be escaped first so the backslashes added for quotes and line breaks
+        ' are not doubled. Example: it's becomes it\'s inside a single-quoted JS string.
+        Return CStr(value).Replace("\", "\\").Replace("'", "\'").Replace(vbCr, "\r").Replace(vbLf, "\n")
+    End Function
+
+    Private Shared Function JsValue(ByVal value As Object) As String
+        Dim text As String = If(value Is Nothing OrElse TypeOf value Is DBNull, "", CStr(value))
+        Dim number As Double
+        ' Parsing uses the invariant culture, so only plain and exponent forms like 3.5 or 1e3
+        ' stay unquoted. An empty cell returns "" and leaves an empty slot between commas in the
+        ' array.
+        If text.Length = 0 OrElse Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, number) Then Return text
+        Return "'" & JsText(text) & "'"
+    End Function
+#End Region
+
+End Class

@@ -1,0 +1,187 @@
+Imports AddinExpress.MSO
+Imports Microsoft.Office.Interop
+Imports Microsoft.Office.Interop.Excel
+Imports System.Windows.Forms
+
+Partial Public Class AddinModule
+    Inherits AddinExpress.MSO.ADXAddinModule
+
+    Private Sub ChartsMaker_Bar_B()     '后台制作bar图
+        Try '用于尝试下列代码，如果有错就执行末尾的Catch代码
+
+            '--------------定位相关需要变量----------------
+            Dim XlaM, Yum As String  '准备Y轴、X轴数组
+            Dim XP As String
+            Dim optionStr As String    '最终脚本
+            Dim optionStr2 As String   '准备系列
+            Dim optionStr3 As String
+            Dim opString4 As String
+            Dim legZh As String
+            Dim optionStr4 As String   '准备整体动画
+            Dim areaStr As String
+            Dim toolboxStr As String
+            Dim dataZoomStr As String
+            Dim visualMap As String   '准备视觉映射
+            Dim DatMXYZHB As Integer
+            ' CountA counts the non-blank cells in row 4. Series run from column 3 up to this
+            ' count, so the headers in row 4 must have no gaps, starting from column A.
+            DatMXYZHB = ExcelApp.WorksheetFunction.CountA(Sheet.Range("4:4")) '计算总列数
+            '------------------定位完毕-------------------
+            processWin = New processWin        '生成实例化处理窗体
+            processWin.Show()               '打开处理窗体
+            processWin.ProgressBar.Minimum = 0     '设置进度条起点
+            ' DataNum is the last data row number, not a count, because data starts at row 5.
+            processWin.ProgressBar.Maximum = DataNum   ' 设置进度条终点  
+            legendtmpStr = "" '全局变量，用于保存一下图例字符串。
+            For i = 3 To DatMXYZHB
+                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, i).Value) & "'"
+            Next
+            ' Drops the leading comma. If there is no series column, the length is -1, Right
+            ' throws, and the Catch block reports the error. The same applies at 57, 110 and 118.
+            legZh = Right(legendtmpStr, (legendtmpStr.Length - 1))   '去掉数组前的逗号
+            ' Settings are concatenated raw, and only worksheet text passes through JsText. String
+            ' settings must not contain a single quote, and the other settings must already be
+            ' valid JavaScript literals.
+            legZh = "legend: {show : " & LegendShow & " , data:[" & legZh & "],selectedMode: '" & LegendSelectType & "',x: '" & Legend_PosX & "',y: '" & Legend_PosY & "',orient: '" & Legend_PosType & "',padding: " & LegendPadding & ",itemWidth: " & LegendWidth & ",itemHeight: " & LegendHeight & ",itemGap: " & LegendGap & ",textStyle: {fontSize: " & LegendFontSize & "}},"  '组装图例串完毕'
+
+            Yum = ""
+            For j = 5 To DataNum
+                Yum = Yum & ",'" & JsText(Sheet.Cells(j, 2).Value) & "'"
+            Next
+            Yum = Right(Yum, Len(Yum) - 1)   '去掉数组前的逗号
+            If (yAxis_AutoValue) Then '当选择了自动取值时的Y轴参数
+                XlaM = "yAxis: [{type: 'category',position: '" & yAxis_Pos & "',name: '" & yAxis_Name & "',data : [" & Yum & "],nameTextStyle: {fontSize: " & yAxis_NameSize & "}," &
+                       "
+            boundaryGap: " & yAxis_Gap & ",axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}}," &
+                       "
+            axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}}," &
+                       "
+            splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
+            Else '当不是自动取值时，则加入设定值，
+                XlaM = "yAxis: [{type: 'category',position: '" & yAxis_Pos & "',name: '" & yAxis_Name & "',data : [" & Yum & "],min: " & yAxis_MinValue & ",max: " & yAxis_MaxValue & ",splitNumber: " & yAxis_SplitNum & "," &
+                       "
+            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}}," &
+                       "
+            axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}}," &
+                       "
+            splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
+            End If
+            ' Yum is reused here. It held the category list, which XlaM has already taken, so XlaM
+            ' must be built before this overwrite.
+            If (xAxis_AutoValue) Then '当xAxis_AutoValue选择了自动取值时的X轴参数
+                Yum = "xAxis: [{type: 'value',position: '" & xAxis_Pos & "',name: '" & xAxis_Name & "'," &
+                       "
+            nameTextStyle: {fontSize: " & xAxis_NameSize & "},boundaryGap: " & xAxis_Gap & ",axisTick: {show: " & xAxis_TickShow & "},axisLine: {show: " & xAxis_LineShow & ",lineStyle: {width: " & xAxis_LineWidth & "}}," &
+                       "
+            axisLabel: {show: " & xAxis_LableShow & ",interval: " & xAxis_LableGap & ",rotate: " & xAxis_LableAngle & ",margin: " & xAxis_LLGap & ",textStyle: {fontSize: " & xAxis_LableFontSize & "}}," &
+                       "
+            splitLine: {show: " & xAxis_GridShow & ",lineStyle: {width: " & xAxis_GridWidth & ",type: '" & xAxis_GridType & "'}},splitArea: {show: " & xAxis_RegionShow & "}}],"
+            Else '当不是自动取值时，则加入设定值，
+                Yum = "xAxis: [{type: 'value',position: '" & xAxis_Pos & "',name: '" & xAxis_Name & "',min: " & xAxis_MinValue & ",max: " & xAxis_MaxValue & ",splitNumber: " & xAxis_SplitNum & "," &
+                       "
+            nameTextStyle: {fontSize: " & xAxis_NameSize & "},boundaryGap: " & xAxis_Gap & ",axisTick: {show: " & xAxis_TickShow & "},axisLine: {show: " & xAxis_LineShow & ",lineStyle: {width: " & xAxis_LineWidth & "}}," &
+                       "
+            axisLabel: {show: " & xAxis_LableShow & ",interval: " & xAxis_LableGap & ",rotate: " & xAxis_LableAngle & ",margin: " & xAxis_LLGap & ",textStyle: {fontSize: " & xAxis_LableFontSize & "}}," &
+                       "
+            splitLine: {show: " & xAxis_GridShow & ",lineStyle: {width: " & xAxis_GridWidth & ",type: '" & xAxis_GridType & "'}},splitArea: {show: " & xAxis_RegionShow & "}}],"
+            End If
+
+
+            If (stackShowB) Then
+                ' Every series gets the same stack name, so all of them pile into one stack when
+                ' stacking is on.
+                optionStr3 = "stack: '总量',"
+            Else optionStr3 = ""
+            End If
+            If (AreaShow) Then
+                areaStr = "areaStyle: {normal: {}},"
+            Else areaStr = ""
+            End If
+            opString4 = ""
+            For a = 3 To DatMXYZHB
+                XP = ""
+                For b = 5 To DataNum
+                    ' Text is the cell's displayed, formatted string, so each value is sent quoted
+                    ' exactly as shown in the sheet.
+                    XP = XP & ",'" & JsText(Sheet.Cells(b, a).text) & "'"
+                    ' DoEvents lets the progress window repaint during the long cell loop.
+                    System.Windows.Forms.Application.DoEvents()   '每循环1次执行DoEvents
+                Next
+                ' The value is the column index, so it must stay within 0..DataNum or the setter
+                ' throws.
+                processWin.ProgressBar.Value = a    '更新进度条
+                XP = Right(XP, XP.Length - 1)   '去掉数组前的逗号
+                opString4 = opString4 & ",
+{type:'" & ChartTypeB & "'," & optionStr3 & "itemStyle: {normal: {label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
+            name:'" & JsText(Sheet.Cells(4, a).text) & "', barGap: '" & Bar_DisTong & "%',barCategoryGap: '" & DisBTong & "%',barWidth: " & BarWidth & ",data:[" & XP & "]}"
+
+                System.Windows.Forms.Application.DoEvents()  '每循环1次执行DoEvents
+            Next
+
+            opString4 = Right(opString4, opString4.Length - 1)   '去掉数组前的逗号
+            optionStr2 = "series : [
+" & opString4 & "]"
+
+            ' optionStr3 is reused here. The stack fragment was consumed by the series loop, so
+            ' this overwrite must come after it.
+            optionStr3 = "title: {show: " & TitleShow & ", text: '" & JsText(Sheet.Range("A1").Text) & "',subtext: '" & JsText(Sheet.Range("B2").Text) &
+                                           "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
+            fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
+            ' opString4 is reused here. Its series text was copied into optionStr2 at 119.
+            opString4 = "grid: {y: '" & View_LeftUpY & "%', x: '" & View_LeftUpX & "%',x2: '" & View_RightBottomX & "%',y2: '" & View_RightBottomY & "%'},"
+            toolboxStr = "toolbox: {show : " & ToolShow & ",orient: '" & Tool_PosType & "',x: '" & Tool_PosX & "',y: '" & Tool_PosY & "',feature : {dataZoom: {show: " & ToolZoom & "},magicType : {show: " & ToolMagic & ", type: ['line', 'bar', 'stack', 'tiled']},restore : {show: " & ToolRestore & "}}},"
+            ' There are two slider zooms, one for x axis 0 and one for y axis 0. Both are shown or
+            ' hidden together.
+            dataZoomStr = "dataZoom: [{show: " & ZoomShow & ",type: 'slider',xAxisIndex: 0},{show: " & ZoomShow & ",type: 'slider',yAxisIndex: 0}],"
+            optionStr4 = "animationDuration : " & AnimationTime & ", animationEasing: '" & AnimationType & "',animation: " & InitialAnimation & ","
+
+            If VisualMapShow Then '当选择视觉映射时
+                If VisualMapType = "continuous" Then   '当类型为连续取值时
+                    visualMap = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
+                Else   '当类型为分段取值时
+                    visualMap = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue &
+                                           ",splitNumber: " & VisualMapSplitNum & "},"
+                End If
+            Else
+                visualMap = ""
+            End If
+
+
+            optionStr2 = "option = {" & optionStr3 & toolboxStr & legZh & opString4 & dataZoomStr & visualMap & optionStr4 & "tooltip: {trigger: 'axis'}," & Yum & XlaM & optionStr2 & "};"
+            ' myChart is placed before the option assignment so that one EvalScript call runs
+            ' everything.
+            optionStr = myChart & optionStr2 & "myChart.setOption(option); "  '写入新脚本内容，将标题，数据等囊括在内。
+            ' The full script is kept so it can be restored later.
+            strHtmlCode = optionStr
+
+            ' The pressed state picks the target browser, so the matching window or pane must
+            ' already exist.
+            If Me.Btn_ChartWin.Pressed = True Then  '当弹出窗体按钮按下时
+                ChartWin.WebBrowser.EvalScript(optionStr) '向弹出窗体的浏览器发脚本，更新图内容
+            Else  '否则更新锁定窗体里的图
+                ChartsPane.WebBrowser.EvalScript(optionStr) '向锁定窗体的浏览器发脚本，更新图内容
+            End If
+            processWin.Close()         '关闭处理窗体
+            Exit Sub          '退出结构块
+        Catch err As Exception   '如果捕捉到一个异常
+            ' The progress window is also closed on the error path, so it is never left open after
+            ' a failure.
+            processWin.Close()
+            MsgBox("Error: " & vbNewLine & err.Message)  '告诉用户可能的得捕捉到得错误类型
+        End Try
+    End Sub
+
+    Private Shared Function JsText(value As Object) As String
+        Dim s As String = If(value Is Nothing, "", CStr(value))
+        Dim sb As New System.Text.StringBuilder(s.Length)
+        For Each c As Char In s
+            Dim code As Integer = AscW(c)
+            If c = "\"c OrElse c = "'"c OrElse c = """"c OrElse c = "<"c OrElse c = ">"c OrElse c = "&"c OrElse code < 32 OrElse code = &H2028 OrElse code = &H2029 Then
+                sb.Append("\u").Append(code.ToString("x4"))
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
+End Class
