@@ -163,14 +163,6 @@ Partial Public Class AddinModule
         End Try
     End Sub
 
-    Private Shared Function JsText(ByVal value As Object) As String
-        ' A Nothing or DBNull cell becomes an empty JS string.
-        If value Is Nothing OrElse TypeOf value Is DBNull Then Return ""
-        ' Backslashes must be escaped first so the backslashes added for quotes and line breaks
-        ' are not doubled. Example: it's becomes it\'s inside a single-quoted JS string.
-        Return CStr(value).Replace("\", "\\").Replace("'", "\'").Replace(vbCr, "\r").Replace(vbLf, "\n")
-    End Function
-
     Private Shared Function JsValue(ByVal value As Object) As String
         Dim text As String = If(value Is Nothing OrElse TypeOf value Is DBNull, "", CStr(value))
         Dim number As Double

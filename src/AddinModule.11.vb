@@ -171,17 +171,4 @@ Partial Public Class AddinModule
         End Try
     End Sub
 
-    Private Shared Function JsText(value As Object) As String
-        Dim s As String = If(value Is Nothing, "", CStr(value))
-        Dim sb As New System.Text.StringBuilder(s.Length)
-        For Each c As Char In s
-            Dim code As Integer = AscW(c)
-            If c = "\"c OrElse c = "'"c OrElse c = """"c OrElse c = "<"c OrElse c = ">"c OrElse c = "&"c OrElse code < 32 OrElse code = &H2028 OrElse code = &H2029 Then
-                sb.Append("\u").Append(code.ToString("x4"))
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
 End Class

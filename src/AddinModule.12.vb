@@ -192,19 +192,5 @@ Partial Public Class AddinModule
         Return sb.ToString()
     End Function
 
-    ''' <summary>
-    ''' Emits a bare numeric literal when the text parses, otherwise a quoted string.
-    ''' </summary>
-    Private Shared Function JsNumber(ByVal value As Object) As String
-        Dim s As String = Convert.ToString(value)
-        Dim d As Double
-        ' Parsing uses the invariant culture with sign, decimal point and exponent but no
-        ' thousands separator. " 12.5 " is emitted as 12.5, while displayed text such as "1,234"
-        ' or "12%" is quoted.
-        If Double.TryParse(s, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, d) Then
-            Return s.Trim()
-        End If
-        Return "'" & JsEscape(s) & "'"
-    End Function
     #End Region
 End Class

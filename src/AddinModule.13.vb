@@ -62,7 +62,7 @@ Partial Public Class AddinModule
             If Microsoft.VisualBasic.Left(SSymbolType, 1) = "z" Then
                 ' Line breaks become spaces because the symbol is written inside a single-quoted
                 ' script string.
-                SSymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbol\" & SSymbolType & ".txt").Replace(vbCrLf, " ")
+                SSymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SSymbolType & ".txt").Replace(vbCrLf, " ")
             End If
             Dim mySymbol As String = ""
 

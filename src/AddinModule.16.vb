@@ -46,7 +46,7 @@ Partial Public Class AddinModule
         ChartMaker()
     End Sub
 
-    Private Sub PushHtml(ByVal FileName)
+    Friend Sub PushHtml(ByVal FileName)
         Dim start, [end], code, version As String
 
         ' The local path is relative to the saved HTML file, so offline pages need a js folder
@@ -86,7 +86,7 @@ Partial Public Class AddinModule
         Dim isStoreFiles As Boolean
         If isStoreFiles = False Then
             ' The sample file is rewritten on every call.
-            My.Computer.FileSystem.WriteAllText("C:\DataCharts\Symbols\z_sample.txt", My.Resources.z_sample, False)
+            My.Computer.FileSystem.WriteAllText("C:\DataCharts\symbols\z_sample.txt", My.Resources.z_sample, False)
         End If
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class AddinModule
                 ' "star". That Id is what a gallery click writes into the cells.
                 itm.Id = Microsoft.VisualBasic.Left(fil.Name, Microsoft.VisualBasic.Len(fil.Name) - 4)
                 ' Image.FromFile keeps the PNG file locked until the image is disposed.
-                itm.Glyph = Image.FromFile("C:\DataCharts\Images\" & fil.Name)
+                itm.Glyph = Image.FromFile(fil.FullName)
                 itm = Gly_CMarkers.Items.Add(itm)
                 Application.DoEvents()
             Next
@@ -129,6 +129,16 @@ Partial Public Class AddinModule
         DataNum = ExcelApp.WorksheetFunction.CountA(Sheet.range("A:A"))
         ' Text passes B3's displayed, formatted value, not its raw value.
         SampleMaker(Sheet.range("B3").Text)
+    End Sub
+
+    Private Sub Btn_ClaerData_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles Btn_ClaerData.OnClick
+        If IsEditing() = True Then
+            MsgBox("当Excel单元格处于编辑状态，无法执行操作！")
+            Exit Sub
+        End If
+        Sheet = ExcelApp.ActiveSheet
+        ' Title, type and headings (rows 1 to 4) stay; only the data under them is cleared.
+        Sheet.range("5:1048576").ClearContents()
     End Sub
 
     Private Sub Btn_Stop_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles Btn_Stop.OnClick

@@ -184,6 +184,75 @@ Partial Public Class AddinModule
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Writes a small sample table for the given chart type under the template: IDs 1..n in column
+    ''' A from row 5 with no gaps, categories in B, the columns that type's chart maker reads, and
+    ''' the row-4 headings the template leaves to the data. Rows of an earlier, longer table (up to
+    ''' DataNum) are cleared first. An unknown type writes nothing.
+    ''' </summary>
+    Private Sub SampleMaker(ByVal type As String)
+        Dim heads() As String = {}  '第4行中留给数据的表头
+        Dim headCol As Integer = 3  '表头起始列
+        Dim rows()() As Object      '每行：B列起的数据
+        Select Case type
+            Case "Line_A", "Polar_A"
+                heads = {"Email", "Ads", "Video", "Direct", "Search"}
+                rows = {New Object() {"Mon", 120, 220, 150, 320, 820}, New Object() {"Tue", 132, 182, 232, 332, 932},
+                    New Object() {"Wed", 101, 191, 201, 301, 901}, New Object() {"Thu", 134, 234, 154, 334, 934},
+                    New Object() {"Fri", 90, 290, 190, 390, 1290}, New Object() {"Sat", 230, 330, 330, 330, 1330},
+                    New Object() {"Sun", 210, 310, 410, 320, 1320}}
+            Case "Line_B"
+                heads = {"最高气温", "最低气温"}
+                rows = {New Object() {"Mon", 11, 1}, New Object() {"Tue", 11, -2}, New Object() {"Wed", 15, 2},
+                    New Object() {"Thu", 13, 5}, New Object() {"Fri", 12, 3}, New Object() {"Sat", 13, 2}, New Object() {"Sun", 10, 0}}
+            Case "Line_C"
+                rows = {New Object() {"08时", 0.97, 0}, New Object() {"09时", 0.96, 0.5}, New Object() {"10时", 1.2, 1.5},
+                    New Object() {"11时", 1.8, 3.2}, New Object() {"12时", 2.6, 2.1}, New Object() {"13时", 2.2, 0.8},
+                    New Object() {"14时", 1.5, 0}, New Object() {"15时", 1.1, 0}}
+            Case "Bar_A", "Bar_B"
+                heads = {"2015", "2016", "2017"}
+                rows = {New Object() {"Matcha Latte", 43.3, 85.8, 93.7}, New Object() {"Milk Tea", 83.1, 73.4, 55.1},
+                    New Object() {"Cheese Cocoa", 86.4, 65.2, 82.5}, New Object() {"Walnut Brownie", 72.4, 53.9, 39.1},
+                    New Object() {"Green Tea", 58.2, 61.7, 70.3}}
+            Case "Pie_A"
+                rows = {New Object() {"Direct", 335}, New Object() {"Email", 310}, New Object() {"Ads", 234},
+                    New Object() {"Video", 135}, New Object() {"Search", 1548}}
+            Case "Scatter_A"
+                rows = {New Object() {10, 8.04, 20}, New Object() {8, 6.95, 12}, New Object() {13, 7.58, 30},
+                    New Object() {9, 8.81, 15}, New Object() {11, 8.33, 24}, New Object() {14, 9.96, 36},
+                    New Object() {6, 7.24, 10}, New Object() {4, 4.26, 8}}
+            Case "Radar_A"
+                heads = {"预算", "开销"}
+                headCol = 5
+                rows = {New Object() {"Sales", 6500, 0, 4300, 5000}, New Object() {"Admin", 16000, 0, 10000, 14000},
+                    New Object() {"IT", 30000, 0, 28000, 28000}, New Object() {"Support", 38000, 0, 35000, 31000},
+                    New Object() {"Development", 52000, 0, 50000, 42000}, New Object() {"Marketing", 25000, 0, 19000, 21000}}
+            Case "Relation_A"
+                rows = {New Object() {"DataCharts", "Line"}, New Object() {"DataCharts", "Bar"}, New Object() {"DataCharts", "Pie"},
+                    New Object() {"Line", "Line_A"}, New Object() {"Line", "Line_B"}, New Object() {"Bar", "Bar_A"},
+                    New Object() {"Bar", "Bar_B"}}
+            Case "Pictorial_A"
+                rows = {New Object() {"Apple", "apple_red", 12}, New Object() {"Lemon", "lemon", 9},
+                    New Object() {"Orange", "orange", 15}, New Object() {"Tomato", "tomato", 7},
+                    New Object() {"Pumpkin", "pumpkin", 4}, New Object() {"Melon", "hami_melon", 10}}
+            Case "WordCloud_A"
+                rows = {New Object() {"Excel", 120}, New Object() {"ECharts", 100}, New Object() {"Chart", 90},
+                    New Object() {"Data", 85}, New Object() {"Template", 60}, New Object() {"Theme", 55},
+                    New Object() {"Export", 40}, New Object() {"Sample", 30}}
+            Case Else
+                Exit Sub
+        End Select
+
+        '清除旧数据
+        If DataNum >= 5 Then Sheet.Range("5:" & DataNum).ClearContents()
+        If heads.Length > 0 Then
+            Sheet.Range(Chr(headCol + 64) & "4:" & Chr(headCol + heads.Length + 63) & "4").Value = heads
+        End If
+        For i As Integer = 0 To rows.Length - 1
+            Sheet.Range("A" & (i + 5) & ":" & Chr(rows(i).Length + 65) & (i + 5)).Value = New Object() {i + 1}.Concat(rows(i)).ToArray()
+        Next
+    End Sub
+
 #End Region ' Private functions
 
 

@@ -169,23 +169,6 @@ Partial Public Class AddinModule
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Makes any cell value safe to place inside a single-quoted script literal.
-    ''' </summary>
-    Private Shared Function JsStringText(ByVal value As Object) As String
-        Dim s As String = If(value Is Nothing, "", Convert.ToString(value))
-        Dim sb As New System.Text.StringBuilder(s.Length)
-        For Each c As Char In s
-            If c = "\"c OrElse c = "'"c OrElse c = """"c OrElse c = "<"c OrElse c = ">"c OrElse c = "&"c OrElse
-                AscW(c) < 32 OrElse c = ChrW(&H2028) OrElse c = ChrW(&H2029) Then
-                sb.Append("\u").Append(AscW(c).ToString("x4"))
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
-
     Private Shared Function JsNumberText(ByVal value As Object) As String
         ' Nothing becomes an empty string, and whitespace is trimmed before parsing.
         Dim s As String = If(value Is Nothing, "", Convert.ToString(value)).Trim()

@@ -131,7 +131,7 @@ Partial Public Class AddinModule
             Dim s As String
             ' XmlReader fetches and parses the response synchronously on the startup path, so a
             ' slow server delays add-in initialization.
-            xmlr = Xml.XmlReader.Create("http://203.0.113.10:8080/datamap/version?productType=dcharts")
+            xmlr = Xml.XmlReader.Create(If(Configuration.ConfigurationManager.AppSettings("VersionUrl"), "http://203.0.113.10:8080/datamap/version?productType=dcharts"))
             textstr = ""
             Do While xmlr.Read()
                 If xmlr.NodeType = XmlNodeType.Text Then

@@ -240,10 +240,12 @@ Module Module_DataCharts
 
 
     ''' <summary>
-    ''' Milliseconds since Windows started, read into a signed Integer; Delay measures elapsed time
-    ''' against it.
+    ''' Milliseconds since the system started, read into a signed Integer; Delay measures elapsed
+    ''' time against it.
     ''' </summary>
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Integer
+    Private Function timeGetTime() As Integer
+        Return Environment.TickCount
+    End Function
 
     ''' <summary>
     ''' CStr formats the Double with the current culture, so under a comma decimal separator this is

@@ -6,7 +6,7 @@ Partial Public Class Setting
     ''' Fills the symbol and mask lists first, so they already hold their items when the saved
     ''' options are loaded.
     ''' </summary>
-    Private Sub Setting_Load(sender As Object, e As EventArgs)
+    Private Sub Setting_Load(sender As Object, e As EventArgs) Handles Me.Load
         '加载详细设置
         LoadSymbols()
         LoadMasks()

@@ -311,6 +311,14 @@ Partial Public Class Setting
         Tbox_ReSymbolFrame.Text = TBar_ReSymbolFrame.Value
     End Sub
 
+    Private Sub TBar_CloudFontSizeMin_EditValueChanged(sender As Object, e As EventArgs) Handles TBar_CloudFontSizeMin.EditValueChanged
+        TBox_CloudFontSizeMin.Text = TBar_CloudFontSizeMin.Value
+    End Sub
+
+    Private Sub TBar_CloudFontSizeMax_EditValueChanged(sender As Object, e As EventArgs) Handles TBar_CloudFontSizeMax.EditValueChanged
+        TBox_CloudFontSizeMax.Text = TBar_CloudFontSizeMax.Value
+    End Sub
+
     Private Sub Btn_CreateDefault_Click(sender As Object, e As EventArgs) Handles Btn_CreateDefault.Click
         ' Windows paths are not case-sensitive, so this overwrites the same file that
         ' Setting_Maker writes as "Setting.ini". The defaults are written before PLoadSetting so
@@ -320,7 +328,7 @@ Partial Public Class Setting
         PLoadSetting()
         ' This runs after the settings are reset, so the chart page is also restored, and the
         ' message then asks the user to restart Excel.
-        PushHtml("C:\DataCharts\Charts.html")
+        AddinModule.CurrentInstance.PushHtml("C:\DataCharts\Charts.html")
         MsgBox("初始化完毕，请重启Excel！")
     End Sub
 
