@@ -146,19 +146,19 @@ Namespace Microsoft.Office.Interop.Excel
 
         Public WriteOnly Property HorizontalAlignment As Object
             Set(v As Object)
-                XLRange.Style.Alignment.Horizontal = If(CInt(v) = XlHAlign.xlHAlignCenter, XLAlignmentHorizontalValues.Center, XLAlignmentHorizontalValues.Left)
+                Restyle(Sub(s) s.Alignment.Horizontal = If(CInt(v) = XlHAlign.xlHAlignCenter, XLAlignmentHorizontalValues.Center, XLAlignmentHorizontalValues.Left))
             End Set
         End Property
 
         Public ReadOnly Property Font As Font
             Get
-                Return New Font(XLRange.Style.Font)
+                Return New Font(Me)
             End Get
         End Property
 
         Public ReadOnly Property Interior As Interior
             Get
-                Return New Interior(XLRange)
+                Return New Interior(Me)
             End Get
         End Property
 
@@ -168,17 +168,35 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
+        ' Whole columns or rows are worked on as far as the sheet is used, not over a million cells.
+        Private Function Used() As IXLRange
+            Dim a = XLRange.RangeAddress
+            Dim ws = XLRange.Worksheet
+            Dim lastRow = a.LastAddress.RowNumber
+            Dim lastColumn = a.LastAddress.ColumnNumber
+            If lastRow = XLHelper.MaxRowNumber Then lastRow = Math.Max(a.FirstAddress.RowNumber, If(ws.LastRowUsed(XLCellsUsedOptions.All)?.RowNumber(), 1))
+            If lastColumn = XLHelper.MaxColumnNumber Then lastColumn = Math.Max(a.FirstAddress.ColumnNumber, If(ws.LastColumnUsed(XLCellsUsedOptions.All)?.ColumnNumber(), 1))
+            Return ws.Range(a.FirstAddress.RowNumber, a.FirstAddress.ColumnNumber, lastRow, lastColumn)
+        End Function
+
+        ' Cell by cell: ClosedXML 0.95 drops a range's style change on cells whose formats were cleared.
+        Friend Sub Restyle(change As Action(Of IXLStyle))
+            For Each c In Used().Cells()
+                change(c.Style)
+            Next
+        End Sub
+
         Public Sub Merge()
             XLRange.Merge()
         End Sub
 
         Public Sub ClearContents()
-            XLRange.Clear(XLClearOptions.Contents)
+            Used().Clear(XLClearOptions.Contents)
         End Sub
 
         Public Sub ClearFormats()
-            XLRange.Clear(XLClearOptions.AllFormats)
-            XLRange.Unmerge()
+            Used().Clear(XLClearOptions.AllFormats)
+            Used().Unmerge()
         End Sub
 
         ''' <summary>Excel colours are numbers read as &amp;HBBGGRR.</summary>
@@ -189,54 +207,54 @@ Namespace Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Font
-        Private ReadOnly f As IXLFont
+        Private ReadOnly r As Range
 
-        Public Sub New(font As IXLFont)
-            f = font
+        Public Sub New(range As Range)
+            r = range
         End Sub
 
         Public WriteOnly Property Size As Object
             Set(v As Object)
-                f.FontSize = CDbl(v)
+                r.Restyle(Sub(s) s.Font.FontSize = CDbl(v))
             End Set
         End Property
 
         Public WriteOnly Property Color As Object
             Set(v As Object)
-                f.FontColor = Range.ToColor(v)
+                r.Restyle(Sub(s) s.Font.FontColor = Range.ToColor(v))
             End Set
         End Property
 
         Public WriteOnly Property Name As Object
             Set(v As Object)
-                f.FontName = CStr(v)
+                r.Restyle(Sub(s) s.Font.FontName = CStr(v))
             End Set
         End Property
 
         Public WriteOnly Property Bold As Object
             Set(v As Object)
-                f.Bold = CBool(v)
+                r.Restyle(Sub(s) s.Font.Bold = CBool(v))
             End Set
         End Property
 
         Public WriteOnly Property FontStyle As Object
             Set(v As Object)
-                f.Bold = CStr(v).Contains("Bold")
-                f.Italic = CStr(v).Contains("Italic")
+                r.Restyle(Sub(s) s.Font.Bold = CStr(v).Contains("Bold"))
+                r.Restyle(Sub(s) s.Font.Italic = CStr(v).Contains("Italic"))
             End Set
         End Property
     End Class
 
     Public Class Interior
-        Private ReadOnly r As IXLRange
+        Private ReadOnly r As Range
 
-        Public Sub New(range As IXLRange)
+        Public Sub New(range As Range)
             r = range
         End Sub
 
         Public WriteOnly Property Color As Object
             Set(v As Object)
-                r.Style.Fill.BackgroundColor = Range.ToColor(v)
+                r.Restyle(Sub(s) s.Fill.BackgroundColor = Range.ToColor(v))
             End Set
         End Property
     End Class

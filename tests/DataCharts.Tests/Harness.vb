@@ -50,4 +50,32 @@ Friend Module Harness
         Return DirectCast(w.App.ActiveSheet, Microsoft.Office.Interop.Excel.Worksheet).Sheet
     End Function
 
+    ''' <summary>Clicks a ribbon control of the host window by its caption; for a gallery, its item.</summary>
+    Function Click(w As HostWindow, caption As String, Optional item As Integer = -1, Optional dialog As Action(Of Form) = Nothing) As List(Of String)
+        Dim control = w.Ribbon.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = caption)
+        If item < 0 Then Return Answer(AddressOf control.PerformClick, dialog)
+        Dim gallery = DirectCast(control, ToolStripDropDownButton)
+        gallery.ShowDropDown()
+        Dim chosen = gallery.DropDownItems(item)
+        gallery.HideDropDown()
+        Return Answer(AddressOf chosen.PerformClick, dialog)
+    End Function
+
+    ''' <summary>Types a value into a cell of the host's grid, as a user edits it.</summary>
+    Sub Type(w As HostWindow, address As String, value As String)
+        Dim cell = Sheet(w).Cell(address)
+        w.Grid.CurrentCell = w.Grid.Rows(cell.Address.RowNumber - 1).Cells(cell.Address.ColumnNumber - 1)
+        w.Grid.BeginEdit(False)
+        w.Grid.CurrentCell.Value = value
+        w.Grid.EndEdit()
+    End Sub
+
+    ''' <summary>Changes one line of Setting.ini, e.g. ("20.CreateSample", "false").</summary>
+    Sub SetSetting(key As String, value As String)
+        Dim lines = IO.File.ReadAllText("C:/DataCharts/Setting.ini").Split({vbCrLf}, StringSplitOptions.None)
+        Dim i = Array.FindIndex(lines, Function(l) l.StartsWith(key & ":"))
+        lines(i) = key & ":" & value
+        IO.File.WriteAllText("C:/DataCharts/Setting.ini", String.Join(vbCrLf, lines))
+    End Sub
+
 End Module
