@@ -43,6 +43,7 @@ Public Class HostWindow
         AddHandler Grid.CellBeginEdit, Sub() App.EditMode = True
         AddHandler Grid.CellEndEdit, AddressOf CellEdited
         AddHandler Grid.SelectionChanged, AddressOf SelectionMoved
+        AddHandler Grid.CellStateChanged, AddressOf SelectionMoved
         AddHandler Grid.CellPainting, AddressOf PaintMerged
     End Sub
 

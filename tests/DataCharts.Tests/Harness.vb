@@ -65,8 +65,8 @@ Friend Module Harness
     Sub Type(w As HostWindow, address As String, value As String)
         Dim cell = Sheet(w).Cell(address)
         w.Grid.CurrentCell = w.Grid.Rows(cell.Address.RowNumber - 1).Cells(cell.Address.ColumnNumber - 1)
-        w.Grid.BeginEdit(False)
-        w.Grid.CurrentCell.Value = value
+        w.Grid.BeginEdit(True)
+        w.Grid.EditingControl.Text = value
         w.Grid.EndEdit()
     End Sub
 
