@@ -32,4 +32,132 @@ Public Class ChartTests
         End Try
     End Sub
 
+    <Fact>
+    Sub EchartsButtonChecksTheSheetFirst()
+        Dim w = StartHost()
+        Try
+            Assert.Equal({"工作区无数据或A列未填充ID！"}, Click(w, "Echarts图表"))
+            Click(w, "数据模板", 3)
+            Type(w, "A3", "")
+            Assert.Equal({"A1/A2/A3/A4单元格不允许为空！"}, Click(w, "Echarts图表"))
+            Assert.Equal("undefined", Addin(w).ChartsPane.WebBrowser.EvalScript("typeof myChart"))
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ThemeGalleryAndReloadRedrawWithTheChosenTheme()
+        Dim w = StartHost()
+        Try
+            Dim page = DirectCast(Addin(w).ExcelTPanes_Charts.TaskPaneInstance, ChartsPane).WebBrowser
+            Dim themes = "['dark','vintage','macarons','infographic','roma','shine','chalk','essos','halloween','purple-passion','walden','westeros','wonderland']"
+            Assert.Equal(13, CInt(page.EvalScript("(function(){var d=document.createElement('div');d.style.width='50px';d.style.height='50px';document.body.appendChild(d);var n=0;" &
+                themes & ".forEach(function(t){var c=echarts.init(d,t);c.setOption({series:[]});if(c.getOption().color[0]!=='#c23531')n++;c.dispose();});return n;})()")))
+            Click(w, "数据模板", 3)
+            Click(w, "Echarts图表")
+            Assert.Equal("object", page.EvalScript("typeof myChart"))
+            Click(w, "重载图表")
+            Assert.Equal("undefined", page.EvalScript("typeof myChart"))
+            Assert.Empty(Click(w, "图表主题", 7))
+            Assert.Equal("#fc97af", page.EvalScript("myChart.getOption().color[0]"))
+            Assert.Equal("2016", page.EvalScript("myChart.getOption().series[1].name"))
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub FloatingWindowTakesTheChartWhilePressed()
+        Dim w = StartHost()
+        Try
+            Click(w, "数据模板", 5)
+            Click(w, "浮动窗口")
+            Dim a = Addin(w)
+            Assert.True(a.ChartWin.Visible)
+            Assert.False(a.ChartsPane.Visible)
+            Assert.Empty(Click(w, "Echarts图表"))
+            Assert.Equal("Direct", a.ChartWin.WebBrowser.EvalScript("myChart.getOption().series[0].data[0].name"))
+            Click(w, "浮动窗口")
+            Assert.False(a.ChartWin.Visible)
+            Assert.True(a.ChartsPane.Visible)
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ExportPageWritesItsSupportFilesAndTheChart()
+        Dim w = StartHost()
+        Try
+            Click(w, "数据模板", 0)
+            Click(w, "Echarts图表")
+            Dim folder = IO.Path.Combine(Environment.CurrentDirectory, "export-" & Guid.NewGuid().ToString("N"))
+            IO.Directory.CreateDirectory(folder)
+            Dim file = IO.Path.Combine(folder, "chart.html")
+            Assert.Empty(Click(w, "导出网页", dialog:=SaveAs(Addin(w).SaveFileDialog_Html, file)))
+            Assert.True(IO.File.Exists(IO.Path.Combine(folder, "js/echarts.js")))
+            Assert.Equal(13, IO.Directory.GetFiles(IO.Path.Combine(folder, "theme")).Length)
+            Assert.Equal(9, IO.Directory.GetFiles(IO.Path.Combine(folder, "Images")).Length)
+            Dim view As New EO.WebBrowser.WebView With {.Url = New Uri(file).AbsoluteUri}
+            Assert.Equal("Data Charts Template", view.EvalScript("myChart.getOption().title[0].text"))
+            Assert.Equal(5, CInt(view.EvalScript("myChart.getOption().series.length")))
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ExportPictureWritesPngOrJpegScaledBySetting()
+        Dim w = StartHost()
+        Try
+            Click(w, "数据模板", 3)
+            Click(w, "Echarts图表")
+            Dim width = CInt(Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getWidth()"))
+            For Each ext In {".png", ".jpg"}
+                Dim file = IO.Path.Combine(Environment.CurrentDirectory, "chart-" & Guid.NewGuid().ToString("N") & ext)
+                Assert.Empty(Click(w, "导出图片", dialog:=SaveAs(Addin(w).SaveFileDialog_Pic, file)))
+                Using picture = Image.FromFile(file)
+                    Assert.Equal(If(ext = ".png", Imaging.ImageFormat.Png, Imaging.ImageFormat.Jpeg), picture.RawFormat)
+                    Assert.Equal(2 * width, picture.Width)
+                End Using
+            Next
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub CellTextReachesTheChartAsWrittenAndNumbersStayNumbers()
+        Dim w = StartHost()
+        Try
+            Click(w, "数据模板", 0)
+            Dim text = "It's ""a"" \ <b>&</b>"
+            Type(w, "A1", text)
+            Type(w, "B5", text)
+            Type(w, "C6", "n/a")
+            Click(w, "Echarts图表")
+            Dim page = Addin(w).ChartsPane.WebBrowser
+            Assert.Equal(text, page.EvalScript("myChart.getOption().title[0].text"))
+            Assert.Equal(text, page.EvalScript("myChart.getOption().xAxis[0].data[0]"))
+            Assert.Equal("number", page.EvalScript("typeof myChart.getOption().series[0].data[0]"))
+            Assert.Equal("n/a", page.EvalScript("myChart.getOption().series[0].data[1]"))
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub ZSymbolIsReadAsAPath()
+        Dim w = StartHost()
+        Try
+            SetSetting("16.SymbolType", "z_sample")
+            Click(w, "数据模板", 0)
+            Click(w, "Echarts图表")
+            Assert.Equal("path://" & IO.File.ReadAllText("C:/DataCharts/symbols/z_sample.txt"), Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getOption().series[0].symbol"))
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
 End Class

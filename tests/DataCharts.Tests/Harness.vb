@@ -78,4 +78,13 @@ Friend Module Harness
         IO.File.WriteAllText("C:/DataCharts/Setting.ini", String.Join(vbCrLf, lines))
     End Sub
 
+    ''' <summary>Answers a file dialog as a user would: types the path and presses Save.</summary>
+    Function SaveAs(dialog As FileDialog, path As String) As Action(Of Form)
+        Return Sub(f)
+                   Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+                   DirectCast(field("fileNameComboBox"), ComboBox).Text = path
+                   DirectCast(field("openSaveButton"), Button).PerformClick()
+               End Sub
+    End Function
+
 End Module
