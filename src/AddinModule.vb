@@ -79,23 +79,23 @@ Partial Public Class AddinModule
         End If
 
         If b = False Then
-            My.Computer.FileSystem.WriteAllText("C:\DataCharts\setting.ini", My.Resources.Setting, False)
+            My.Computer.FileSystem.WriteAllText("C:\DataCharts\Setting.ini", My.Resources.Setting, False)
         Else
             ' Split always returns at least one element, so index 0 exists even for an empty file.
             ' The first CRLF-separated line is taken as the settings version.
-            Dim linesClip() As String = Split(My.Computer.FileSystem.ReadAllText("C:\DataCharts\setting.ini"), vbCrLf)
+            Dim linesClip() As String = Split(My.Computer.FileSystem.ReadAllText("C:\DataCharts\Setting.ini"), vbCrLf)
             Dim versionFile As String = linesClip(0)
             ' VB evaluates this as (versionFile = versionInner.ToString) = False, so the file is
             ' rewritten only when the stored version differs.
             If versionFile = versionInner.ToString = False Then
-                My.Computer.FileSystem.WriteAllText("C:\DataCharts\setting.ini", My.Resources.Setting, False)
+                My.Computer.FileSystem.WriteAllText("C:\DataCharts\Setting.ini", My.Resources.Setting, False)
             End If
 
 
         End If
         pushFiles("C:\DataCharts")
         pushFilesC()
-        ' Runs after setting.ini has been written above, so the settings loaded are the ones just
+        ' Runs after Setting.ini has been written above, so the settings loaded are the ones just
         ' written.
         LoadSetting()
 

@@ -215,6 +215,10 @@ Partial Public Class Setting
         Tbox_yAxis_LableFontSize.Text = TBar_yAxis_LableFontSize.Value
     End Sub
 
+    Private Sub TBar_yAxis_GridWidth_EditValueChanged(sender As Object, e As EventArgs) Handles TBar_yAxis_GridWidth.EditValueChanged
+        Tbox_yAxis_GridWidth.Text = TBar_yAxis_GridWidth.Value
+    End Sub
+
     Private Sub Btn_Apply_Click(sender As Object, e As EventArgs) Handles Btn_Apply.Click
         ' Save first so the file holds the current dialog values before ChartMaker runs.
         ' Setting_Maker handles its own write errors, so ChartMaker is still called when the save
@@ -320,11 +324,11 @@ Partial Public Class Setting
     End Sub
 
     Private Sub Btn_CreateDefault_Click(sender As Object, e As EventArgs) Handles Btn_CreateDefault.Click
-        ' Windows paths are not case-sensitive, so this overwrites the same file that
-        ' Setting_Maker writes as "Setting.ini". The defaults are written before PLoadSetting so
+        ' This overwrites the same file that Setting_Maker writes, "Setting.ini", spelt the same
+        ' way so that it is one file where paths are case-sensitive. The defaults are written before PLoadSetting so
         ' the dialog is refilled from them. Unlike Setting_Maker, an exception from this write is
         ' not caught here.
-        My.Computer.FileSystem.WriteAllText("C:\DataCharts\setting.ini", My.Resources.Setting, False)
+        My.Computer.FileSystem.WriteAllText("C:\DataCharts\Setting.ini", My.Resources.Setting, False)
         PLoadSetting()
         ' This runs after the settings are reset, so the chart page is also restored, and the
         ' message then asks the user to restart Excel.

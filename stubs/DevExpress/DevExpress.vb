@@ -109,6 +109,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Properties = New DevExpress.XtraEditors.Repository.RepositoryItemTrackBar(Me)
+            AddHandler ValueChanged, Sub(sender, e) RaiseEvent EditValueChanged(Me, e)
         End Sub
 
         ''' <summary>The value as an object; Nothing leaves the bar where it is.</summary>
@@ -120,11 +121,6 @@ Namespace DevExpress.XtraEditors
                 If v IsNot Nothing Then Value = CInt(v)
             End Set
         End Property
-
-        Protected Overrides Sub OnValueChanged(e As EventArgs)
-            MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, e)
-        End Sub
     End Class
 
 End Namespace

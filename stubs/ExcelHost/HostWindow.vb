@@ -154,7 +154,7 @@ Public Class HostWindow
                                    Grid.GetCellDisplayRectangle(merged.LastCell().Address.ColumnNumber - 1, merged.LastCell().Address.RowNumber - 1, False))
         e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), e.CellBounds)
         e.Graphics.SetClip(e.CellBounds)
-        TextRenderer.DrawText(e.Graphics, first.GetFormattedString(), If(e.CellStyle.Font, Grid.Font), area, e.CellStyle.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        TextRenderer.DrawText(e.Graphics, first.GetFormattedString(), If(e.CellStyle.Font, Grid.Font), area, e.CellStyle.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
         e.Graphics.ResetClip()
         e.Handled = True
     End Sub

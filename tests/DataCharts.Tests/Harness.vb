@@ -7,28 +7,40 @@ Imports ExcelHost
 ''' </summary>
 Friend Module Harness
 
-    ''' <summary>Runs the action; each message box it opens is read and answered with OK.</summary>
+    ''' <summary>Runs the action; each message box it opens is read and answered with OK, and each
+    ''' other dialog is handed once to the dialog answer.</summary>
     Function Answer(action As Action, Optional dialog As Action(Of Form) = Nothing) As List(Of String)
         Dim said As New List(Of String)
-        Dim busy = False
+        Dim answered As New HashSet(Of Form)
+        Dim failure As Exception = Nothing
         Using t As New Timer With {.Interval = 200}
             AddHandler t.Tick,
                 Sub()
-                    If busy Then Return
-                    busy = True
-                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                        If f.GetType().Name = "MessageBoxForm" Then
-                            said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                            f.Close()
-                        ElseIf dialog IsNot Nothing AndAlso f.Modal Then
-                            dialog(f)
+                    Dim forms = Application.OpenForms.Cast(Of Form)().ToList()
+                    For Each f In forms.Where(Function(x) x.GetType().Name = "MessageBoxForm")
+                        said.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                        f.Close()
+                    Next
+                    ' A dialog is answered once it is shown, after its Load and any message box of its own.
+                    For Each f In forms
+                        If dialog IsNot Nothing AndAlso f.Modal AndAlso f.GetType().Name <> "MessageBoxForm" AndAlso forms.All(Function(x) x.GetType().Name <> "MessageBoxForm") AndAlso
+                            CBool(GetType(Form).GetField("shown_raised", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)) AndAlso answered.Add(f) Then
+                            ' Posted, so that message boxes the answer opens are answered too.
+                            f.BeginInvoke(Sub()
+                                              Try
+                                                  dialog(f)
+                                              Catch ex As Exception
+                                                  failure = ex
+                                                  f.Close()
+                                              End Try
+                                          End Sub)
                         End If
                     Next
-                    busy = False
                 End Sub
             t.Start()
             action()
         End Using
+        If failure IsNot Nothing Then Throw New Exception("The dialog's answer failed.", failure)
         Return said
     End Function
 

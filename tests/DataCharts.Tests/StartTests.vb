@@ -7,7 +7,7 @@ Public Class StartTests
         Dim w = StartHost()
         Try
             Dim defaults = New ResourceManager("DataCharts.Resources", GetType(AddinModule).Assembly).GetString("Setting")
-            Assert.Equal(defaults, IO.File.ReadAllText("C:/DataCharts/setting.ini"))
+            Assert.Equal(defaults, IO.File.ReadAllText("C:/DataCharts/Setting.ini"))
             Assert.True(New IO.FileInfo("C:/DataCharts/js/echarts.js").Length > 100000)
             Assert.Equal(13, IO.Directory.GetFiles("C:/DataCharts/theme", "*.js").Length)
             Dim pictures = IO.Directory.GetFiles("C:/DataCharts/Images", "*.png").Select(Function(p) IO.Path.GetFileNameWithoutExtension(p)).OrderBy(Function(n) n)
