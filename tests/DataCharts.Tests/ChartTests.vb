@@ -16,8 +16,7 @@ Public Class ChartTests
 
     <Fact>
     Sub EchartsButtonDrawsEachTypeFromTheSheet()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             For i = 0 To 10
                 Click(w, "数据模板", i)
                 Click(w, "重载图表")
@@ -27,29 +26,23 @@ Public Class ChartTests
                 Assert.Equal("Chart " & i, page.EvalScript("myChart.getOption().title[0].text"))
                 Assert.Equal(Sheet(w).Cell(Reads(i, 1)).GetFormattedString(), CStr(page.EvalScript(Reads(i, 0))))
             Next
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub EchartsButtonChecksTheSheetFirst()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Assert.Equal({"工作区无数据或A列未填充ID！"}, Click(w, "Echarts图表"))
             Click(w, "数据模板", 3)
             Type(w, "A3", "")
             Assert.Equal({"A1/A2/A3/A4单元格不允许为空！"}, Click(w, "Echarts图表"))
             Assert.Equal("undefined", Addin(w).ChartsPane.WebBrowser.EvalScript("typeof myChart"))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub ThemeGalleryAndReloadRedrawWithTheChosenTheme()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Dim page = DirectCast(Addin(w).ExcelTPanes_Charts.TaskPaneInstance, ChartsPane).WebBrowser
             Dim themes = "['dark','vintage','macarons','infographic','roma','shine','chalk','essos','halloween','purple-passion','walden','westeros','wonderland']"
             Assert.Equal(13, CInt(page.EvalScript("(function(){var d=document.createElement('div');d.style.width='50px';d.style.height='50px';document.body.appendChild(d);var n=0;" &
@@ -62,15 +55,12 @@ Public Class ChartTests
             Assert.Empty(Click(w, "图表主题", 7))
             Assert.Equal("#fc97af", page.EvalScript("myChart.getOption().color[0]"))
             Assert.Equal("2016", page.EvalScript("myChart.getOption().series[1].name"))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub FloatingWindowTakesTheChartWhilePressed()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 5)
             Click(w, "浮动窗口")
             Dim a = Addin(w)
@@ -81,15 +71,12 @@ Public Class ChartTests
             Click(w, "浮动窗口")
             Assert.False(a.ChartWin.Visible)
             Assert.True(a.ChartsPane.Visible)
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub ExportPageWritesItsSupportFilesAndTheChart()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 0)
             Click(w, "Echarts图表")
             Dim folder = IO.Path.Combine(Environment.CurrentDirectory, "export-" & Guid.NewGuid().ToString("N"))
@@ -102,15 +89,12 @@ Public Class ChartTests
             Dim view As New EO.WebBrowser.WebView With {.Url = New Uri(file).AbsoluteUri}
             Assert.Equal("Data Charts Template", view.EvalScript("myChart.getOption().title[0].text"))
             Assert.Equal(5, CInt(view.EvalScript("myChart.getOption().series.length")))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub ExportPictureWritesPngOrJpegScaledBySetting()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 3)
             Click(w, "Echarts图表")
             Dim width = CInt(Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getWidth()"))
@@ -122,15 +106,12 @@ Public Class ChartTests
                     Assert.Equal(2 * width, picture.Width)
                 End Using
             Next
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub CellTextReachesTheChartAsWrittenAndNumbersStayNumbers()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 0)
             Dim text = "It's ""a"" \ <b>&</b>"
             Type(w, "A1", text)
@@ -142,22 +123,17 @@ Public Class ChartTests
             Assert.Equal(text, page.EvalScript("myChart.getOption().xAxis[0].data[0]"))
             Assert.Equal("number", page.EvalScript("typeof myChart.getOption().series[0].data[0]"))
             Assert.Equal("n/a", page.EvalScript("myChart.getOption().series[0].data[1]"))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub ZSymbolIsReadAsAPath()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             SetSetting("16.SymbolType", "z_sample")
             Click(w, "数据模板", 0)
             Click(w, "Echarts图表")
             Assert.Equal("path://" & IO.File.ReadAllText("C:/DataCharts/symbols/z_sample.txt"), Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getOption().series[0].symbol"))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
 End Class

@@ -54,6 +54,16 @@ Friend Module Harness
         Return w
     End Function
 
+    ''' <summary>Runs a test on a freshly started host window, closed at its end.</summary>
+    Sub WithHost(test As Action(Of HostWindow))
+        Dim w = StartHost()
+        Try
+            test(w)
+        Finally
+            w.Close()
+        End Try
+    End Sub
+
     Function Addin(w As HostWindow) As AddinModule
         Return DirectCast(w.Addin, AddinModule)
     End Function

@@ -14,8 +14,7 @@ Public Class SettingTests
 
     <Fact>
     Sub OpenShowsEveryLineAndSubmitWritesThemBack()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Dim defaults = IO.File.ReadAllText("C:/DataCharts/Setting.ini")
             Assert.Empty(Settings(w, Sub(f)
                                          Assert.Contains("z_sample", f.ComBox_SymbolType.Items.Cast(Of String)())
@@ -25,15 +24,12 @@ Public Class SettingTests
                                          f.Btn_Summit.PerformClick()
                                      End Sub))
             Assert.Equal(defaults, IO.File.ReadAllText("C:/DataCharts/Setting.ini"))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub EverySliderPutsItsValueInItsBox()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Settings(w, Sub(f)
                             For Each bar In Bars(f)
                                 Dim suffix = bar.Name.Substring(5).ToLower().Replace("line_", "")
@@ -45,15 +41,12 @@ Public Class SettingTests
                             Next
                             f.Btn_Cancel.PerformClick()
                         End Sub)
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub SubmitApplyCancelReloadAndCreateDefault()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Dim defaults = IO.File.ReadAllText("C:/DataCharts/Setting.ini")
             Settings(w, Sub(f)
                             f.TBar_CloudFontSizeMax.Value = 150
@@ -91,15 +84,12 @@ Public Class SettingTests
                                                          End Sub))
             Assert.Equal(defaults, IO.File.ReadAllText("C:/DataCharts/Setting.ini"))
             Assert.Equal("<!--1200-->", IO.File.ReadAllLines("C:/DataCharts/Charts.html")(1))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub ATextInANumericFieldStopsLoadingWithItsMessage()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             SetSetting("3.LineCurve", "true")
             SetSetting("6.AnimationTime", "slow")
             Dim said = Settings(w, Sub(f)
@@ -108,9 +98,7 @@ Public Class SettingTests
                                        f.Btn_Cancel.PerformClick()
                                    End Sub)
             Assert.Single(said)
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
 End Class

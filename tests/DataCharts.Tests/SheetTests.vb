@@ -6,8 +6,7 @@ Public Class SheetTests
 
     <Fact>
     Sub EachTemplateWritesTypeHeadingsSampleAndFormats()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             For i = 0 To 11
                 Assert.Empty(Click(w, "数据模板", i))
                 Dim s = Sheet(w)
@@ -23,15 +22,12 @@ Public Class SheetTests
                 Assert.Equal(XLColor.FromArgb(217, 217, 217), s.Cell("A5").Style.Fill.BackgroundColor)
                 Assert.True(s.Cell("C4").Style.Font.Bold)
             Next
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub TemplateSettingsDecideSampleAndClearing()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 0)
             Sheet(w).Cell("H20").Value = "kept"
             SetSetting("19.ClearSheet", "false")
@@ -44,15 +40,12 @@ Public Class SheetTests
             SetSetting("19.ClearSheet", "true")
             Click(w, "数据模板", 5)
             Assert.True(s.Cell("H20").IsEmpty() AndAlso s.Cell("A5").IsEmpty())
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub SampleButtonWritesTheSampleOfB3AndClearDataKeepsTheHeadings()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 7)
             Click(w, "清理数据")
             Dim s = Sheet(w)
@@ -66,15 +59,12 @@ Public Class SheetTests
             Click(w, "清理数据")
             Click(w, "样本数据")
             Assert.True(Blank(s.Range("A5:F30")))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub FormatTableChecksIdsAndTheFirstFourCells()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Assert.Equal({"工作区无数据或A列未填充ID！"}, Click(w, "格式化数据表"))
             Click(w, "数据模板", 0)
             Type(w, "A2", "")
@@ -84,15 +74,12 @@ Public Class SheetTests
             Assert.Empty(Click(w, "格式化数据表"))
             Assert.Equal("A1:H1", Sheet(w).MergedRanges.First().RangeAddress.ToStringRelative())
             Assert.True(Sheet(w).Cell("H4").Style.Font.Bold)
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub IconGalleryWritesTheChosenIdIntoTheSelection()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             w.Grid.ClearSelection()
             w.Grid.Rows(4).Cells(1).Selected = True
             w.Grid.Rows(5).Cells(2).Selected = True
@@ -100,15 +87,12 @@ Public Class SheetTests
             Dim id = Addin(w).Gly_CMarkers.Items(2).Id
             Assert.Equal({id, id, id, id}, Sheet(w).Range("B5:C6").Cells().Select(Function(c) c.GetString()))
             Assert.True(Sheet(w).Cell("B7").IsEmpty())
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub AutoUpdateRedrawsAfterEachEditWhilePressed()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 0)
             Click(w, "自动更新")
             Type(w, "C5", "777")
@@ -119,15 +103,12 @@ Public Class SheetTests
             Click(w, "自动更新")
             Click(w, "数据模板", 1)
             Assert.False(Addin(w).Btn_AutoUpdate.Pressed)
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     <Fact>
     Sub NothingChangesWhileACellIsBeingEdited()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Click(w, "数据模板", 0)
             Dim before = Sheet(w).Range("A1:H12").Cells().Select(Function(c) c.GetString()).ToList()
             w.Grid.CurrentCell = w.Grid.Rows(20).Cells(0)
@@ -138,9 +119,7 @@ Public Class SheetTests
             Assert.Equal({"当Excel单元格处于编辑状态，无法执行操作！"}, Click(w, "数据模板", 3))
             Assert.Equal(before, Sheet(w).Range("A1:H12").Cells().Select(Function(c) c.GetString()))
             w.Grid.EndEdit()
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
     Private Shared Function Blank(r As IXLRange) As Boolean

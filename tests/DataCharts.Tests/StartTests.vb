@@ -4,8 +4,7 @@ Public Class StartTests
 
     <Fact>
     Sub StartWritesTheFolderLoadsSettingsAndFillsTheIconGallery()
-        Dim w = StartHost()
-        Try
+        WithHost(Sub(w)
             Dim defaults = New ResourceManager("DataCharts.Resources", GetType(AddinModule).Assembly).GetString("Setting")
             Assert.Equal(defaults, IO.File.ReadAllText("C:/DataCharts/Setting.ini"))
             Assert.True(New IO.FileInfo("C:/DataCharts/js/echarts.js").Length > 100000)
@@ -17,9 +16,7 @@ Public Class StartTests
             Assert.Equal(pictures, Addin(w).Gly_CMarkers.Items.Select(Function(i) i.Id).OrderBy(Function(n) n))
             Assert.Equal("line", ChartType)
             Assert.Equal(60, CInt(CloudFontSizeMax))
-        Finally
-            w.Close()
-        End Try
+        End Sub)
     End Sub
 
 End Class
