@@ -324,10 +324,10 @@ Partial Public Class Setting
     End Sub
 
     Private Sub Btn_CreateDefault_Click(sender As Object, e As EventArgs) Handles Btn_CreateDefault.Click
-        ' This overwrites the same file that Setting_Maker writes, "Setting.ini", spelt the same
-        ' way so that it is one file where paths are case-sensitive. The defaults are written before PLoadSetting so
-        ' the dialog is refilled from them. Unlike Setting_Maker, an exception from this write is
-        ' not caught here.
+        ' This overwrites the same file that Setting_Maker writes, spelt "Setting.ini" the same way
+        ' so that it is one file where paths are case-sensitive. The defaults are written before
+        ' PLoadSetting so the dialog is refilled from them. Unlike Setting_Maker, an exception from
+        ' this write is not caught here.
         My.Computer.FileSystem.WriteAllText("C:\DataCharts\Setting.ini", My.Resources.Setting, False)
         PLoadSetting()
         ' This runs after the settings are reset, so the chart page is also restored, and the
