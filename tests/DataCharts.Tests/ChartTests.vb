@@ -130,9 +130,14 @@ Public Class ChartTests
     Sub ZSymbolIsReadAsAPath()
         WithHost(Sub(w)
             SetSetting("16.SymbolType", "z_sample")
-            Click(w, "数据模板", 0)
-            Click(w, "Echarts图表")
-            Assert.Equal("path://" & IO.File.ReadAllText("C:/DataCharts/symbols/z_sample.txt"), Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getOption().series[0].symbol"))
+            SetSetting("110.SSymbolType", "z_sample")
+            Dim path = "path://" & IO.File.ReadAllText("C:/DataCharts/symbols/z_sample.txt")
+            For Each template In {0, 6}
+                Click(w, "数据模板", template)
+                Click(w, "重载图表")
+                Assert.Empty(Click(w, "Echarts图表"))
+                Assert.Equal(path, Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getOption().series[0].symbol"))
+            Next
         End Sub)
     End Sub
 
