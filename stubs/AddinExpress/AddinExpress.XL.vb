@@ -63,14 +63,13 @@ Namespace AddinExpress.XL
         Inherits Component
 
         Public ReadOnly Property Items As New List(Of ADXExcelTaskPanesCollectionItem)
-        Public Property Owner As AddinExpress.MSO.ADXAddinModule
 
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
 
+        ''' <summary>The owner is the module whose container holds this manager; it creates the panes.</summary>
         Public Sub SetOwner(owner As AddinExpress.MSO.ADXAddinModule)
-            Me.Owner = owner
         End Sub
 
         Friend Sub CreatePanes(addin As Assembly)

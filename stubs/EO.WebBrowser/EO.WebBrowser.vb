@@ -17,8 +17,6 @@ Namespace EO.WebBrowser
 
     Public Class Runtime
         ''' <summary>No key is valid here; the runtime stays in evaluation mode.</summary>
-        Public Shared ReadOnly Property Licensed As Boolean = False
-
         Public Shared Sub AddLicense(key As String)
         End Sub
     End Class

@@ -23,7 +23,7 @@ Namespace Microsoft.Office.Interop.Excel
         ''' <summary>Raised by Calculate, as Excel raises it after each recalculation.</summary>
         Public Event AfterCalculate()
 
-        Public ReadOnly Workbook As New XLWorkbook()
+        Private ReadOnly Workbook As New XLWorkbook()
         Private ReadOnly sheet As Worksheet
         Private ReadOnly functions As New WorksheetFunction()
         Private selected As Object
