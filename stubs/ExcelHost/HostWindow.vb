@@ -16,7 +16,7 @@ Public Class HostWindow
     Public ReadOnly App As New Excel.Application()
     Public Addin As ADXAddinModule
     Public ReadOnly Ribbon As New ToolStrip With {.Dock = DockStyle.Top, .GripStyle = ToolStripGripStyle.Hidden, .LayoutStyle = ToolStripLayoutStyle.Flow}
-    Public ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .RowCount = 0}
+    Public ReadOnly Grid As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False}
     Private ReadOnly TabTitle As New Label With {.Dock = DockStyle.Top, .Height = 22, .TextAlign = ContentAlignment.MiddleLeft}
 
     Public Shared Sub Main()
