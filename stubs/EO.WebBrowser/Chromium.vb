@@ -106,7 +106,10 @@ Namespace EO.WebBrowser
                     {"width", size.Width}, {"height", size.Height}, {"deviceScaleFactor", 1}, {"mobile", False}})
             End Sub
 
+            ''' <summary>What the page shows; brought to the front first, since Chromium draws no frame
+            ''' for a page (tab) kept in the background.</summary>
             Function Capture() As Image
+                [Call]("Page.bringToFront")
                 Dim reply = [Call]("Page.captureScreenshot", New Dictionary(Of String, Object) From {{"format", "png"}})
                 Dim data = CStr(DirectCast(reply("result"), Dictionary(Of String, Object))("data"))
                 Return Image.FromStream(New IO.MemoryStream(Convert.FromBase64String(data)))
@@ -148,13 +151,16 @@ Namespace EO.WebBrowser
                 End Using
             End Function
 
-            ' Waits on a thread-pool thread, away from the Windows Forms synchronization context.
+            ' Waits on a thread-pool thread, away from the Windows Forms synchronization context; a
+            ' page that does not answer in 30 seconds fails the call rather than freezing the program.
             Private Shared Sub Run(work As Func(Of Task))
                 Task.Run(work).Wait()
             End Sub
 
             Private Shared Function Run(Of T)(work As Func(Of Task(Of T))) As T
-                Return Task.Run(work).Result
+                Dim pending = Task.Run(work)
+                If Not pending.Wait(TimeSpan.FromSeconds(30)) Then Throw New TimeoutException("Chromium's page did not answer in 30 seconds.")
+                Return pending.Result
             End Function
         End Class
 

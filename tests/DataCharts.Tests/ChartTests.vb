@@ -62,17 +62,45 @@ Public Class ChartTests
     Sub FloatingWindowTakesTheChartWhilePressed()
         WithHost(Sub(w)
             Click(w, "数据模板", 5)
+            Click(w, "Echarts图表")
             Click(w, "浮动窗口")
             Dim a = Addin(w)
             Assert.True(a.ChartWin.Visible)
             Assert.False(a.ChartsPane.Visible)
             Assert.Empty(Click(w, "Echarts图表"))
             Assert.Equal("Direct", a.ChartWin.WebBrowser.EvalScript("myChart.getOption().series[0].data[0].name"))
+            Assert.True(Painted(a.ChartWin.WebControl1))
             Click(w, "浮动窗口")
             Assert.False(a.ChartWin.Visible)
             Assert.True(a.ChartsPane.Visible)
+            Assert.Empty(Click(w, "Echarts图表"))
+            Assert.Equal("Direct", a.ChartsPane.WebBrowser.EvalScript("myChart.getOption().series[0].data[0].name"))
+            Assert.True(Painted(a.ChartsPane.WebControl))
+            Click(w, "浮动窗口")
+            Assert.Empty(Click(w, "Echarts图表"))
+            Assert.Equal("Direct", a.ChartWin.WebBrowser.EvalScript("myChart.getOption().series[0].data[0].name"))
+            Assert.True(Painted(a.ChartWin.WebControl1))
         End Sub)
     End Sub
+
+    ''' <summary>Whether the control shows a coloured chart once its repaints (about two seconds) are over.</summary>
+    Private Shared Function Painted(control As Control) As Boolean
+        Dim settled = Date.Now.AddSeconds(3)
+        Do While Date.Now < settled
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Using picture As New Bitmap(control.Width, control.Height)
+            control.DrawToBitmap(picture, New Rectangle(Point.Empty, picture.Size))
+            For x = 0 To picture.Width - 1 Step 4
+                For y = 0 To picture.Height - 1 Step 4
+                    Dim c = picture.GetPixel(x, y)
+                    If Math.Max(c.R, Math.Max(c.G, c.B)) - Math.Min(c.R, Math.Min(c.G, c.B)) > 80 Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
 
     <Fact>
     Sub ExportPageWritesItsSupportFilesAndTheChart()
