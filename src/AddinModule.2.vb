@@ -206,9 +206,9 @@ Partial Public Class AddinModule
                 rows = {New Object() {"Mon", 11, 1}, New Object() {"Tue", 11, -2}, New Object() {"Wed", 15, 2},
                     New Object() {"Thu", 13, 5}, New Object() {"Fri", 12, 3}, New Object() {"Sat", 13, 2}, New Object() {"Sun", 10, 0}}
             Case "Line_C"
-                rows = {New Object() {"08时", 0.97, 0}, New Object() {"09时", 0.96, 0.5}, New Object() {"10时", 1.2, 1.5},
-                    New Object() {"11时", 1.8, 3.2}, New Object() {"12时", 2.6, 2.1}, New Object() {"13时", 2.2, 0.8},
-                    New Object() {"14时", 1.5, 0}, New Object() {"15时", 1.1, 0}}
+                rows = {New Object() {"08:00", 0.97, 0}, New Object() {"09:00", 0.96, 0.5}, New Object() {"10:00", 1.2, 1.5},
+                    New Object() {"11:00", 1.8, 3.2}, New Object() {"12:00", 2.6, 2.1}, New Object() {"13:00", 2.2, 0.8},
+                    New Object() {"14:00", 1.5, 0}, New Object() {"15:00", 1.1, 0}}
             Case "Bar_A", "Bar_B"
                 heads = {"2015", "2016", "2017"}
                 rows = {New Object() {"Matcha Latte", 43.3, 85.8, 93.7}, New Object() {"Milk Tea", 83.1, 73.4, 55.1},

@@ -96,12 +96,14 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        ''' <summary>The first cell's value (Nothing when empty). Setting an array fills the cells
-        ''' left to right; setting one value fills every cell.</summary>
+        ''' <summary>The first cell's value (Nothing when empty); a date, a time or both is a Date, a
+        ''' time alone being that time on 1899-12-30. Setting an array fills the cells left to
+        ''' right; setting one value fills every cell.</summary>
         Public Property Value As Object
             Get
                 Dim c = XLRange.FirstCell()
-                Return If(c.IsEmpty(), Nothing, c.Value)
+                If c.IsEmpty() Then Return Nothing
+                Return If(c.DataType = XLDataType.TimeSpan, #12/30/1899#.Add(c.GetTimeSpan()), c.Value)
             End Get
             Set(v As Object)
                 If TypeOf v Is Array Then
@@ -117,10 +119,17 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
-        ''' <summary>The first cell's value as the cell shows it.</summary>
+        ''' <summary>The first cell's value as the cell shows it. A date or time is formatted by
+        ''' ExcelNumberFormat under the cell's own format string, else as its kind shows (the
+        ''' built-in formats ClosedXML gives it: a time, a date, or both).</summary>
         Public ReadOnly Property Text As Object
             Get
-                Return XLRange.FirstCell().GetFormattedString()
+                Dim c = XLRange.FirstCell()
+                Dim moment = Value
+                If Not TypeOf moment Is Date Then Return c.GetFormattedString()
+                Dim format = c.Style.NumberFormat.Format
+                If format = "" Then format = If(moment.Date = #12/30/1899#, "h:mm:ss", If(moment.TimeOfDay.Ticks = 0, "m/d/yyyy", "m/d/yyyy h:mm"))
+                Return New ExcelNumberFormat.NumberFormat(format).Format(moment, Globalization.CultureInfo.InvariantCulture)
             End Get
         End Property
 

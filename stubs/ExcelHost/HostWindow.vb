@@ -130,7 +130,7 @@ Public Class HostWindow
             For c As Integer = 1 To 26
                 Dim cell = Sheet.Cell(r, c)
                 Dim view = Grid.Rows(r - 1).Cells(c - 1)
-                view.Value = cell.GetFormattedString()
+                view.Value = New Excel.Range(cell.AsRange()).Text
                 Dim style = cell.Style
                 view.Style.BackColor = If(style.Fill.PatternType = XLFillPatternValues.None, Color.White, Rgb(style.Fill.BackgroundColor))
                 view.Style.ForeColor = Rgb(style.Font.FontColor)
@@ -154,7 +154,7 @@ Public Class HostWindow
                                    Grid.GetCellDisplayRectangle(merged.LastCell().Address.ColumnNumber - 1, merged.LastCell().Address.RowNumber - 1, False))
         e.Graphics.FillRectangle(New SolidBrush(e.CellStyle.BackColor), e.CellBounds)
         e.Graphics.SetClip(e.CellBounds)
-        TextRenderer.DrawText(e.Graphics, first.GetFormattedString(), If(e.CellStyle.Font, Grid.Font), area, e.CellStyle.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
+        TextRenderer.DrawText(e.Graphics, New Excel.Range(first.AsRange()).Text, If(e.CellStyle.Font, Grid.Font), area, e.CellStyle.ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
         e.Graphics.ResetClip()
         e.Handled = True
     End Sub

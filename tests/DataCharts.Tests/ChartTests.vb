@@ -169,4 +169,17 @@ Public Class ChartTests
         End Sub)
     End Sub
 
+    <Fact>
+    Sub TimesAndDatesShowAsSuchInTheSheetAndOnTheLineCAxis()
+        WithHost(Sub(w)
+            Click(w, "数据模板", 2)
+            Type(w, "B6", "08:30")
+            Type(w, "B7", "2026/6/1")
+            Assert.Empty(Click(w, "Echarts图表"))
+            Assert.Equal({"8:00:00", "8:30:00", "6/1/2026"}, {4, 5, 6}.Select(Function(r) CStr(w.Grid.Rows(r).Cells(1).Value)))
+            Dim axis = Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getOption().xAxis[0].data.slice(0, 3).join('|')")
+            Assert.Equal(String.Join("|", CStr(TimeSerial(8, 0, 0)), CStr(TimeSerial(8, 30, 0)), CStr(DateSerial(2026, 6, 1))), axis)
+        End Sub)
+    End Sub
+
 End Class
