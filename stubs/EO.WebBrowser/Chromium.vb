@@ -152,7 +152,7 @@ Namespace EO.WebBrowser
             End Function
 
             ' Waits on a thread-pool thread, away from the Windows Forms synchronization context; a
-            ' page that does not answer in 30 seconds fails the call rather than freezing the program.
+            ' message that does not come in 30 seconds fails the call rather than freezing the program.
             Private Shared Sub Run(work As Func(Of Task))
                 Task.Run(work).Wait()
             End Sub

@@ -120,8 +120,8 @@ Namespace Microsoft.Office.Interop.Excel
         End Property
 
         ''' <summary>The first cell's value as the cell shows it. A date or time is formatted by
-        ''' ExcelNumberFormat under the cell's own format string, else as its kind shows (the
-        ''' built-in formats ClosedXML gives it: a time, a date, or both).</summary>
+        ''' ExcelNumberFormat under the cell's format string; with a built-in or General format it
+        ''' shows as a time, a date, or both, as its value holds.</summary>
         Public ReadOnly Property Text As Object
             Get
                 Dim c = XLRange.FirstCell()
