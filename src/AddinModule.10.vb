@@ -19,7 +19,7 @@ Partial Public Class AddinModule
             processWin = New processWin()
             processWin.Show()
             processWin.ProgressBar.Minimum = 0
-            processWin.ProgressBar.Maximum = DataNum
+            processWin.ProgressBar.Maximum = Math.Max(DataNum, ColNum)
             Dim o As String
 
             Dim s As String
@@ -41,7 +41,7 @@ Partial Public Class AddinModule
             For i As Integer = 3 To ColNum
                 ' These same row-4 cells name each series, so the legend entries line up with the
                 ' series.
-                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, i).Value) & "'"
+                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, i).Text) & "'"
             Next
 
             ' Drops the leading comma. With no series columns the string is empty, Right gets -1
@@ -80,7 +80,7 @@ Partial Public Class AddinModule
             splitLine: {show: ", yAxis_GridShow, ",lineStyle: {width: ", yAxis_GridWidth, ",type: '", yAxis_GridType, "'}},splitArea: {show: ", yAxis_RegionShow, "}}],")
             Else
                 t = String.Concat("yAxis: [{type: 'value',position: '", yAxis_Pos, "',name: '", yAxis_Name, "',min: ", yAxis_MinValue, ",max: ", yAxis_MaxValue, ",splitNumber: ", yAxis_SplitNum, ",
-            nameTextStyle: {fontSize: ", yAxis_NameSize, "},boundaryGap: ", yAxis_Gap, ",axisLine: {show: ", yAxis_LineShow, ",lineStyle: {width: ", yAxis_LineWidth, "}},
+            nameTextStyle: {fontSize: ", yAxis_NameSize, "},boundaryGap: ", yAxis_Gap, ",axisTick: {show: ", yAxis_TickShow, "},axisLine: {show: ", yAxis_LineShow, ",lineStyle: {width: ", yAxis_LineWidth, "}},
             axisLabel: {show: ", yAxis_LableShow, ",interval: ", yAxis_LableGap, ",rotate: ", yAxis_LableAngle, ",margin: ", yAxis_LLGap, ",textStyle: {fontSize: ", yAxis_LableFontSize, "}},
             splitLine: {show: ", yAxis_GridShow, ",lineStyle: {width: ", yAxis_GridWidth, ",type: '", yAxis_GridType, "'}},splitArea: {show: ", yAxis_RegionShow, "}}],")
             End If
@@ -101,10 +101,9 @@ Partial Public Class AddinModule
             For i As Integer = 3 To ColNum
                 ak = ""
                 For j As Integer = 5 To DataNum
-                    ' Uses the displayed text, so cell formatting decides the output: 3.5 stays a
-                    ' number, while "1,234" or "12%" fails the invariant parse and goes in as a
-                    ' quoted string.
-                    ak = ak & "," & JsValue(Sheet.Cells((j), i).text)
+                    ' Uses the stored value, so cell formatting such as "1,234" or "12%" does not
+                    ' turn a number into a quoted string; text still goes in quoted.
+                    ak = ak & "," & JsValue(Sheet.Cells((j), i).Value)
                     ' Lets the progress window repaint and other UI events run while the cells are
                     ' read one at a time.
                     Application.DoEvents()
@@ -169,7 +168,7 @@ Partial Public Class AddinModule
         ' Parsing uses the invariant culture, so only plain and exponent forms like 3.5 or 1e3
         ' stay unquoted. An empty cell returns "" and leaves an empty slot between commas in the
         ' array.
-        If text.Length = 0 OrElse Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, number) Then Return text
+        If text.Length = 0 OrElse Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, number) Then Return If(text.Length = 0, text, number.ToString("R", CultureInfo.InvariantCulture))
         Return "'" & JsText(text) & "'"
     End Function
 #End Region

@@ -30,11 +30,12 @@ Partial Public Class AddinModule
             processWin = New processWin        '生成实例化处理窗体
             processWin.Show()               '打开处理窗体
             processWin.ProgressBar.Minimum = 0     '设置进度条起点
-            ' DataNum is the last data row number, not a count, because data starts at row 5.
-            processWin.ProgressBar.Maximum = DataNum   ' 设置进度条终点  
+            ' DataNum is the last data row number, not a count, because data starts at row 5. The
+            ' series loop sets column indexes, so the bar reaches the larger of the two.
+            processWin.ProgressBar.Maximum = Math.Max(DataNum, DatMXYZHB)   ' 设置进度条终点  
             legendtmpStr = "" '全局变量，用于保存一下图例字符串。
             For i = 3 To DatMXYZHB
-                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, i).Value) & "'"
+                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, i).Text) & "'"
             Next
             ' Drops the leading comma. If there is no series column, the length is -1, Right
             ' throws, and the Catch block reports the error. The same applies at 57, 110 and 118.
@@ -60,7 +61,7 @@ Partial Public Class AddinModule
             Else '当不是自动取值时，则加入设定值，
                 XlaM = "yAxis: [{type: 'category',position: '" & yAxis_Pos & "',name: '" & yAxis_Name & "',data : [" & Yum & "],min: " & yAxis_MinValue & ",max: " & yAxis_MaxValue & ",splitNumber: " & yAxis_SplitNum & "," &
                        "
-            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}}," &
+            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}}," &
                        "
             axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}}," &
                        "
@@ -101,14 +102,13 @@ Partial Public Class AddinModule
             For a = 3 To DatMXYZHB
                 XP = ""
                 For b = 5 To DataNum
-                    ' Text is the cell's displayed, formatted string, so each value is sent quoted
-                    ' exactly as shown in the sheet.
-                    XP = XP & ",'" & JsText(Sheet.Cells(b, a).text) & "'"
+                    ' Value is the cell's stored value, so each value is sent quoted whatever
+                    ' number format the sheet shows it in.
+                    XP = XP & ",'" & JsText(Sheet.Cells(b, a).Value) & "'"
                     ' DoEvents lets the progress window repaint during the long cell loop.
                     System.Windows.Forms.Application.DoEvents()   '每循环1次执行DoEvents
                 Next
-                ' The value is the column index, so it must stay within 0..DataNum or the setter
-                ' throws.
+                ' The value is the column index, within the bar's Maximum.
                 processWin.ProgressBar.Value = a    '更新进度条
                 XP = Right(XP, XP.Length - 1)   '去掉数组前的逗号
                 opString4 = opString4 & ",

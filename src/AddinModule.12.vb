@@ -23,7 +23,7 @@ Partial Public Class AddinModule
             ' Data sits in rows 5 through DataNum inclusive. Row 4 holds the headers, and B4
             ' becomes the series name.
             For i = 5 To DataNum
-                legendtmpStr = legendtmpStr & ",'" & JsEscape(Sheet.Cells(i, 2).Value) & "'"
+                legendtmpStr = legendtmpStr & ",'" & JsEscape(Sheet.Cells(i, 2).Text) & "'"
             Next
             Dim legend As String
             ' Drops the leading comma. If DataNum is below 5 the string is empty, Right gets a
@@ -47,7 +47,7 @@ Partial Public Class AddinModule
             data = ""
             seriesOption = ""
             For i = 5 To DataNum
-                data = data & ",{name: '" & JsEscape(Sheet.Cells(i, 2).text) & "'," & "value: " & JsNumber(Sheet.Cells(i, 3).text) & "}"
+                data = data & ",{name: '" & JsEscape(Sheet.Cells(i, 2).text) & "'," & "value: " & JsNumber(Sheet.Cells(i, 3).Value) & "}"
 
                 ' i runs from 5 up to DataNum, which is Maximum, so the value stays in range. The
                 ' bar starts at 5 rather than 0.

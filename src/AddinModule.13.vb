@@ -40,7 +40,7 @@ Partial Public Class AddinModule
             Else
                 myYAxis = "yAxis: [{type: 'value'" &
                     ",position: '" & yAxis_Pos & "',name: '" & yAxis_Name & "',min: " & yAxis_MinValue & ",max: " & yAxis_MaxValue & ",splitNumber: " & yAxis_SplitNum & ",
-            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
+            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
             axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}},
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             End If
@@ -50,7 +50,7 @@ Partial Public Class AddinModule
             ' the progress bar's range matches because its Maximum is DataNum.
             For temInt = 5 To DataNum
                 ' The third value becomes data[2], which the series uses as the bubble size.
-                Projovalues = Projovalues & ",[" & JsNumberLiteral(CStr(Sheet.Cells(temInt, 2).Text)) & "," & JsNumberLiteral(CStr(Sheet.Cells(temInt, 3).Text)) & "," & JsNumberLiteral(CStr(Sheet.Cells(temInt, 4).Text)) & "]"
+                Projovalues = Projovalues & ",[" & JsNumberLiteral(CStr(Sheet.Cells(temInt, 2).Value)) & "," & JsNumberLiteral(CStr(Sheet.Cells(temInt, 3).Value)) & "," & JsNumberLiteral(CStr(Sheet.Cells(temInt, 4).Value)) & "]"
                 processWin.ProgressBar.Value = temInt
                 ' Lets the progress window repaint while the worksheet is read.
                 Application.DoEvents()
@@ -62,7 +62,7 @@ Partial Public Class AddinModule
             If Microsoft.VisualBasic.Left(SSymbolType, 1) = "z" Then
                 ' Line breaks become spaces because the symbol is written inside a single-quoted
                 ' script string.
-                SSymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SSymbolType & ".txt").Replace(vbCrLf, " ")
+                SSymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SSymbolType & ".txt").Replace(vbCrLf, " ").Replace(vbLf, " ")
             End If
             Dim mySymbol As String = ""
 

@@ -17,14 +17,14 @@ Partial Public Class AddinModule
             processWin = New processWin
             processWin.Show()
             processWin.ProgressBar.Minimum = 0 '进度条下限
-            processWin.ProgressBar.Maximum = DataNum '进度条上限
+            processWin.ProgressBar.Maximum = Math.Max(DataNum, DataCount) '进度条上限
 
             '--1-制作图例--
             legendtmpStr = ""
             ' The legend uses the same row 4 columns as the series names, so each legend entry
             ' matches a series by name.
             For colNum As Integer = 5 To DataCount
-                legendtmpStr = legendtmpStr & ",'" & JsString(Sheet.Cells(4, colNum).Value) & "'"
+                legendtmpStr = legendtmpStr & ",'" & JsString(Sheet.Cells(4, colNum).Text) & "'"
             Next
             Dim LegendStr As String
             ' Drops the leading comma, so ",'A','B'" becomes "'A','B'". With no columns the length
@@ -41,7 +41,7 @@ Partial Public Class AddinModule
             For colNum As Integer = 5 To DataNum
                 ' Column 2 holds the indicator name, column 4 its minimum and column 3 its
                 ' maximum.
-                tmpstr = tmpstr & ",{text:'" & JsString(Sheet.Cells(colNum, 2).text) & "',min:" & JsNumber(Sheet.Cells(colNum, 4).text) & ",max:" & JsNumber(Sheet.Cells(colNum, 3).text) & "}"
+                tmpstr = tmpstr & ",{text:'" & JsString(Sheet.Cells(colNum, 2).text) & "',min:" & JsNumber(Sheet.Cells(colNum, 4).Value) & ",max:" & JsNumber(Sheet.Cells(colNum, 3).Value) & "}"
                 ' Lets the progress window repaint during the long string build.
                 System.Windows.Forms.Application.DoEvents()
             Next
@@ -65,7 +65,7 @@ Partial Public Class AddinModule
                 For colNum As Integer = 5 To DataNum
                     ' Values are read from the same rows 5 to DataNum as the indicators, so each
                     ' value lines up with its indicator by position.
-                    dataStr = dataStr & "," & JsNumber(Sheet.Cells(colNum, rowNum).text)
+                    dataStr = dataStr & "," & JsNumber(Sheet.Cells(colNum, rowNum).Value)
                     System.Windows.Forms.Application.DoEvents()
                 Next
                 processWin.ProgressBar.Value = rowNum '进度条

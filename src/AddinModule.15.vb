@@ -53,7 +53,7 @@ Partial Public Class AddinModule
             NamesUnique = New List(Of String)(NamesDict.Keys)
 
             If Left(ReSymbolType, 1) = "z" Then
-                ReSymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & ReSymbolType & ".txt").Replace(vbCrLf, " ")
+                ReSymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & ReSymbolType & ".txt").Replace(vbCrLf, " ").Replace(vbLf, " ")
             End If
 
             strOptionD = ""
@@ -448,11 +448,11 @@ Partial Public Class AddinModule
                     PicStr = PicStr.Replace("%2B", "+")
 
                     Dim bytes As Byte() = System.Convert.FromBase64String(PicStr)
-                    Dim Stream As Stream = New MemoryStream(Convert.FromBase64String(PicStr))
                     ' The image is decoded to a Bitmap and re-encoded in the format chosen by the
-                    ' extension.
-                    Dim image As Bitmap = New Bitmap(Stream)
-                    image.Save(FilePath, System.Drawing.Imaging.ImageFormat.Png)
+                    ' extension; stream and bitmap are released once it is saved.
+                    Using Stream As Stream = New MemoryStream(bytes), image As Bitmap = New Bitmap(Stream)
+                        image.Save(FilePath, System.Drawing.Imaging.ImageFormat.Png)
+                    End Using
                 Else
                     ' JPEG has no transparency, so a white background is set to keep transparent
                     ' areas from turning black.
@@ -463,9 +463,9 @@ Partial Public Class AddinModule
                     PicStr = Right(PicStr, Len(PicStr) - 23)
                     PicStr = PicStr.Replace("%2B", "+")
                     Dim bytes As Byte() = System.Convert.FromBase64String(PicStr)
-                    Dim Stream As Stream = New MemoryStream(Convert.FromBase64String(PicStr))
-                    Dim image As Bitmap = New Bitmap(Stream)
-                    image.Save(FilePath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    Using Stream As Stream = New MemoryStream(bytes), image As Bitmap = New Bitmap(Stream)
+                        image.Save(FilePath, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    End Using
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)

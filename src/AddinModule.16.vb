@@ -29,13 +29,12 @@ Partial Public Class AddinModule
     Private Sub Btn_ChartWin_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles Btn_ChartWin.OnClick '图表窗格
         Dim Charts_Pane As ChartsPane = TryCast(ExcelTPanes_Charts.TaskPaneInstance, ChartsPane)
         If Btn_ChartWin.Pressed Then
-            ' Each press creates a new window. Only the most recent one is kept, and the unpressed
-            ' branch hides it.
+            ' Each press creates a new window, and the unpressed branch closes it.
             ChartWin = New ChartWin
             ChartWin.Show()
             Charts_Pane.Hide()
         Else
-            ChartWin.Hide()
+            ChartWin.Close()
             Charts_Pane.Show()
         End If
 

@@ -17,22 +17,23 @@ Partial Public Class AddinModule
 
         Try
 
-            processWin = New processWin
-            processWin.Show()
-            processWin.ProgressBar.Minimum = 0
-            processWin.ProgressBar.Maximum = DataNum
-
             ' CountA counts the non-empty cells of row 4, and the count is then used as the last
             ' column index. Row 4 must therefore be filled without gaps from column A, with series
             ' names starting in column C.
             Dim colCount As Integer = ExcelApp.WorksheetFunction.CountA(Sheet.Range("4:4"))
+
+            processWin = New processWin
+            processWin.Show()
+            processWin.ProgressBar.Minimum = 0
+            ' The bar counts data rows first, then series columns, so it reaches the larger.
+            processWin.ProgressBar.Maximum = Math.Max(DataNum, colCount)
 
             '-------------------------------------------------------------------------
             '生成 legend 代码
             '-------------------------------------------------------------------------
             legendtmpStr = ""
             For IBT = 3 To colCount
-                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, IBT).Value) & "'"
+                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, IBT).Text) & "'"
             Next
             ' Drops the leading comma. With no series columns the length is -1, Right throws, and
             ' the Catch shows the error box.
@@ -84,7 +85,7 @@ Partial Public Class AddinModule
 
             Else
                 str_yAxis = "yAxis: [{type: 'value',position: '" & yAxis_Pos & "',name: '" & yAxis_Name & "',min: " & yAxis_MinValue & ",max: " & yAxis_MaxValue & ",splitNumber: " & yAxis_SplitNum & ",
-            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
+            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
             axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}},
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             End If
@@ -105,10 +106,10 @@ Partial Public Class AddinModule
             '设置图形样式
             If Left(SymbolType, 1) = "z" Then
                 ' Overwrites the setting with the path text, so the file is read only on the first
-                ' run after a "z" symbol is chosen. Line breaks become spaces because the path
-                ' goes into a single-quoted string literal, and a raw line break there would break
-                ' the script.
-                SymbolType = "path://" + My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" + SymbolType + ".txt").Replace(vbCrLf, " ")
+                ' run after a "z" symbol is chosen. Line breaks (CRLF or LF) become spaces because
+                ' the path goes into a single-quoted string literal, and a raw line break there
+                ' would break the script.
+                SymbolType = "path://" + My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" + SymbolType + ".txt").Replace(vbCrLf, " ").Replace(vbLf, " ")
             End If
             '-------------------------------------------------------------------------
             '生成series代码
@@ -117,9 +118,9 @@ Partial Public Class AddinModule
             For IBN = 3 To colCount
                 str_data = ""
                 For IBV As Integer = 5 To DataNum
-                    ' .Text is the formatted text shown in the cell, not the stored value, so the
-                    ' cell's number format decides what JsDataValue sees.
-                    str_data = str_data & "," & JsDataValue(Sheet.Cells(IBV, IBN).text)
+                    ' .Value is the stored value, so the cell's number format (separators,
+                    ' percent, a column too narrow) does not change what JsDataValue sees.
+                    str_data = str_data & "," & JsDataValue(Sheet.Cells(IBV, IBN).Value)
                     Application.DoEvents()
                 Next
                 str_data = Right(str_data, str_data.Length - 1)
@@ -233,17 +234,18 @@ Partial Public Class AddinModule
     End Function
 
     ''' <summary>
-    ''' Turns one cell's text into one element of a JavaScript array: numbers and blanks go in bare,
+    ''' Turns one cell's value into one element of a JavaScript array: numbers and blanks go in bare,
     ''' anything else goes in as a quoted string.
     ''' </summary>
     Private Shared Function JsDataValue(ByVal value As Object) As String
         Dim s As String = If(value Is Nothing, "", CStr(value))
         Dim d As Double
-        ' The display text is parsed with the invariant culture, so "1234.5" and "1e3" go in bare,
-        ' while "1,234" or "12%" fail to parse and become the strings '1,234' and '12%'. A blank
-        ' cell is returned as is and leaves an empty slot, as in "1,,3".
+        ' The value's text is parsed with the invariant culture, so "1234.5" and "1e3" go in bare,
+        ' in round-trip form ("010" gives 10), while text such as "1,234" or "12%" fails to parse
+        ' and becomes the strings '1,234' and '12%'. A blank cell is returned as is and leaves an
+        ' empty slot, as in "1,,3".
         If s.Trim() = "" OrElse Double.TryParse(s, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) Then
-            Return s
+            Return If(s.Trim() = "", s, d.ToString("R", Globalization.CultureInfo.InvariantCulture))
         End If
         Return "'" & JsText(s) & "'"
     End Function

@@ -17,12 +17,12 @@ Partial Public Class AddinModule
             processWin = New processWin
             processWin.Show()
             processWin.ProgressBar.Minimum = 0
-            processWin.ProgressBar.Maximum = DataNum
+            processWin.ProgressBar.Maximum = Math.Max(DataNum, DataCol)
             legendtmpStr = ""
             For i As Integer = 3 To DataCol
                 ' Every sheet string goes through JsText because it is pasted inside a
                 ' single-quoted script literal.
-                legendtmpStr = legendtmpStr + ",'" & JsText(CStr(Sheet.Cells(4, i).Value)) & "'"
+                legendtmpStr = legendtmpStr + ",'" & JsText(CStr(Sheet.Cells(4, i).Text)) & "'"
             Next
             ' This strips the leading comma. If there are no series columns, the length is -1,
             ' Right throws, and the Catch reports the error.
@@ -55,7 +55,7 @@ Partial Public Class AddinModule
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             Else
                 yAxisStr = "yAxis: [{type: 'value',position: '" & yAxis_Pos & "',name: '" & yAxis_Name & "',min: " & yAxis_MinValue & ",max: " & yAxis_MaxValue & ",splitNumber: " & yAxis_SplitNum & ",
-            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
+            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
             axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}},
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             End If
@@ -65,16 +65,16 @@ Partial Public Class AddinModule
             If stackShow Then stackStr = "stack: '总量'," Else stackStr = ""
             Dim AreaStyleStr As String
             If AreaShow Then AreaStyleStr = "areaStyle: {normal: {}}," Else AreaStyleStr = ""
-            If Left(SymbolType, 1) = "z" Then SymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SymbolType & ".txt").Replace(vbCrLf, " ")
+            If Left(SymbolType, 1) = "z" Then SymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SymbolType & ".txt").Replace(vbCrLf, " ").Replace(vbLf, " ")
 
             seriesStr = ""
             For i As Integer = 3 To DataCol
                 tmpStr = ""
                 For j As Integer = 5 To DataNum
-                    ' The series values use the displayed text, not the raw value, so the cell
-                    ' number format decides what is plotted. Each value is emitted as a quoted
-                    ' string.
-                    tmpStr = tmpStr & ",'" & JsText(CStr(Sheet.Cells(j, i).text)) & "'"
+                    ' The series values use the stored value, not the displayed text, so the
+                    ' cell number format does not change what is plotted. Each value is emitted
+                    ' as a quoted string.
+                    tmpStr = tmpStr & ",'" & JsText(CStr(Sheet.Cells(j, i).Value)) & "'"
                     System.Windows.Forms.Application.DoEvents()
                 Next
                 processWin.ProgressBar.Value = i

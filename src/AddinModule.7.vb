@@ -32,7 +32,7 @@ Partial Public Class AddinModule
         For n As Integer = 3 To startColNum
             ' Columns 3 to 4 are C and D, so the legend always has exactly two entries, one per
             ' series.
-            legendtmpStr = legendtmpStr & ",'" & JsStringContent(CStr(Sheet.Cells(4, n).Value)) & "'"
+            legendtmpStr = legendtmpStr & ",'" & JsStringContent(CStr(Sheet.Cells(4, n).Text)) & "'"
         Next
         ' Drops the leading comma, e.g. ",'A','B'" becomes "'A','B'".
         legendStr = Microsoft.VisualBasic.Right(legendtmpStr, legendtmpStr.Length - 1)
@@ -100,16 +100,16 @@ Partial Public Class AddinModule
         End If
         '格式化路径符号
         If Microsoft.VisualBasic.Left(SymbolType, 1) = "z" Then
-            SymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SymbolType & ".txt").Replace(vbCrLf, " ")
+            SymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SymbolType & ".txt").Replace(vbCrLf, " ").Replace(vbLf, " ")
         End If
 
         '生成左侧Y轴序列数据
         ydata = ""
         DataStr = ""
         For n As Integer = 5 To DataNum
-            ' Text is the displayed cell text, so formatting decides the parse. "12%" or "1,234"
-            ' is not numeric and becomes a quoted string.
-            DataStr = DataStr & "," & JsDataValue(CStr(Sheet.Cells(n, 3).text))
+            ' Value is the stored number, so a format such as "12%" or "1,234" does not make it
+            ' a quoted string.
+            DataStr = DataStr & "," & JsDataValue(CStr(Sheet.Cells(n, 3).Value))
             processWin.ProgressBar.Value = n
             Application.DoEvents()
         Next
@@ -130,7 +130,7 @@ Partial Public Class AddinModule
         ydata = ""
         DataStr = ""
         For n As Integer = 5 To DataNum
-            DataStr = DataStr & "," & JsDataValue(CStr(Sheet.Cells(n, 4).text))
+            DataStr = DataStr & "," & JsDataValue(CStr(Sheet.Cells(n, 4).Value))
             processWin.ProgressBar.Value = n
             Application.DoEvents()
         Next
@@ -236,8 +236,8 @@ Partial Public Class AddinModule
 
     ''' <summary>
     ''' Empty text gives "", which leaves an empty slot in the array ("1,,3"). Text that parses as a
-    ''' number is returned unchanged, and anything else is quoted. So "3.5" stays 3.5 and "n/a"
-    ''' becomes 'n/a'.
+    ''' number is written in its round-trip form, and anything else is quoted. So "3.5" stays 3.5,
+    ''' "010" becomes 10 and "n/a" becomes 'n/a'.
     ''' </summary>
     Private Shared Function JsDataValue(ByVal value As String) As String
         If String.IsNullOrEmpty(value) Then Return ""
@@ -245,7 +245,7 @@ Partial Public Class AddinModule
         ' Float allows sign, decimal point and exponent but not thousands separators. Invariant
         ' culture means "3,5" fails and gets quoted.
         If Double.TryParse(value, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, number) Then
-            Return value
+            Return number.ToString("R", System.Globalization.CultureInfo.InvariantCulture)
         End If
         Return "'" & JsStringContent(value) & "'"
     End Function

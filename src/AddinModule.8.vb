@@ -70,7 +70,7 @@ Partial Public Class AddinModule
             Else
                 chartY = "yAxis: [{type: 'value',position: '" & yAxis_Pos &
                      "',name: '" & yAxis_Name & "',min: " & CStr(yAxis_MinValue) & ",max: " & CStr(yAxis_MaxValue) & ",splitNumber: " & CStr(yAxis_SplitNum) & ",
-            nameTextStyle: {fontSize: " & CStr(yAxis_NameSize) & "},boundaryGap: true,axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & CStr(yAxis_LineWidth) & "}},
+            nameTextStyle: {fontSize: " & CStr(yAxis_NameSize) & "},boundaryGap: true,axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & CStr(yAxis_LineWidth) & "}},
             axisLabel: {show: " & yAxis_LableShow & ",interval: " & CStr(yAxis_LableGap) & ",rotate: " & CStr(yAxis_LableAngle) & ",margin: " & CStr(yAxis_LLGap) & ",textStyle: {fontSize: " & CStr(yAxis_LableFontSize) & "}},
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & CStr(yAxis_GridWidth) & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             End If
@@ -95,7 +95,7 @@ Partial Public Class AddinModule
             For RowI As Integer = 5 To DataNum
 
                 '生成系列数据
-                chartPSymbolS = chartPSymbolS & ",{value: " & JsNumberText(Sheet.Cells(RowI, 4).text) &
+                chartPSymbolS = chartPSymbolS & ",{value: " & JsNumberText(Sheet.Cells(RowI, 4).Value) &
                     ",symbol: " & "'image://C:/DataCharts/Images/" & JsStringText(Sheet.Cells(RowI, 3).text) & ".png'}"
 
                 processWin.ProgressBar.Value = RowI

@@ -7,18 +7,18 @@ Partial Public Class AddinModule
 #Region " 各类别图表函数 "
     Private Sub ChartsMaker_Polar_A()
         Try
-            processWin = New processWin
-            processWin.Show()
-            processWin.ProgressBar.Minimum = 0
-            processWin.ProgressBar.Maximum = DataNum
             ' The count of filled cells in row 4 is also used as the last column index. Series
             ' columns must run without gaps from column A, or columns are skipped or read past the
             ' end.
             Dim DataXNum As Integer = ExcelApp.WorksheetFunction.CountA(Sheet.Range("4:4")) 'X轴数据数目
+            processWin = New processWin
+            processWin.Show()
+            processWin.ProgressBar.Minimum = 0
+            processWin.ProgressBar.Maximum = Math.Max(DataNum, DataXNum)
             Dim ver As String, series1 As String, legend As String, title As String, series As String, grid As String, animation As String, toolbox As String, stack As String, show As String, Visual As String, Areas As String, angleAxis As String, radiusAxis As String
             legendtmpStr = ""
             For i = 3 To DataXNum
-                legendtmpStr = legendtmpStr & ",'" & ToJsText(Convert.ToString(Sheet.Cells(4, i).Value)) & "'"
+                legendtmpStr = legendtmpStr & ",'" & ToJsText(Convert.ToString(Sheet.Cells(4, i).Text)) & "'"
             Next
             ' Strips the leading comma. For example, C4=A and D4=B give 'A','B'.
             legend = Right(legendtmpStr, legendtmpStr.Length - 1)
@@ -57,14 +57,13 @@ Partial Public Class AddinModule
                 '系列("Series")
                 series1 = ""
                 For i = 5 To DataNum
-                    ' Text is the displayed string, so a number format with separators or symbols
-                    ' makes ToJsValue quote the cell instead of emitting a number.
-                    series1 = series1 & "," & ToJsValue(Convert.ToString(Sheet.Cells(i, j).text))
+                    ' Value is the stored number, so a number format with separators or symbols
+                    ' does not make ToJsValue quote the cell.
+                    series1 = series1 & "," & ToJsValue(Convert.ToString(Sheet.Cells(i, j).Value))
                     ' DoEvents keeps the progress window repainting during long reads.
                     System.Windows.Forms.Application.DoEvents()
                 Next
-                ' The bar's Maximum is DataNum, but the value here is a column index. If the last
-                ' column index exceeds DataNum, this assignment throws and the catch reports it.
+                ' The value here is a column index, within the bar's Maximum.
                 processWin.ProgressBar.Value = j
                 series1 = Right(series1, series1.Length - 1)
                 ' Each sheet column from C onward becomes one polar bar series named by its row-4
@@ -140,7 +139,7 @@ Partial Public Class AddinModule
 
             ' Column B holds the words and column C their weights, from row 5 to DataNum.
             For i = 5 To DataNum
-                series1 = series1 & ",{name: '" & ToJsText(Convert.ToString(Sheet.Cells(i, 2).text)) & "',value: " & ToJsValue(Convert.ToString(Sheet.Cells(i, 3).text)) & "}"
+                series1 = series1 & ",{name: '" & ToJsText(Convert.ToString(Sheet.Cells(i, 2).text)) & "',value: " & ToJsValue(Convert.ToString(Sheet.Cells(i, 3).Value)) & "}"
                 processWin.ProgressBar.Value = i
                 System.Windows.Forms.Application.DoEvents()
             Next
@@ -224,11 +223,12 @@ Partial Public Class AddinModule
 
     Private Shared Function ToJsValue(value As String) As String
         Dim number As Double
-        ' Text that parses as a number under invariant culture goes in bare, so 3.5 stays 3.5.
+        ' Text that parses as a number under invariant culture goes in bare, written in its
+        ' round-trip form, so 3.5 stays 3.5 and 010 becomes 10 rather than an octal literal.
         ' Anything else is quoted, so 1,5 or abc become strings. Float style has no thousands
         ' flag, so 1,234 is quoted too.
         If Double.TryParse(value, System.Globalization.NumberStyles.Float, System.Globalization.CultureInfo.InvariantCulture, number) Then
-            Return value
+            Return number.ToString("R", System.Globalization.CultureInfo.InvariantCulture)
         End If
         Return "'" & ToJsText(value) & "'"
     End Function

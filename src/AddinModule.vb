@@ -78,6 +78,7 @@ Partial Public Class AddinModule
             My.Computer.FileSystem.CreateDirectory("C:\DataCharts")
         End If
 
+        b = My.Computer.FileSystem.FileExists("C:\DataCharts\Setting.ini")
         If b = False Then
             My.Computer.FileSystem.WriteAllText("C:\DataCharts\Setting.ini", My.Resources.Setting, False)
         Else
@@ -95,8 +96,8 @@ Partial Public Class AddinModule
         End If
         pushFiles("C:\DataCharts")
         pushFilesC()
-        ' Runs after Setting.ini has been written above, so the settings loaded are the ones just
-        ' written.
+        ' Runs after Setting.ini has been written or kept above, so the settings loaded are the
+        ' user's own, or the defaults just written.
         LoadSetting()
 
         b = My.Computer.FileSystem.FileExists("C:\DataCharts\Charts.html")
@@ -140,6 +141,7 @@ Partial Public Class AddinModule
                     textstr = textstr & xmlr.Value & "_"
                 End If
             Loop
+            xmlr.Close()
             s = Split(textstr, "_")(0)
             ' An empty response yields "", which differs from version and shows the button.
             If s = version = False Then

@@ -9,9 +9,9 @@ Public Class ChartsPane
     End Sub
 
     Private Sub Timer_Tick(sender As Object, e As EventArgs) Handles Timer.Tick
-        WebBrowser.EvalScript("myChart.resize();")
-        ' Stopping here makes each arming redraw the chart once.
+        ' Stopping first makes each arming redraw the chart once, even when the script throws.
         Timer.Enabled = False
+        WebBrowser.EvalScript("myChart.resize();")
     End Sub
 
     Private Sub WebControl_Resize(sender As Object, e As EventArgs) Handles WebControl.Resize

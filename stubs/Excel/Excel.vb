@@ -119,16 +119,19 @@ Namespace Microsoft.Office.Interop.Excel
             End Set
         End Property
 
-        ''' <summary>The first cell's value as the cell shows it. A date or time is formatted by
-        ''' ExcelNumberFormat under the cell's format string; with a built-in or General format it
-        ''' shows as a time, a date, or both, as its value holds.</summary>
+        ''' <summary>The first cell's value as the cell shows it. A date or time, or a number with a
+        ''' format string, is formatted by ExcelNumberFormat under the cell's format string; with a
+        ''' built-in or General format a date shows as a time, a date, or both, as its value holds.</summary>
         Public ReadOnly Property Text As Object
             Get
                 Dim c = XLRange.FirstCell()
                 Dim moment = Value
-                If Not TypeOf moment Is Date Then Return c.GetFormattedString()
                 Dim format = c.Style.NumberFormat.Format
-                If format = "" Then format = If(moment.Date = #12/30/1899#, "h:mm:ss", If(moment.TimeOfDay.Ticks = 0, "m/d/yyyy", "m/d/yyyy h:mm"))
+                If TypeOf moment Is Date Then
+                    If format = "" Then format = If(moment.Date = #12/30/1899#, "h:mm:ss", If(moment.TimeOfDay.Ticks = 0, "m/d/yyyy", "m/d/yyyy h:mm"))
+                ElseIf Not TypeOf moment Is Double OrElse format = "" Then
+                    Return c.GetFormattedString()
+                End If
                 Return New ExcelNumberFormat.NumberFormat(format).Format(moment, Globalization.CultureInfo.InvariantCulture)
             End Get
         End Property

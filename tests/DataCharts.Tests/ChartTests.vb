@@ -155,6 +155,43 @@ Public Class ChartTests
     End Sub
 
     <Fact>
+    Sub ChartsWithMoreSeriesColumnsThanDataRowsAreDrawn()
+        WithHost(Sub(w)
+            Dim ws = Sheet(w)
+            For Each template In {0, 1, 3, 4, 7, 10}
+                Click(w, "数据模板", template)
+                Click(w, "重载图表")
+                ws.Rows(6, 100).Delete()
+                For c = ws.Row(4).LastCellUsed().Address.ColumnNumber + 1 To 8
+                    ws.Cell(4, c).Value = "S" & c
+                    ws.Cell(5, c).Value = c
+                Next
+                Assert.Empty(Click(w, "Echarts图表"))
+                Assert.Equal(If(template = 7, 4, 6), CInt(Addin(w).ChartsPane.WebBrowser.EvalScript("myChart.getOption().series.length")))
+            Next
+        End Sub)
+    End Sub
+
+    <Fact>
+    Sub FormattedCellsGiveTheirNumbersAndLegendsNameTheirSeries()
+        WithHost(Sub(w)
+            Dim ws = Sheet(w)
+            Click(w, "数据模板", 0)
+            Dim page = Addin(w).ChartsPane.WebBrowser
+            For Each cell In {ws.Cell("C4").SetValue(2016), ws.Cell("C5").SetValue(1234.5)}
+                cell.Style.NumberFormat.Format = "#,##0"
+            Next
+            Assert.Empty(Click(w, "Echarts图表"))
+            Assert.Equal("2,016|2,016|1234.5", page.EvalScript("var o = myChart.getOption(); [o.legend[0].data[0], o.series[0].name, o.series[0].data[0]].join('|')"))
+            Click(w, "数据模板", 5)
+            Click(w, "重载图表")
+            ws.Cell("B5").Value = New Date(2026, 6, 1)
+            Assert.Empty(Click(w, "Echarts图表"))
+            Assert.Equal("6/1/2026|6/1/2026", page.EvalScript("var o = myChart.getOption(); [o.legend[0].data[0], o.series[0].data[0].name].join('|')"))
+        End Sub)
+    End Sub
+
+    <Fact>
     Sub ZSymbolIsReadAsAPath()
         WithHost(Sub(w)
             SetSetting("16.SymbolType", "z_sample")
