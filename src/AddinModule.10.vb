@@ -168,7 +168,8 @@ Partial Public Class AddinModule
         ' Parsing uses the invariant culture, so only plain and exponent forms like 3.5 or 1e3
         ' stay unquoted. An empty cell returns "" and leaves an empty slot between commas in the
         ' array.
-        If text.Length = 0 OrElse Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, number) Then Return If(text.Length = 0, text, number.ToString("R", CultureInfo.InvariantCulture))
+        If text.Length = 0 Then Return text
+        If Double.TryParse(text, NumberStyles.Float, CultureInfo.InvariantCulture, number) Then Return number.ToString("R", CultureInfo.InvariantCulture)
         Return "'" & JsText(text) & "'"
     End Function
 #End Region

@@ -244,8 +244,9 @@ Partial Public Class AddinModule
         ' in round-trip form ("010" gives 10), while text such as "1,234" or "12%" fails to parse
         ' and becomes the strings '1,234' and '12%'. A blank cell is returned as is and leaves an
         ' empty slot, as in "1,,3".
-        If s.Trim() = "" OrElse Double.TryParse(s, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) Then
-            Return If(s.Trim() = "", s, d.ToString("R", Globalization.CultureInfo.InvariantCulture))
+        If s.Trim() = "" Then Return s
+        If Double.TryParse(s, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, d) Then
+            Return d.ToString("R", Globalization.CultureInfo.InvariantCulture)
         End If
         Return "'" & JsText(s) & "'"
     End Function
