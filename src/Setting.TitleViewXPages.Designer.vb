@@ -5,7 +5,7 @@ Partial Class Setting
     '可以使用 Windows 窗体设计器修改它。
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeTitleViewXPages()
 
         '
         'ComBox_RadarAxisLabelShow

@@ -5,7 +5,7 @@ Partial Class Setting
     '可以使用 Windows 窗体设计器修改它。不要使用代码编辑器修改它。
 
     <System.Diagnostics.DebuggerStepThrough()>
-Private Sub InitializeComponentPart2()
+    Private Sub InitializeChartsPages()
         Me.TPage_Charts_Line.Controls.Add(Me.Label132)
         Me.TPage_Charts_Line.Controls.Add(Me.ComBox_stackShow)
         Me.TPage_Charts_Line.Controls.Add(Me.Label131)

@@ -1,7 +1,6 @@
 Imports AddinExpress
 Imports AddinExpress.MSO
 Imports AddinExpress.XL
-Imports DataCharts.Funs
 Imports DevExpress.XtraEditors
 Imports Excel = Microsoft.Office.Interop.Excel
 Imports EO.WebBrowser

@@ -5,7 +5,7 @@ Partial Class Setting
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeYLegendPages()
         Me.TabCtrl_xAxis_Lable.Controls.Add(Me.TBox_xAxis_LableGap)
         Me.TabCtrl_xAxis_Lable.Controls.Add(Me.TBar_xAxis_LableGap)
         Me.TabCtrl_xAxis_Lable.Controls.Add(Me.ComBox_xAxis_LableShow)

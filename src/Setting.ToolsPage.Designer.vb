@@ -3,7 +3,7 @@ Partial Class Setting
 
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeToolsPageAndForm()
 
 
         Me.NavPage_Tools.Controls.Add(Me.Label71)
