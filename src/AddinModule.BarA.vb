@@ -19,23 +19,23 @@ Partial Public Class AddinModule
             processWin.Show()
             processWin.ProgressBar.Minimum = 0
             processWin.ProgressBar.Maximum = Math.Max(DataNum, ColNum)
-            Dim o As String
+            Dim echartStr As String
 
-            Dim s As String
-            Dim t As String
-            Dim y As String
-            Dim z As String
-            Dim aa As String
-            Dim ab As String
-            Dim ac As String
-            Dim ad As String
-            Dim ae As String
-            Dim af As String
-            Dim ag As String
-            Dim ah As String
-            Dim ai As String
-            Dim aj As String
-            Dim ak As String
+            Dim xAxisStr As String
+            Dim yAxisStr As String
+            Dim seriesStr As String
+            Dim optionStr As String
+            Dim titleStr As String
+            Dim gridStr As String
+            Dim toolboxStr As String
+            Dim legendStr As String
+            Dim dataZoomStr As String
+            Dim visualMapStr As String
+            Dim animationStr As String
+            Dim areaStr As String
+            Dim stackStr As String
+            Dim seriesItems As String
+            Dim dataStr As String
             legendtmpStr = ""
             For i As Integer = 3 To ColNum
                 ' These same row-4 cells name each series, so the legend entries line up with the
@@ -45,40 +45,40 @@ Partial Public Class AddinModule
 
             ' Drops the leading comma. With no series columns the string is empty, Right gets -1
             ' and throws, and the error box is shown.
-            ad = Right(legendtmpStr, legendtmpStr.Length - 1)
-            ad = String.Concat("legend: {show : ", LegendShow, " , data:[", ad, "],selectedMode: '", LegendSelectType, "',x: '", Legend_PosX, "',y: '", Legend_PosY,
+            legendStr = Right(legendtmpStr, legendtmpStr.Length - 1)
+            legendStr = String.Concat("legend: {show : ", LegendShow, " , data:[", legendStr, "],selectedMode: '", LegendSelectType, "',x: '", Legend_PosX, "',y: '", Legend_PosY,
                                "',orient: '", Legend_PosType, "',padding: ", LegendPadding, ",itemWidth: ", LegendWidth, ",itemHeight: ", LegendHeight, ",itemGap: ", LegendGap, ",textStyle: {fontSize: ", LegendFontSize, "}},")
 
-            s = ""
+            xAxisStr = ""
             For i As Integer = 5 To DataNum
-                s = s & ",'" & JsText(Sheet.Cells(i, 2).Value) & "'"
+                xAxisStr = xAxisStr & ",'" & JsText(Sheet.Cells(i, 2).Value) & "'"
             Next
             ' Row 4 is the header, so data rows run from 5 to DataNum. With fewer than one data
             ' row this also throws.
-            s = Right(s, Len(s) - 1)
+            xAxisStr = Right(xAxisStr, Len(xAxisStr) - 1)
             ' Auto mode leaves out min, max and splitNumber so ECharts chooses the axis range
             ' itself.
             If xAxis_AutoValue Then
-                s = String.Concat("xAxis: [{type: 'category',position: '", xAxis_Pos, "',name: '", xAxis_Name, "',data : [", s, "],nameTextStyle: {fontSize: ", xAxis_NameSize, "},
+                xAxisStr = String.Concat("xAxis: [{type: 'category',position: '", xAxis_Pos, "',name: '", xAxis_Name, "',data : [", xAxisStr, "],nameTextStyle: {fontSize: ", xAxis_NameSize, "},
             boundaryGap: ", xAxis_Gap, ",axisTick: {show: ", xAxis_TickShow, "},axisLine: {show: ", xAxis_LineShow, ",lineStyle: {width: ", xAxis_LineWidth, "}},
             axisLabel: {show: ", xAxis_LableShow, ",interval: ", xAxis_LableGap, ",rotate: ", xAxis_LableAngle, ",margin: ", xAxis_LLGap, ",textStyle: {fontSize: ", xAxis_LableFontSize,
                        "}},
             splitLine: {show: ", xAxis_GridShow, ",lineStyle: {width: ", xAxis_GridWidth, ",type: '", xAxis_GridType, "'}},splitArea: {show: ", xAxis_RegionShow, "}}],")
             Else
-                s = String.Concat("xAxis: [{type: 'category',position: '", xAxis_Pos, "',name: '", xAxis_Name, "',min: ", xAxis_MinValue, ",max: ", xAxis_MaxValue, ",splitNumber: ", xAxis_SplitNum, ",data : [", s, "],nameTextStyle: {fontSize: ", xAxis_NameSize, "},
+                xAxisStr = String.Concat("xAxis: [{type: 'category',position: '", xAxis_Pos, "',name: '", xAxis_Name, "',min: ", xAxis_MinValue, ",max: ", xAxis_MaxValue, ",splitNumber: ", xAxis_SplitNum, ",data : [", xAxisStr, "],nameTextStyle: {fontSize: ", xAxis_NameSize, "},
             boundaryGap: ", xAxis_Gap, ",axisTick: {show: ", xAxis_TickShow, "},axisLine: {show: ", xAxis_LineShow, ",lineStyle: {width: ", xAxis_LineWidth, "}},
             axisLabel: {show: ", xAxis_LableShow, ",interval: ", xAxis_LableGap, ",rotate: ", xAxis_LableAngle, ",margin: ", xAxis_LLGap, ",textStyle: {fontSize: ", xAxis_LableFontSize,
                        "}},
             splitLine: {show: ", xAxis_GridShow, ",lineStyle: {width: ", xAxis_GridWidth, ",type: '", xAxis_GridType, "'}},splitArea: {show: ", xAxis_RegionShow, "}}],")
             End If
             If yAxis_AutoValue Then
-                t = String.Concat("yAxis: [{type: 'value',position: '", yAxis_Pos, "',name: '", yAxis_Name, "',
+                yAxisStr = String.Concat("yAxis: [{type: 'value',position: '", yAxis_Pos, "',name: '", yAxis_Name, "',
             nameTextStyle: {fontSize: ", yAxis_NameSize, "},boundaryGap: ", yAxis_Gap, ",axisTick: {show: ", yAxis_TickShow, "},axisLine: {show: ", yAxis_LineShow, ",lineStyle: {width: ", yAxis_LineWidth,
                        "}},
             axisLabel: {show: ", yAxis_LableShow, ",interval: ", yAxis_LableGap, ",rotate: ", yAxis_LableAngle, ",margin: ", yAxis_LLGap, ",textStyle: {fontSize: ", yAxis_LableFontSize, "}},
             splitLine: {show: ", yAxis_GridShow, ",lineStyle: {width: ", yAxis_GridWidth, ",type: '", yAxis_GridType, "'}},splitArea: {show: ", yAxis_RegionShow, "}}],")
             Else
-                t = String.Concat("yAxis: [{type: 'value',position: '", yAxis_Pos, "',name: '", yAxis_Name, "',min: ", yAxis_MinValue, ",max: ", yAxis_MaxValue, ",splitNumber: ", yAxis_SplitNum, ",
+                yAxisStr = String.Concat("yAxis: [{type: 'value',position: '", yAxis_Pos, "',name: '", yAxis_Name, "',min: ", yAxis_MinValue, ",max: ", yAxis_MaxValue, ",splitNumber: ", yAxis_SplitNum, ",
             nameTextStyle: {fontSize: ", yAxis_NameSize, "},boundaryGap: ", yAxis_Gap, ",axisTick: {show: ", yAxis_TickShow, "},axisLine: {show: ", yAxis_LineShow, ",lineStyle: {width: ", yAxis_LineWidth, "}},
             axisLabel: {show: ", yAxis_LableShow, ",interval: ", yAxis_LableGap, ",rotate: ", yAxis_LableAngle, ",margin: ", yAxis_LLGap, ",textStyle: {fontSize: ", yAxis_LableFontSize, "}},
             splitLine: {show: ", yAxis_GridShow, ",lineStyle: {width: ", yAxis_GridWidth, ",type: '", yAxis_GridType, "'}},splitArea: {show: ", yAxis_RegionShow, "}}],")
@@ -86,72 +86,72 @@ Partial Public Class AddinModule
 
             ' Series that share the same stack name are piled on top of each other.
             If stackShowB Then
-                ai = "stack: '总量',"
+                stackStr = "stack: '总量',"
             Else
-                ai = ""
+                stackStr = ""
             End If
             If AreaShow Then
-                ah = "areaStyle: {normal: {}},"
+                areaStr = "areaStyle: {normal: {}},"
             Else
-                ah = ""
+                areaStr = ""
             End If
 
-            aj = ""
+            seriesItems = ""
             For i As Integer = 3 To ColNum
-                ak = ""
+                dataStr = ""
                 For j As Integer = 5 To DataNum
                     ' Uses the stored value, so cell formatting such as "1,234" or "12%" does not
                     ' turn a number into a quoted string; text still goes in quoted.
-                    ak = ak & "," & JsValue(Sheet.Cells((j), i).Value)
+                    dataStr = dataStr & "," & JsValue(Sheet.Cells(j, i).Value)
                     ' Lets the progress window repaint and other UI events run while the cells are
                     ' read one at a time.
                     Application.DoEvents()
                 Next
 
                 processWin.ProgressBar.Value = i
-                ak = Right(ak, ak.Length - 1)
-                aj = String.Concat(aj, ",
-{type:'", ChartTypeB, "',", ai, "itemStyle: {normal: {label: {textStyle: {fontSize: ", LableFontSize, "},show: ", DataLableShow, ",position: '", DataLablePos, "'}}},
-            name:'", JsText(Sheet.Cells(4, i).text), "', barGap: '", Bar_DisTong, "%',barCategoryGap: '", DisBTong, "%',barWidth: ", BarWidth, ",data:[", ak, "]}")
+                dataStr = Right(dataStr, dataStr.Length - 1)
+                seriesItems = String.Concat(seriesItems, ",
+{type:'", ChartTypeB, "',", stackStr, "itemStyle: {normal: {label: {textStyle: {fontSize: ", LableFontSize, "},show: ", DataLableShow, ",position: '", DataLablePos, "'}}},
+            name:'", JsText(Sheet.Cells(4, i).text), "', barGap: '", Bar_DisTong, "%',barCategoryGap: '", DisBTong, "%',barWidth: ", BarWidth, ",data:[", dataStr, "]}")
                 Application.DoEvents()
             Next
-            aj = Right(aj, aj.Length - 1)
-            y = String.Concat("series : [
-", aj, "]")
-            aa = String.Concat("title: {show: ", TitleShow, ", text: '", JsText(Sheet.Range("A1").Text), "',subtext: '", JsText(Sheet.Range("B2").Text), "',x: '", Title_PosX, "', y: '", Title_PosY, "',padding: ", TitlePadding, ",itemGap: ", TitleItemGap, ",textStyle: {
+            seriesItems = Right(seriesItems, seriesItems.Length - 1)
+            seriesStr = String.Concat("series : [
+", seriesItems, "]")
+            titleStr = String.Concat("title: {show: ", TitleShow, ", text: '", JsText(Sheet.Range("A1").Text), "',subtext: '", JsText(Sheet.Range("B2").Text), "',x: '", Title_PosX, "', y: '", Title_PosY, "',padding: ", TitlePadding, ",itemGap: ", TitleItemGap, ",textStyle: {
             fontSize: ", TitleTextSize, "},subtextStyle: {fontSize: ", TitleSubTextSize, "}},")
-            ab = String.Concat("grid: {y: '", View_LeftUpY, "%', x: '", View_LeftUpX, "%',x2: '", View_RightBottomX, "%',y2: '", View_RightBottomY, "%'},")
-            ac = String.Concat("toolbox: {show : ", ToolShow, ",orient: '", Tool_PosType, "',x: '", Tool_PosX, "',y: '", Tool_PosY, "',feature : {dataZoom: {show: ", ToolZoom, "},magicType : {show: ", ToolMagic,
+            gridStr = String.Concat("grid: {y: '", View_LeftUpY, "%', x: '", View_LeftUpX, "%',x2: '", View_RightBottomX, "%',y2: '", View_RightBottomY, "%'},")
+            toolboxStr = String.Concat("toolbox: {show : ", ToolShow, ",orient: '", Tool_PosType, "',x: '", Tool_PosX, "',y: '", Tool_PosY, "',feature : {dataZoom: {show: ", ToolZoom, "},magicType : {show: ", ToolMagic,
                                ", type: ['line', 'bar', 'stack', 'tiled']},restore : {show: ", ToolRestore, "}}},")
             ' Two sliders are built, one on x axis 0 and one on y axis 0, and both are toggled by
             ' ZoomShow.
-            ae = String.Concat("dataZoom: [{show: ", ZoomShow, ",type: 'slider',xAxisIndex: 0},{show: ", ZoomShow, ",type: 'slider',yAxisIndex: 0}],") '放大缩小
-            ag = String.Concat("animationDuration : ", AnimationTime, ", animationEasing: '", AnimationType, "',animation: ", InitialAnimation, ",")
+            dataZoomStr = String.Concat("dataZoom: [{show: ", ZoomShow, ",type: 'slider',xAxisIndex: 0},{show: ", ZoomShow, ",type: 'slider',yAxisIndex: 0}],") '放大缩小
+            animationStr = String.Concat("animationDuration : ", AnimationTime, ", animationEasing: '", AnimationType, "',animation: ", InitialAnimation, ",")
             If VisualMapShow Then
                 ' Any type other than "continuous" falls through to piecewise.
                 If VisualMapType = "continuous" Then
-                    af = String.Concat("visualMap: {show: ", VisualMapShow, ",type: 'continuous',calculable: true,min: ", VisualMapMinValue, ",max: ", VisualMapMaxValue,
+                    visualMapStr = String.Concat("visualMap: {show: ", VisualMapShow, ",type: 'continuous',calculable: true,min: ", VisualMapMinValue, ",max: ", VisualMapMaxValue,
                                        ",text:['", VisualMapTopLabel, "','", VisualMapBottomLabel, "']},")
                 Else
-                    af = String.Concat("visualMap: {show: ", VisualMapShow, ",type: 'piecewise',min: ", VisualMapMinValue, ",max: ", VisualMapMaxValue, ",splitNumber: ", VisualMapSplitNum, "},")
+                    visualMapStr = String.Concat("visualMap: {show: ", VisualMapShow, ",type: 'piecewise',min: ", VisualMapMinValue, ",max: ", VisualMapMaxValue, ",splitNumber: ", VisualMapSplitNum, "},")
                 End If
             Else
                 ' When the colour scale is off, the option has no visualMap key at all.
-                af = ""
+                visualMapStr = ""
             End If
             ' Every fragment except the series ends with a comma, so they join into one object
             ' literal. The series block goes last because it has no trailing comma.
-            z = String.Concat("option = {", aa, ac, ad, ab, ae, af, ag, "tooltip: {trigger: 'axis'},", s, t, y, "};")
+            optionStr = String.Concat("option = {", titleStr, toolboxStr, legendStr, gridStr, dataZoomStr, visualMapStr, animationStr, "tooltip: {trigger: 'axis'},", xAxisStr, yAxisStr, seriesStr, "};")
             ' The myChart text runs first, then the option is assigned and passed to setOption in
             ' a single script.
-            o = String.Concat(myChart, z, "myChart.setOption(option); ")
+            echartStr = String.Concat(myChart, optionStr, "myChart.setOption(option); ")
             ' Keeps the last generated script.
-            strHtmlCode = o
+            strHtmlCode = echartStr
 
             If Btn_ChartWin.Pressed Then
-                ChartWin.WebBrowser.EvalScript(o) '在EO.WebBrowser中，前端JS控件名要改为myChart才能正确生成图表
+                ChartWin.WebBrowser.EvalScript(echartStr) '在EO.WebBrowser中，前端JS控件名要改为myChart才能正确生成图表
             Else
-                ChartsPane.WebBrowser.EvalScript(o) '在EO.WebBrowser中，前端JS控件名要改为myChart才能正确生成图表
+                ChartsPane.WebBrowser.EvalScript(echartStr) '在EO.WebBrowser中，前端JS控件名要改为myChart才能正确生成图表
             End If
 
             processWin.Close()

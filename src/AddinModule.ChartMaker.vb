@@ -89,7 +89,7 @@ Partial Public Class AddinModule
                 Case "Relation_A"
                     ChartsMaker_Relation_A()
                 Case "Pictorial_A"
-                    Charts_Pictorial_A()
+                    ChartsMaker_Pictorial_A()
                 Case "Polar_A"
                     ChartsMaker_Polar_A()
                 Case "WordCloud_A"

@@ -22,7 +22,7 @@ Partial Public Class AddinModule
             For i As Integer = 3 To DataCol
                 ' Every sheet string goes through JsText because it is pasted inside a
                 ' single-quoted script literal.
-                legendtmpStr = legendtmpStr + ",'" & JsText(CStr(Sheet.Cells(4, i).Text)) & "'"
+                legendtmpStr = legendtmpStr + ",'" & JsText(Sheet.Cells(4, i).Text) & "'"
             Next
             ' This strips the leading comma. If there are no series columns, the length is -1,
             ' Right throws, and the Catch reports the error.
@@ -32,7 +32,7 @@ Partial Public Class AddinModule
             Dim XValueStr, xAxisStr, yAxisStr, seriesStr, TitleStr, GridStr, ToolBoxStr, dataZoomStr, AnimationStr, VisualMapStr As String: Dim tmpStr As String
             XValueStr = ""
             For i As Integer = 5 To DataNum
-                XValueStr = XValueStr & ",'" & JsText(CStr(Sheet.Cells(i, 2).Value)) & "'"
+                XValueStr = XValueStr & ",'" & JsText(Sheet.Cells(i, 2).Value) & "'"
                 processWin.ProgressBar.Value = i
                 System.Windows.Forms.Application.DoEvents()
             Next
@@ -74,7 +74,7 @@ Partial Public Class AddinModule
                     ' The series values use the stored value, not the displayed text, so the
                     ' cell number format does not change what is plotted. Each value is emitted
                     ' as a quoted string.
-                    tmpStr = tmpStr & ",'" & JsText(CStr(Sheet.Cells(j, i).Value)) & "'"
+                    tmpStr = tmpStr & ",'" & JsText(Sheet.Cells(j, i).Value) & "'"
                     System.Windows.Forms.Application.DoEvents()
                 Next
                 processWin.ProgressBar.Value = i
@@ -83,7 +83,7 @@ Partial Public Class AddinModule
 {type:'" & ChartType & "'," & stackStr & "symbol: '" & SymbolType & "',symbolSize: " & symbolSize & ",
             smooth: " & LineCurve & ",itemStyle: {normal: {borderWidth: " & SymbolFrame & ",lineStyle: { width: " & LineWidth & "},label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
             symbolRotate: " & SymbolAngle & ",step: 'start',
-            name:'" & JsText(CStr(Sheet.Cells(4, i).text)) & "'," & AreaStyleStr & "data:[" & tmpStr & "]}"
+            name:'" & JsText(Sheet.Cells(4, i).text) & "'," & AreaStyleStr & "data:[" & tmpStr & "]}"
                 System.Windows.Forms.Application.DoEvents()
             Next
 
@@ -91,7 +91,7 @@ Partial Public Class AddinModule
             Dim datastr As String = "series : [
 " & seriesStr & "]"
 
-            TitleStr = "title: {show: " & TitleShow & ", text: '" & JsText(CStr(Sheet.Range("A1").Text)) & "',subtext: '" & JsText(CStr(Sheet.Range("B2").Text)) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
+            TitleStr = "title: {show: " & TitleShow & ", text: '" & JsText(Sheet.Range("A1").Text) & "',subtext: '" & JsText(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
             fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
 
             GridStr = "grid: {y: '" & View_LeftUpY & "%', x: '" & View_LeftUpX & "%',x2: '" & View_RightBottomX & "%',y2: '" & View_RightBottomY & "%'},"

@@ -19,8 +19,8 @@ Partial Public Class AddinModule
         Try
         Dim str, xlabel, legendStr, DataTextLeft, DataTextRight, ydata, toolboxStr, zoomStr, gridStr, yAxisStr As String
         Dim xAxisStr, animationStr, DataStr, tooltipStr, VisualMapStr As String
-        Dim startColNum As Integer '开始列数
-        startColNum = 4 '数据开始列
+        Dim lastColNum As Integer ' last series column
+        lastColNum = 4 ' series are columns C and D
         ' The bar's Maximum is DataNum because every loop sets Value from 5 up to DataNum. Each of
         ' the three loops fills the bar again from the start.
         processWin = New processWin
@@ -29,10 +29,10 @@ Partial Public Class AddinModule
         processWin.ProgressBar.Maximum = DataNum
         legendtmpStr = ""
         '生成图例
-        For n As Integer = 3 To startColNum
+        For n As Integer = 3 To lastColNum
             ' Columns 3 to 4 are C and D, so the legend always has exactly two entries, one per
             ' series.
-            legendtmpStr = legendtmpStr & ",'" & JsStringContent(CStr(Sheet.Cells(4, n).Text)) & "'"
+            legendtmpStr = legendtmpStr & ",'" & JsStringContent(Sheet.Cells(4, n).Text) & "'"
         Next
         ' Drops the leading comma, e.g. ",'A','B'" becomes "'A','B'".
         legendStr = Microsoft.VisualBasic.Right(legendtmpStr, legendtmpStr.Length - 1)
@@ -46,7 +46,7 @@ Partial Public Class AddinModule
         '生成X轴
         xlabel = ""
         For n As Integer = 5 To DataNum
-            xlabel = xlabel & ",'" & JsStringContent(CStr(Sheet.Cells(n, 2).Value)) & "'"
+            xlabel = xlabel & ",'" & JsStringContent(Sheet.Cells(n, 2).Value) & "'"
             processWin.ProgressBar.Value = n
             ' Lets the progress window repaint during the cell reads. It also lets other UI events
             ' run before this method finishes.
@@ -72,11 +72,11 @@ Partial Public Class AddinModule
 
 
         '生成左右两侧Y轴
-        yAxisStr = "yAxis: [{type: 'value',name: '" & JsStringContent(CStr(Sheet.Range("C4").Text)) & "',
+        yAxisStr = "yAxis: [{type: 'value',name: '" & JsStringContent(Sheet.Range("C4").Text) & "',
             nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
             axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}},
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}},
-            {type: 'value',name: '" & JsStringContent(CStr(Sheet.Range("D4").Text)) & "',nameLocation: 'start',inverse: true,
+            {type: 'value',name: '" & JsStringContent(Sheet.Range("D4").Text) & "',nameLocation: 'start',inverse: true,
             nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: " & yAxis_Gap & ",axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
             axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}},
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
@@ -109,7 +109,7 @@ Partial Public Class AddinModule
         For n As Integer = 5 To DataNum
             ' Value is the stored number, so a format such as "12%" or "1,234" does not make it
             ' a quoted string.
-            DataStr = DataStr & "," & JsDataValue(CStr(Sheet.Cells(n, 3).Value))
+            DataStr = DataStr & "," & JsDataValue(Sheet.Cells(n, 3).Value)
             processWin.ProgressBar.Value = n
             Application.DoEvents()
         Next
@@ -122,7 +122,7 @@ Partial Public Class AddinModule
 {type:'" & ChartType & "',yAxisIndex:0," & ISstack & "symbol: '" & SymbolType & "',symbolSize: " & symbolSize & ",
             smooth: " & LineCurve & ",itemStyle: {normal: {borderWidth: " & SymbolFrame & ",lineStyle: { width: " & LineWidth & "},label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
             symbolRotate: " & SymbolAngle & ",
-            name:'" & JsStringContent(CStr(Sheet.Range("C4").text)) & "'," & AreaData & "data:[" & DataStr & "]}"
+            name:'" & JsStringContent(Sheet.Range("C4").text) & "'," & AreaData & "data:[" & DataStr & "]}"
         ydata = Microsoft.VisualBasic.Right(ydata, ydata.Length - 1)
 
         DataTextLeft = ydata
@@ -130,7 +130,7 @@ Partial Public Class AddinModule
         ydata = ""
         DataStr = ""
         For n As Integer = 5 To DataNum
-            DataStr = DataStr & "," & JsDataValue(CStr(Sheet.Cells(n, 4).Value))
+            DataStr = DataStr & "," & JsDataValue(Sheet.Cells(n, 4).Value)
             processWin.ProgressBar.Value = n
             Application.DoEvents()
         Next
@@ -142,7 +142,7 @@ Partial Public Class AddinModule
 {type:'" & ChartType & "',yAxisIndex:1," & ISstack & "symbol: '" & SymbolType & "',symbolSize: " & symbolSize & ",
             smooth: " & LineCurve & ",itemStyle: {normal: {borderWidth: " & SymbolFrame & ",lineStyle: { width: " & LineWidth & "},label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
             symbolRotate: " & SymbolAngle & ",
-            name:'" & JsStringContent(CStr(Sheet.Range("D4").text)) & "'," & AreaData & "data:[" & DataStr & "]}"
+            name:'" & JsStringContent(Sheet.Range("D4").text) & "'," & AreaData & "data:[" & DataStr & "]}"
         ydata = Microsoft.VisualBasic.Right(ydata, ydata.Length - 1)
 
         DataTextRight = ydata
@@ -153,7 +153,7 @@ Partial Public Class AddinModule
         tooltipStr = "tooltip: {trigger: 'axis'}," 'tooltip
         '标题
         Dim titleStr As String
-        titleStr = "title: {show: " & TitleShow & ", text: '" & JsStringContent(CStr(Sheet.Range("A1").Text)) & "',subtext: '" & JsStringContent(CStr(Sheet.Range("B2").Text)) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
+        titleStr = "title: {show: " & TitleShow & ", text: '" & JsStringContent(Sheet.Range("A1").Text) & "',subtext: '" & JsStringContent(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
             fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
         '绘图区域布局
         gridStr = "grid: {y: '" & View_LeftUpY & "%', x: '" & View_LeftUpX & "%',x2: '" & View_RightBottomX & "%',y2: '" & View_RightBottomY & "%'},"

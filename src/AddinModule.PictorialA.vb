@@ -4,23 +4,23 @@ Partial Public Class AddinModule
     Inherits AddinExpress.MSO.ADXAddinModule
 
     '生成柱形图
-    Private Sub Charts_Pictorial_A()
+    Private Sub ChartsMaker_Pictorial_A()
 
         ' Builds a pictorial bar chart script from rows 5 to DataNum (category in column 2,
         ' picture name in column 3, value in column 4) and runs it in the chart window or the side
         ' pane. Any exception closes the progress window and shows the message.
         Try
-            Dim chartM As String = ""
-            Dim chartT As String
-            Dim chartX As String
-            Dim chartY As String
-            Dim chartS As String
+            Dim chartCategories As String = ""
+            Dim chartTitle As String
+            Dim chartXAxis As String
+            Dim chartYAxis As String
+            Dim chartStack As String
             Dim chartTool As String
             Dim chartDataZoom As String
             Dim chartVisualMap As String
             Dim chartAnimation As String
             Dim chartGrid As String
-            Dim chartTerm As String
+            Dim chartOption As String
 
             processWin = New processWin
             processWin.Show()
@@ -28,74 +28,74 @@ Partial Public Class AddinModule
             ' The series loop sets Value from 5 to DataNum, which stays inside 0..DataNum.
             processWin.ProgressBar.Maximum = DataNum
 
-            Dim cTypePic As String
-            Dim chartA As String
-            Dim AreaS As String
-            Dim chartPSymbolS As String
+            Dim chartPictorial As String
+            Dim chartSeries As String
+            Dim chartArea As String
+            Dim chartSymbols As String
 
             ' Data rows start at row 5, and DataNum is the last row, inclusive.
             For RowI As Integer = 5 To DataNum
                 '生成X轴数据
-                chartM = chartM & ",'" & JsStringText(Sheet.Cells(RowI, 2).Value) & "'"
+                chartCategories = chartCategories & ",'" & JsStringText(Sheet.Cells(RowI, 2).Value) & "'"
 
             Next
             ' Drops the leading comma that each row adds. With no data rows (DataNum below 5) the
             ' string is empty, so Right gets a length of -1 and throws, and the Catch reports it.
-            chartM = Right(chartM, Len(chartM) - 1)
+            chartCategories = Right(chartCategories, Len(chartCategories) - 1)
 
             '生成X轴
             If xAxis_AutoValue = True Then
-                chartX = "xAxis: [{type: 'category',position: '" & xAxis_Pos &
-                "',name: '" & xAxis_Name & "',data : [" & chartM & "],nameTextStyle: {fontSize: " & CStr(xAxis_NameSize) & "},
-            boundaryGap: true,axisTick: {show: " & xAxis_TickShow & "},axisLine: {show: " & xAxis_LineShow & ",lineStyle: {width: " & CStr(xAxis_LineWidth) & "}},
-            axisLabel: {show: " & xAxis_LableShow & ",interval: " & CStr(xAxis_LableGap) & ",rotate: " & CStr(xAxis_LableAngle) & ",margin: " & CStr(xAxis_LLGap) & ",textStyle: {fontSize: " & CStr(xAxis_LableFontSize) & "}},
-            splitLine: {show: " & xAxis_GridShow & ",lineStyle: {width: " & CStr(xAxis_GridWidth) & ",type: '" & xAxis_GridType & "'}},splitArea: {show: " & xAxis_RegionShow & "}}],"
+                chartXAxis = "xAxis: [{type: 'category',position: '" & xAxis_Pos &
+                "',name: '" & xAxis_Name & "',data : [" & chartCategories & "],nameTextStyle: {fontSize: " & xAxis_NameSize & "},
+            boundaryGap: true,axisTick: {show: " & xAxis_TickShow & "},axisLine: {show: " & xAxis_LineShow & ",lineStyle: {width: " & xAxis_LineWidth & "}},
+            axisLabel: {show: " & xAxis_LableShow & ",interval: " & xAxis_LableGap & ",rotate: " & xAxis_LableAngle & ",margin: " & xAxis_LLGap & ",textStyle: {fontSize: " & xAxis_LableFontSize & "}},
+            splitLine: {show: " & xAxis_GridShow & ",lineStyle: {width: " & xAxis_GridWidth & ",type: '" & xAxis_GridType & "'}},splitArea: {show: " & xAxis_RegionShow & "}}],"
             Else
-                chartX = "xAxis: [{type: 'category',position: '" & xAxis_Pos &
+                chartXAxis = "xAxis: [{type: 'category',position: '" & xAxis_Pos &
                      "',name: '" & xAxis_Name & "',min: " & xAxis_MinValue & ",max: " & xAxis_MaxValue &
-                     ",splitNumber: " & xAxis_SplitNum & ",data : [" & chartM & "],nameTextStyle: {fontSize: " & CStr(xAxis_NameSize) & "},
-            boundaryGap: true,axisTick: {show: " & xAxis_TickShow & "},axisLine: {show: " & xAxis_LineShow & ",lineStyle: {width: " & CStr(xAxis_LineWidth) & "}},
-            axisLabel: {show: " & xAxis_LableShow & ",interval: " & CStr(xAxis_LableGap) & ",rotate: " & CStr(xAxis_LableAngle) & ",margin: " & CStr(xAxis_LLGap) & ",textStyle: {fontSize: " & CStr(xAxis_LableFontSize) & "}},
-            splitLine: {show: " & xAxis_GridShow & ",lineStyle: {width: " & CStr(xAxis_GridWidth) & ",type: '" & xAxis_GridType & "'}},splitArea: {show: " & xAxis_RegionShow & "}}],"
+                     ",splitNumber: " & xAxis_SplitNum & ",data : [" & chartCategories & "],nameTextStyle: {fontSize: " & xAxis_NameSize & "},
+            boundaryGap: true,axisTick: {show: " & xAxis_TickShow & "},axisLine: {show: " & xAxis_LineShow & ",lineStyle: {width: " & xAxis_LineWidth & "}},
+            axisLabel: {show: " & xAxis_LableShow & ",interval: " & xAxis_LableGap & ",rotate: " & xAxis_LableAngle & ",margin: " & xAxis_LLGap & ",textStyle: {fontSize: " & xAxis_LableFontSize & "}},
+            splitLine: {show: " & xAxis_GridShow & ",lineStyle: {width: " & xAxis_GridWidth & ",type: '" & xAxis_GridType & "'}},splitArea: {show: " & xAxis_RegionShow & "}}],"
             End If
 
 
             '生成y轴
             If yAxis_AutoValue = True Then
-                chartY = "yAxis: [{type: 'value',position: '" & yAxis_Pos &
+                chartYAxis = "yAxis: [{type: 'value',position: '" & yAxis_Pos &
                      "',name: '" & yAxis_Name & "',
-            nameTextStyle: {fontSize: " & CStr(yAxis_NameSize) & "},boundaryGap: true,axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & CStr(yAxis_LineWidth) & "}},
-            axisLabel: {show: " & yAxis_LableShow & ",interval: " & CStr(yAxis_LableGap) & ",rotate: " & CStr(yAxis_LableAngle) & ",margin: " & CStr(yAxis_LLGap) & ",textStyle: {fontSize: " & CStr(yAxis_LableFontSize) & "}},
-            splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & CStr(yAxis_GridWidth) & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
+            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: true,axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
+            axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}},
+            splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             Else
-                chartY = "yAxis: [{type: 'value',position: '" & yAxis_Pos &
-                     "',name: '" & yAxis_Name & "',min: " & CStr(yAxis_MinValue) & ",max: " & CStr(yAxis_MaxValue) & ",splitNumber: " & CStr(yAxis_SplitNum) & ",
-            nameTextStyle: {fontSize: " & CStr(yAxis_NameSize) & "},boundaryGap: true,axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & CStr(yAxis_LineWidth) & "}},
-            axisLabel: {show: " & yAxis_LableShow & ",interval: " & CStr(yAxis_LableGap) & ",rotate: " & CStr(yAxis_LableAngle) & ",margin: " & CStr(yAxis_LLGap) & ",textStyle: {fontSize: " & CStr(yAxis_LableFontSize) & "}},
-            splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & CStr(yAxis_GridWidth) & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
+                chartYAxis = "yAxis: [{type: 'value',position: '" & yAxis_Pos &
+                     "',name: '" & yAxis_Name & "',min: " & yAxis_MinValue & ",max: " & yAxis_MaxValue & ",splitNumber: " & yAxis_SplitNum & ",
+            nameTextStyle: {fontSize: " & yAxis_NameSize & "},boundaryGap: true,axisTick: {show: " & yAxis_TickShow & "},axisLine: {show: " & yAxis_LineShow & ",lineStyle: {width: " & yAxis_LineWidth & "}},
+            axisLabel: {show: " & yAxis_LableShow & ",interval: " & yAxis_LableGap & ",rotate: " & yAxis_LableAngle & ",margin: " & yAxis_LLGap & ",textStyle: {fontSize: " & yAxis_LableFontSize & "}},
+            splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             End If
 
 
             '是否堆积
             If stackShowB = True Then
-                chartS = "stack: '总量',"
+                chartStack = "stack: '总量',"
             Else
-                chartS = ""
+                chartStack = ""
             End If
 
             '是否面积柱形图
             If AreaShow = True Then
-                AreaS = "areaStyle: {normal: {}},"
+                chartArea = "areaStyle: {normal: {}},"
             Else
-                AreaS = ""
+                chartArea = ""
             End If
 
             '生成系列数据
-            chartPSymbolS = ""
+            chartSymbols = ""
             For RowI As Integer = 5 To DataNum
 
                 '生成系列数据
-                chartPSymbolS = chartPSymbolS & ",{value: " & JsNumberText(Sheet.Cells(RowI, 4).Value) &
+                chartSymbols = chartSymbols & ",{value: " & JsNumberText(Sheet.Cells(RowI, 4).Value) &
                     ",symbol: " & "'image://C:/DataCharts/Images/" & JsStringText(Sheet.Cells(RowI, 3).text) & ".png'}"
 
                 processWin.ProgressBar.Value = RowI
@@ -106,15 +106,15 @@ Partial Public Class AddinModule
 
             ' Same leading-comma strip as for the categories. It throws on an empty series in the
             ' same way.
-            chartPSymbolS = Right(chartPSymbolS, chartPSymbolS.Length - 1)
-            cTypePic = "{type:'pictorialBar'," & " symbolRepeat: " & PSymbolType & ",itemStyle: {emphasis: {opacity: 1},normal: {opacity: 0.8,label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
-            name:'Data', barWidth: " & PBarWidth & ",data:[" & chartPSymbolS & "]}"
+            chartSymbols = Right(chartSymbols, chartSymbols.Length - 1)
+            chartPictorial = "{type:'pictorialBar'," & " symbolRepeat: " & PSymbolType & ",itemStyle: {emphasis: {opacity: 1},normal: {opacity: 0.8,label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
+            name:'Data', barWidth: " & PBarWidth & ",data:[" & chartSymbols & "]}"
 
             ' The option holds exactly one series.
-            chartA = "series : [" & vbCrLf & cTypePic & "]"
+            chartSeries = "series : [" & vbCrLf & chartPictorial & "]"
 
             '生成标题
-            chartT = "title: {show: " & TitleShow & ", " & "text: '" & JsStringText(Sheet.Range("A1").Text) & "'," &
+            chartTitle = "title: {show: " & TitleShow & ", " & "text: '" & JsStringText(Sheet.Range("A1").Text) & "'," &
                 "subtext: '" & JsStringText(Sheet.Range("B2").Text) & "'," &
                 "x: '" & Title_PosX & "', " &
                 "y: '" & Title_PosY & "',padding: " & TitlePadding & "," & "itemGap: " & TitleItemGap & "," & "textStyle: {
@@ -137,9 +137,9 @@ Partial Public Class AddinModule
             If VisualMapShow = True Then
                 If VisualMapType = "continuous" Then
                     ' Inside this branch VisualMapShow is True, so show is always true.
-                    chartVisualMap = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & CStr(VisualMapMinValue) & ",max: " & CStr(VisualMapMaxValue) & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
+                    chartVisualMap = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
                 Else
-                    chartVisualMap = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & CStr(VisualMapMinValue) & ",max: " & CStr(VisualMapMaxValue) & ",splitNumber: " & CStr(VisualMapSplitNum) & "},"
+                    chartVisualMap = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
                 End If
             Else
                 chartVisualMap = ""
@@ -147,13 +147,13 @@ Partial Public Class AddinModule
 
             ' Every fragment ends with a comma and the axes and series come last. chartVisualMap
             ' may be empty.
-            chartTerm = "option = {" & chartT & chartTool & chartGrid & chartDataZoom & chartVisualMap & chartAnimation &
-                "tooltip: {trigger: 'axis'}," & chartX & chartY & chartA & "};"
+            chartOption = "option = {" & chartTitle & chartTool & chartGrid & chartDataZoom & chartVisualMap & chartAnimation &
+                "tooltip: {trigger: 'axis'}," & chartXAxis & chartYAxis & chartSeries & "};"
 
 
             ' The script ends by calling myChart.setOption, so a JavaScript object of that name
             ' must exist when it runs. The myChart text is placed in front of the option.
-            strHtmlCode = myChart & chartTerm & "myChart.setOption(option); "
+            strHtmlCode = myChart & chartOption & "myChart.setOption(option); "
 
             '显示文件或侧面板
             If Btn_ChartWin.Pressed = True Then

@@ -15,23 +15,23 @@ Partial Public Class AddinModule
             processWin.Show()
             processWin.ProgressBar.Minimum = 0
             processWin.ProgressBar.Maximum = Math.Max(DataNum, DataXNum)
-            Dim ver As String, series1 As String, legend As String, title As String, series As String, grid As String, animation As String, toolbox As String, stack As String, show As String, Visual As String, Areas As String, angleAxis As String, radiusAxis As String
+            Dim categories As String, echartStr As String, dataStr As String, legend As String, title As String, series As String, grid As String, seriesItems As String, toolbox As String, stack As String, optionStr As String, visualMap As String, Areas As String, angleAxis As String, radiusAxis As String
             legendtmpStr = ""
             For i = 3 To DataXNum
-                legendtmpStr = legendtmpStr & ",'" & ToJsText(Convert.ToString(Sheet.Cells(4, i).Text)) & "'"
+                legendtmpStr = legendtmpStr & ",'" & ToJsText(Sheet.Cells(4, i).Text) & "'"
             Next
             ' Strips the leading comma. For example, C4=A and D4=B give 'A','B'.
             legend = Right(legendtmpStr, legendtmpStr.Length - 1)
             legend = "legend: {show : " + LegendShow + " , data:[" + legend + "],selectedMode: '" + LegendSelectType + "',x: '" + Legend_PosX + "',y: '" + Legend_PosY + "',orient: '" + Legend_PosType + "',padding: " & LegendPadding & ",itemWidth: " & LegendWidth & ",itemHeight: " & LegendHeight & ",itemGap: " & LegendGap & ",textStyle: {fontSize: " & LegendFontSize & "}},"
             '创建列的数据("Column Data")
-            ver = ""
+            categories = ""
             For i = 5 To DataNum
-                ver = ver & ",'" & ToJsText(Convert.ToString(Sheet.Cells(i, 2).Value)) & "'"
+                categories = categories & ",'" & ToJsText(Convert.ToString(Sheet.Cells(i, 2).Value)) & "'"
             Next
             ' Strips the leading comma. If no data rows exist (DataNum below 5), the string is
             ' empty, the length becomes -1, Right throws, and the error box is shown.
-            ver = Right(ver, Len(ver) - 1)
-            angleAxis = "angleAxis: [{type: 'category',data : [" + ver + "],nameTextStyle: {fontSize: " & xAxis_NameSize & "},
+            categories = Right(categories, Len(categories) - 1)
+            angleAxis = "angleAxis: [{type: 'category',data : [" + categories + "],nameTextStyle: {fontSize: " & xAxis_NameSize & "},
             boundaryGap: " + xAxis_Gap + ",axisTick: {show: " + xAxis_TickShow + "},axisLine: {show: " + xAxis_LineShow + ",lineStyle: {width: " & xAxis_LineWidth & "}},
             axisLabel: {show: " + xAxis_LableShow + ",interval: " & xAxis_LableGap & ",rotate: " & xAxis_LableAngle & ",margin: " & xAxis_LLGap & ",textStyle: {fontSize: " & xAxis_LableFontSize & "}},
             splitLine: {show: " + xAxis_GridShow + ",lineStyle: {width: " & xAxis_GridWidth & ",type: '" & xAxis_GridType & "'}},splitArea: {show: " + xAxis_RegionShow + "}}],"
@@ -52,32 +52,32 @@ Partial Public Class AddinModule
             Else
                 Areas = ""
             End If
-            animation = ""
+            seriesItems = ""
             For j = 3 To DataXNum
                 '系列("Series")
-                series1 = ""
+                dataStr = ""
                 For i = 5 To DataNum
                     ' Value is the stored number, so a number format with separators or symbols
                     ' does not make ToJsValue quote the cell.
-                    series1 = series1 & "," & ToJsValue(Convert.ToString(Sheet.Cells(i, j).Value))
+                    dataStr = dataStr & "," & ToJsValue(Convert.ToString(Sheet.Cells(i, j).Value))
                     ' DoEvents keeps the progress window repainting during long reads.
                     System.Windows.Forms.Application.DoEvents()
                 Next
                 ' The value here is a column index, within the bar's Maximum.
                 processWin.ProgressBar.Value = j
-                series1 = Right(series1, series1.Length - 1)
+                dataStr = Right(dataStr, dataStr.Length - 1)
                 ' Each sheet column from C onward becomes one polar bar series named by its row-4
                 ' header.
-                animation = animation & ",
+                seriesItems = seriesItems & ",
 {type:'" + ChartTypeB + "'," + stack + "itemStyle: {normal: {label: {textStyle: {fontSize: " & LableFontSize & "},show: " + DataLableShow + ",position: '" + DataLablePos + "'}}},coordinateSystem: 'polar',
-            name:'" & ToJsText(Convert.ToString(Sheet.Cells(4, j).text)) & "', barGap: '" & Bar_DisTong & "%',barCategoryGap: '" & DisBTong & "%',barWidth: " & BarWidth & ",data:[" & series1 & "]}"
+            name:'" & ToJsText(Sheet.Cells(4, j).text) & "', barGap: '" & Bar_DisTong & "%',barCategoryGap: '" & DisBTong & "%',barWidth: " & BarWidth & ",data:[" & dataStr & "]}"
                 System.Windows.Forms.Application.DoEvents()
             Next
-            animation = Right(animation, Len(animation) - 1)
+            seriesItems = Right(seriesItems, Len(seriesItems) - 1)
             series = "series : [
-" & animation & "]"
+" & seriesItems & "]"
             '标题("Title")
-            title = "title: {show: " & TitleShow & ", text: '" & ToJsText(Convert.ToString(Sheet.Range("A1").Text)) & "',subtext: '" & ToJsText(Convert.ToString(Sheet.Range("B2").Text)) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
+            title = "title: {show: " & TitleShow & ", text: '" & ToJsText(Sheet.Range("A1").Text) & "',subtext: '" & ToJsText(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
             fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
             '网格("Grid")
             grid = "grid: {y: '" & View_LeftUpY & "%', x: '" & View_LeftUpX & "%',x2: '" & View_RightBottomX & "%',y2: '" & View_RightBottomY & "%'},"
@@ -90,26 +90,26 @@ Partial Public Class AddinModule
                 ' Any VisualMapType other than "continuous" falls through to piecewise.
                 If VisualMapType = "continuous" Then
                     'Continuous
-                    Visual = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
+                    visualMap = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
                 Else
                     'Piecewise
-                    Visual = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
+                    visualMap = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
                 End If
             Else
-                Visual = ""
+                visualMap = ""
             End If
             '整体样式("Simplify")
-            show = "option = {" + title + toolbox + legend + grid + Visual + AnimationSet + "tooltip: {trigger: 'axis'}," + angleAxis + radiusAxis + series + "};"
+            optionStr = "option = {" + title + toolbox + legend + grid + visualMap + AnimationSet + "tooltip: {trigger: 'axis'}," + angleAxis + radiusAxis + series + "};"
             ' The myChart prefix must define the myChart variable that setOption is called on. The
             ' full script is kept in strHtmlCode.
-            ver = myChart + show + "myChart.setOption(option); "
-            strHtmlCode = ver
+            echartStr = myChart + optionStr + "myChart.setOption(option); "
+            strHtmlCode = echartStr
             ' The pressed state of the ribbon button chooses the separate window over the side
             ' pane.
             If Btn_ChartWin.Pressed Then
-                ChartWin.WebBrowser.EvalScript(ver)
+                ChartWin.WebBrowser.EvalScript(echartStr)
             Else
-                ChartsPane.WebBrowser.EvalScript(ver)
+                ChartsPane.WebBrowser.EvalScript(echartStr)
             End If
             processWin.Close()
         Catch ex As Exception
@@ -124,7 +124,7 @@ Partial Public Class AddinModule
             processWin.Show()
             processWin.ProgressBar.Minimum = 0
             processWin.ProgressBar.Maximum = DataNum
-            Dim ver As String, series1 As String = "", title As String, series As String, grid As String, toolbox As String, show As String, Visual As String, Mask As String, Mask_Pic As String
+            Dim echartStr As String, dataStr As String = "", title As String, series As String, grid As String, toolbox As String, optionStr As String, visualMap As String, Mask As String, Mask_Pic As String
             Select Case MaskType
                 Case "none"
                     Mask = ""
@@ -139,11 +139,11 @@ Partial Public Class AddinModule
 
             ' Column B holds the words and column C their weights, from row 5 to DataNum.
             For i = 5 To DataNum
-                series1 = series1 & ",{name: '" & ToJsText(Convert.ToString(Sheet.Cells(i, 2).text)) & "',value: " & ToJsValue(Convert.ToString(Sheet.Cells(i, 3).Value)) & "}"
+                dataStr = dataStr & ",{name: '" & ToJsText(Sheet.Cells(i, 2).text) & "',value: " & ToJsValue(Convert.ToString(Sheet.Cells(i, 3).Value)) & "}"
                 processWin.ProgressBar.Value = i
                 System.Windows.Forms.Application.DoEvents()
             Next
-            series1 = Right(series1, series1.Length - 1)
+            dataStr = Right(dataStr, dataStr.Length - 1)
             series = "{type:'wordCloud'," + Mask + "sizeRange: [" + CloudFontSizeMin + ", " + CloudFontSizeMax + "],
         textRotation: [0, 45, 90, -45],
         textPadding: 0,
@@ -161,13 +161,13 @@ Partial Public Class AddinModule
                 shadowBlur: 10,
                 shadowColor: '#E33'
             }
-        },data:[" + series1 + "]"
+        },data:[" + dataStr + "]"
             ' Drops the opening brace built above; the next line wraps the series in braces again
             ' as a single object.
             series = Right(series, series.Length - 1)
-            show = "series : {
+            optionStr = "series : {
 " + series + "}" 'Simplify
-            title = "title: {show: " & TitleShow & ", text: '" & ToJsText(Convert.ToString(Sheet.Range("A1").Text)) & "',subtext: '" & ToJsText(Convert.ToString(Sheet.Range("B2").Text)) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
+            title = "title: {show: " & TitleShow & ", text: '" & ToJsText(Sheet.Range("A1").Text) & "',subtext: '" & ToJsText(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
             fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
             '网格样式("Grid")
             grid = "grid: {y: '" & View_LeftUpY & "%', x: '" & View_LeftUpX & "%',x2: '" & View_RightBottomX & "%',y2: '" & View_RightBottomY & "%'},"
@@ -182,23 +182,23 @@ Partial Public Class AddinModule
             If VisualMapShow Then
                 If VisualMapType = "continuous" Then
                     'Continuous
-                    Visual = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
+                    visualMap = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
                 Else
                     'Piecewise
-                    Visual = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
+                    visualMap = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
                 End If
             Else
-                Visual = ""
+                visualMap = ""
             End If
             ' The mask script goes before the option so maskImage exists when the option refers to
             ' it.
-            show = Mask_Pic & "option = {" + title + toolbox + grid + Visual + show + "};"
-            ver = myChart + show + "myChart.setOption(option); "
-            strHtmlCode = ver
+            optionStr = Mask_Pic & "option = {" + title + toolbox + grid + visualMap + optionStr + "};"
+            echartStr = myChart + optionStr + "myChart.setOption(option); "
+            strHtmlCode = echartStr
             If Btn_ChartWin.Pressed Then
-                ChartWin.WebBrowser.EvalScript(ver)
+                ChartWin.WebBrowser.EvalScript(echartStr)
             Else
-                ChartsPane.WebBrowser.EvalScript(ver)
+                ChartsPane.WebBrowser.EvalScript(echartStr)
             End If
             processWin.Close()
         Catch ex As Exception

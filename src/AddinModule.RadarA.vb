@@ -37,18 +37,18 @@ Partial Public Class AddinModule
                     ",itemWidth: " & LegendWidth & ",itemHeight: " & LegendHeight & ",itemGap: " & LegendGap & ",textStyle: {fontSize: " & LegendFontSize & "}},"
 
             '--2-制作indicator--
-            Dim tmpstr As String = ""
-            For colNum As Integer = 5 To DataNum
+            Dim polarStr As String = ""
+            For rowNum As Integer = 5 To DataNum
                 ' Column 2 holds the indicator name, column 4 its minimum and column 3 its
                 ' maximum.
-                tmpstr = tmpstr & ",{text:'" & JsString(Sheet.Cells(colNum, 2).text) & "',min:" & JsNumber(Sheet.Cells(colNum, 4).Value) & ",max:" & JsNumber(Sheet.Cells(colNum, 3).Value) & "}"
+                polarStr = polarStr & ",{text:'" & JsString(Sheet.Cells(rowNum, 2).text) & "',min:" & JsNumber(Sheet.Cells(rowNum, 4).Value) & ",max:" & JsNumber(Sheet.Cells(rowNum, 3).Value) & "}"
                 ' Lets the progress window repaint during the long string build.
                 System.Windows.Forms.Application.DoEvents()
             Next
-            tmpstr = "indicator: [" & Right(tmpstr, tmpstr.Length - 1) & "],"
+            polarStr = "indicator: [" & Right(polarStr, polarStr.Length - 1) & "],"
 
             'polar参数
-            tmpstr = "polar: [{" & tmpstr & "type: '" & BackShapType & "',center: ['" & RadarCenterX & "%', '" & RadarCenterY & "%'],radius: '" & RadarRadius &
+            polarStr = "polar: [{" & polarStr & "type: '" & BackShapType & "',center: ['" & RadarCenterX & "%', '" & RadarCenterY & "%'],radius: '" & RadarRadius &
                 "%',startAngle: " & RadarStartAngle & ",splitNumber: " & RadarSplitNum & ",axisLabel: {show: " & RadarAxisLabelShow &
                 "},axisLine: {show: " & RadarAxisShow & ",lineStyle: {width: " & RadarAxisWidth & ",type: '" & RadarAxisType &
                 "'}},splitLine: {show: " & RadaGridShow & ",lineStyle: {width: " & RadaGridWidth & ",type: '" & RadaGridType & "'}}}],"
@@ -58,21 +58,20 @@ Partial Public Class AddinModule
             seriesStr = ""
             '外循环N行，对于每行数据，每个列生成一个对象，最后放入data
             Dim dataStr As String
-            ' Despite the names, rowNum is a worksheet column and colNum a row: each column from 5
-            ' becomes one series, and each row from 5 to DataNum gives one value.
-            For rowNum As Integer = 5 To DataCount '时间从第5列开始
+            ' Each column from 5 becomes one series, and each row from 5 to DataNum gives one value.
+            For colNum As Integer = 5 To DataCount '时间从第5列开始
                 dataStr = "" '每行数组需要清空
-                For colNum As Integer = 5 To DataNum
+                For rowNum As Integer = 5 To DataNum
                     ' Values are read from the same rows 5 to DataNum as the indicators, so each
                     ' value lines up with its indicator by position.
-                    dataStr = dataStr & "," & JsNumber(Sheet.Cells(colNum, rowNum).Value)
+                    dataStr = dataStr & "," & JsNumber(Sheet.Cells(rowNum, colNum).Value)
                     System.Windows.Forms.Application.DoEvents()
                 Next
-                processWin.ProgressBar.Value = rowNum '进度条
+                processWin.ProgressBar.Value = colNum '进度条
                 dataStr = Right(dataStr, dataStr.Length - 1)
                 seriesStr = seriesStr & ",
 {type:'radar',symbol: '" & RSymbolType & "',symbolSize: " & RSymbolSize & ",symbolRotate: " & RSymbolAngle & ",
-            name:'',data:[{name:'" & JsString(Sheet.Cells(4, rowNum).Text) & "',value: [" & dataStr & "]}]}"
+            name:'',data:[{name:'" & JsString(Sheet.Cells(4, colNum).Text) & "',value: [" & dataStr & "]}]}"
                 System.Windows.Forms.Application.DoEvents()
             Next
             seriesStr = Right(seriesStr, seriesStr.Length - 1)
@@ -90,19 +89,18 @@ Partial Public Class AddinModule
             GridStr = "grid: {y: '" & View_LeftUpY & "%', x: '" & View_LeftUpX & "%',x2: '" & View_RightBottomX & "%',y2: '" & View_RightBottomY & "%'},"
 
             '制作视觉映射
-            Dim VisualMapStr As String = ""
-            Dim VisualMapOptStr As String
+            Dim VisualMapStr As String
             If VisualMapShow Then
                 ' Any value other than "continuous" produces a piecewise map.
                 If VisualMapType = "continuous" Then
-                    VisualMapOptStr = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue &
+                    VisualMapStr = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue &
             ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
                 Else
-                    VisualMapOptStr = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue &
+                    VisualMapStr = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue &
             ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
                 End If
             Else
-                VisualMapOptStr = ""
+                VisualMapStr = ""
             End If
 
             '制作动画
@@ -111,7 +109,7 @@ Partial Public Class AddinModule
 
             'Option合并
             Dim Optionstr As String
-            Optionstr = "option = {calculable: true," & TitleStr & VisualMapStr & LegendStr & GridStr & VisualMapOptStr & animationStr & tmpstr &
+            Optionstr = "option = {calculable: true," & TitleStr & LegendStr & GridStr & VisualMapStr & animationStr & polarStr &
                 "tooltip: {trigger: 'axis'}," & seriesStr & "};"
 
             Dim SetOptionstr As String

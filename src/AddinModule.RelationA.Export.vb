@@ -7,25 +7,24 @@ Partial Public Class AddinModule
     Inherits AddinExpress.MSO.ADXAddinModule
 
     Private Sub ChartsMaker_Relation_A()
-        Dim LastRow As Integer
-        Dim strOption, strOptionA, strOptionB, strOptionC As String
-        Dim strOptionD, strOptionE, strOptionF, strOptionG As String
-        Dim strOptionH, strOptionI As String
+        Dim ColNum As Integer
+        Dim strOption, strTitle As String
+        Dim strNodes, strVisualMap, strAnimation, strSeries As String
+        Dim strGraph, strLinks As String
 
         Dim ArrData() As String
-        Dim strCnt As String
+        Dim strName As String
         Dim NamesDict As Dictionary(Of String, Integer)
         Dim NamesUnique As List(Of String)
 
         Try
-            LastRow = ExcelApp.WorksheetFunction.CountA(Sheet.Range("4:4"))
+            ColNum = ExcelApp.WorksheetFunction.CountA(Sheet.Range("4:4"))
             processWin = New processWin
             processWin.Show()
 
             processWin.ProgressBar.Minimum = 0
             processWin.ProgressBar.Maximum = DataNum
 
-            strOptionB = ""
             ReDim ArrData((DataNum - 4) * 2 - 1)
 
             ' Data starts at row 5 and runs through row DataNum. The array holds column B values
@@ -46,8 +45,8 @@ Partial Public Class AddinModule
             ' The dictionary is used only as a set. A name that appears several times in B or C,
             ' or in both columns, becomes a single node.
             NamesDict = New Dictionary(Of String, Integer)
-            For Each strCnt In ArrData
-                NamesDict(strCnt) = 1
+            For Each strName In ArrData
+                NamesDict(strName) = 1
             Next
 
             NamesUnique = New List(Of String)(NamesDict.Keys)
@@ -56,59 +55,55 @@ Partial Public Class AddinModule
                 ReSymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & ReSymbolType & ".txt").Replace(vbCrLf, " ").Replace(vbLf, " ")
             End If
 
-            strOptionD = ""
+            strNodes = ""
             For Each item As String In NamesUnique
                 ' symbolSize and value are both the number of times the name occurs anywhere in
                 ' B5:C{DataNum}. A name used as source twice and target once gets 3. Each unique
                 ' name rescans the whole range.
-                strOptionD = strOptionD & ",{name: '" & JsStringText(item) & "'," & "symbol: '" & ReSymbolType & "',itemStyle: {normal: {borderWidth: " & ReSymbolFrame & "}},symbolSize: " & ExcelApp.WorksheetFunction.CountIf(Sheet.Range("B5:C" & DataNum), item) & ",value:" & ExcelApp.WorksheetFunction.CountIf(Sheet.Range("B5:C" & DataNum), item) & ",draggable: true}"
+                strNodes = strNodes & ",{name: '" & JsStringText(item) & "'," & "symbol: '" & ReSymbolType & "',itemStyle: {normal: {borderWidth: " & ReSymbolFrame & "}},symbolSize: " & ExcelApp.WorksheetFunction.CountIf(Sheet.Range("B5:C" & DataNum), item) & ",value:" & ExcelApp.WorksheetFunction.CountIf(Sheet.Range("B5:C" & DataNum), item) & ",draggable: true}"
                 Application.DoEvents()
             Next
             ' Every entry was built with a leading comma, so the first character is dropped to get
             ' a valid array.
-            strOptionD = "data: [" & Right(strOptionD, strOptionD.Length - 1) & "],"
+            strNodes = "data: [" & Right(strNodes, strNodes.Length - 1) & "],"
 
-            strOptionI = ""
+            strLinks = ""
 
             For j As Integer = 5 To DataNum
                 ' One link per row, with duplicates kept. Both ends go through JsStringText so
                 ' quotes in cell text cannot end the JS literal early.
-                strOptionI = strOptionI & ",{source: '" & JsStringText(Sheet.Range("B" & j).Text) & "',target: '" & JsStringText(Sheet.Range("C" & j).Text) & "'}"
+                strLinks = strLinks & ",{source: '" & JsStringText(Sheet.Range("B" & j).Text) & "',target: '" & JsStringText(Sheet.Range("C" & j).Text) & "'}"
                 processWin.ProgressBar.Value = j
                 Application.DoEvents()
             Next
-            strOptionI = "links: [" & Right(strOptionI, strOptionI.Length - 1) & "]"
+            strLinks = "links: [" & Right(strLinks, strLinks.Length - 1) & "]"
 
-            strOptionH = ""
             ' The stored curveness is ten times the ECharts value. For example, 3 becomes 0.3.
-            strOptionH = "{name: 'Data'," & "type: 'graph'," & "layout: '" & RelationType & "'," & "circular: {rotateLabel: " & RotateLabel & "}," & "roam: " & RelationRoam & "," & "focusNodeAdjacency: true," & "force: {repulsion: " & Repulsion & "}," & "label: {normal: {show: " & DataLableShow & ",position: '" & DataLablePos & "', textStyle: {fontSize: " & LableFontSize & "}}}," & "lineStyle: {normal: {show: " & labelLine_Show & ",color: 'source',width:" & RelationLineWidth & ",curveness: " & RelationLineCurve / 10 & "}},"
-            strOptionH = strOptionH & strOptionD & strOptionI & "}"
+            strGraph = "{name: 'Data'," & "type: 'graph'," & "layout: '" & RelationType & "'," & "circular: {rotateLabel: " & RotateLabel & "}," & "roam: " & RelationRoam & "," & "focusNodeAdjacency: true," & "force: {repulsion: " & Repulsion & "}," & "label: {normal: {show: " & DataLableShow & ",position: '" & DataLablePos & "', textStyle: {fontSize: " & LableFontSize & "}}}," & "lineStyle: {normal: {show: " & labelLine_Show & ",color: 'source',width:" & RelationLineWidth & ",curveness: " & RelationLineCurve / 10 & "}},"
+            strGraph = strGraph & strNodes & strLinks & "}"
 
-            strOptionG = "series : [" & strOptionH & "]"
+            strSeries = "series : [" & strGraph & "]"
 
             ' The title comes from A1 and the subtitle from B2.
-            strOptionC = "title: {show: " & TitleShow & ", text: '" & JsStringText(Sheet.Range("A1").Text) & "',subtext: '" & JsStringText(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {" & vbCrLf & "            fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
+            strTitle = "title: {show: " & TitleShow & ", text: '" & JsStringText(Sheet.Range("A1").Text) & "',subtext: '" & JsStringText(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {" & vbCrLf & "            fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
 
-            strOptionB = ""
-            strOptionA = ""
-            strOptionF = "animationDuration : " & AnimationTime & ", animationEasing: '" & AnimationType & "',animation: " & InitialAnimation & ","
+            strAnimation = "animationDuration : " & AnimationTime & ", animationEasing: '" & AnimationType & "',animation: " & InitialAnimation & ","
 
 
             ' The visualMap block is emitted only when VisualMapShow converts to True. Otherwise
             ' no key is written.
-            If CBool(VisualMapShow) = True Then
+            If VisualMapShow Then
                 If VisualMapType = "continuous" Then
-                    strOptionE = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
+                    strVisualMap = "visualMap: {show: " & VisualMapShow & ",type: 'continuous',calculable: true,min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']},"
                 Else
-                    strOptionE = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
+                    strVisualMap = "visualMap: {show: " & VisualMapShow & ",type: 'piecewise',min: " & VisualMapMinValue & ",max: " & VisualMapMaxValue & ",splitNumber: " & VisualMapSplitNum & "},"
                 End If
             Else
-                strOptionE = ""
+                strVisualMap = ""
             End If
 
-            ' Every fragment ends with a comma, so they can be joined in any order. The empty
-            ' strOptionB and strOptionA contribute nothing.
-            strOption = "option = {" + strOptionC + strOptionB + strOptionA + strOptionE + strOptionF + "tooltip: {}," & strOptionG & "};"
+            ' Every fragment ends with a comma, so they can be joined in any order.
+            strOption = "option = {" + strTitle + strVisualMap + strAnimation + "tooltip: {}," & strSeries & "};"
 
             ' The myChart script runs first, then the option is assigned and applied. strHtmlCode
             ' keeps the last script sent.
@@ -215,16 +210,16 @@ Partial Public Class AddinModule
         Call Me.SaveHtml()
     End Sub
     Private Sub SaveHtml()
-        Dim FilePath, DirPath, JsLibraryCode As String
+        Dim FilePath, DirPath, echartsSrc As String
         ' Settings are reloaded first so ExportOnline reflects the current choice.
         Call LoadSetting()
 
         If CBool(ExportOnline) = True Then
             ' Online export links the script by absolute URL. Offline export uses a relative path
             ' that pushFiles fills next to the page.
-            JsLibraryCode = "http://gallerybox.echartsjs.com/dep/echarts/3.8.0/echarts.min.js"
+            echartsSrc = "http://gallerybox.echartsjs.com/dep/echarts/3.8.0/echarts.min.js"
         Else
-            JsLibraryCode = "js/echarts.js"
+            echartsSrc = "js/echarts.js"
         End If
 
         Try
@@ -407,12 +402,12 @@ Partial Public Class AddinModule
         End If
     End Sub
     Private Sub Btn_SavePic_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles Btn_SavePic.OnClick
-        Dim taskPane As Object
+        Dim browser As Object
         If Btn_ChartWin.Pressed = True Then
-            taskPane = ChartWin.WebBrowser
+            browser = ChartWin.WebBrowser
         Else
             Dim PaneExcel As ChartsPane = TryCast(ExcelTPanes_Charts.TaskPaneInstance, ChartsPane)
-            taskPane = PaneExcel.WebBrowser
+            browser = PaneExcel.WebBrowser
         End If
 
         Dim FilePath, DirPath, PicStr As String
@@ -435,13 +430,13 @@ Partial Public Class AddinModule
                 If Path.GetExtension(FilePath) = ".png" Then
                     ' The data URL is kept in a page-global variable so a second EvalScript call
                     ' can read it back.
-                    taskPane.EvalScript("var dataurl = myChart.getDataURL({pixelRatio: " & ExportPhotoSize & ",type: 'png'});")
+                    browser.EvalScript("var dataurl = myChart.getDataURL({pixelRatio: " & ExportPhotoSize & ",type: 'png'});")
                     ' This waits before reading dataurl back from the page.
                     Delay(0.5)
                     ' A JS replace with a string pattern changes only the first "+". The .NET
                     ' Replace below turns every "%2B" back into "+". Base64 never contains "%", so
                     ' the decoded text matches the original data URL.
-                    PicStr = taskPane.EvalScript("dataurl.replace('+', '%2B');")
+                    PicStr = browser.EvalScript("dataurl.replace('+', '%2B');")
                     ' "data:image/png;base64," is 22 characters, and removing it leaves the bare
                     ' Base64 payload.
                     PicStr = Right(PicStr, Len(PicStr) - 22)
@@ -456,9 +451,9 @@ Partial Public Class AddinModule
                 Else
                     ' JPEG has no transparency, so a white background is set to keep transparent
                     ' areas from turning black.
-                    taskPane.EvalScript("var dataurl = myChart.getDataURL({pixelRatio: " & ExportPhotoSize & ",backgroundColor: '#FFFFFF',type: 'jpeg'});")
+                    browser.EvalScript("var dataurl = myChart.getDataURL({pixelRatio: " & ExportPhotoSize & ",backgroundColor: '#FFFFFF',type: 'jpeg'});")
                     Delay(0.5)
-                    PicStr = taskPane.EvalScript("dataurl.replace('+', '%2B');")
+                    PicStr = browser.EvalScript("dataurl.replace('+', '%2B');")
                     ' "data:image/jpeg;base64," is 23 characters, one more than the PNG prefix.
                     PicStr = Right(PicStr, Len(PicStr) - 23)
                     PicStr = PicStr.Replace("%2B", "+")

@@ -46,21 +46,21 @@ Partial Public Class AddinModule
     End Sub
 
     Friend Sub PushHtml(ByVal FileName)
-        Dim start, [end], code, version As String
+        Dim start, [end], code, echartsSrc As String
 
         ' The local path is relative to the saved HTML file, so offline pages need a js folder
         ' beside them.
         If Module_DataCharts.ExportOnline Then
-            version = "http://gallerybox.echartsjs.com/dep/echarts/3.8.0/echarts.min.js"
+            echartsSrc = "http://gallerybox.echartsjs.com/dep/echarts/3.8.0/echarts.min.js"
         Else
-            version = "js/echarts.js"
+            echartsSrc = "js/echarts.js"
         End If
         Try
             start = "<!doctype html><!-- saved from url=(0013)about:internet -->" + vbNewLine + "<!--" + CStr(Module_DataCharts.versionInner) + "-->" + vbNewLine _
             + "   <html><head>" + vbNewLine + "            <meta http-equiv=""Content-Type"" content=""text/html, charset=utf-8"" /><meta name=""viewport"" content=""initial-scale=1.0, user-scalable=no"" />" + vbNewLine _
             + "            <title>DataCharts</title></head><script type=""text/javascript"">" + vbNewLine _
             + "            <!-- window.onerror=function(){return true;} --> </SCRIPT><style type=""text/css"">html {height: 100%}body {height: 100%;margin: 0px;padding: 0px}#main {height: 100%}</style>" + vbNewLine _
-            + "            <script type=""text/javascript"" src=""" + version + """></script>" _
+            + "            <script type=""text/javascript"" src=""" + echartsSrc + """></script>" _
             + loadthemescript() + _
             "<script type=""text/javascript"" src=""http://charts.example/js/echarts/extension/echarts-wordcloud.min.js""></script><body onLoad=""start()""><div id=""main""></div></body></html>" + vbNewLine + _
             "            <script type=""text/javascript"">var myChart;var option ;function start(){"

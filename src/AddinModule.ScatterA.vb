@@ -15,9 +15,9 @@ Partial Public Class AddinModule
             processWin.ProgressBar.Minimum = 0
             processWin.ProgressBar.Maximum = DataNum
             Dim myPath As String = ""
-            Dim myOption As String, myY As String, mySeires As String, myGole As String, myGrid As String, myTool As String
+            Dim myOption As String, myTitle As String, mySeries As String, myScript As String, myGrid As String, myTool As String
 
-            Dim myXAxis As String, myYAxis As String, myZoom As String, myVisual As String, myMove As String
+            Dim myXAxis As String, myYAxis As String, myZoom As String, myVisual As String, myAnimation As String
             If xAxis_AutoValue = True Then
                 myXAxis = "xAxis: [{type: 'value'" &
                     ",position: '" & xAxis_Pos & "',name: '" & xAxis_Name & "',nameTextStyle: {fontSize: " & xAxis_NameSize & "},
@@ -45,19 +45,19 @@ Partial Public Class AddinModule
             splitLine: {show: " & yAxis_GridShow & ",lineStyle: {width: " & yAxis_GridWidth & ",type: '" & yAxis_GridType & "'}},splitArea: {show: " & yAxis_RegionShow & "}}],"
             End If
 
-            Dim Projovalues As String = ""
+            Dim myData As String = ""
             ' Data rows start at row 5 and run through row DataNum, reading columns B, C and D;
             ' the progress bar's range matches because its Maximum is DataNum.
-            For temInt = 5 To DataNum
+            For row = 5 To DataNum
                 ' The third value becomes data[2], which the series uses as the bubble size.
-                Projovalues = Projovalues & ",[" & JsNumberLiteral(CStr(Sheet.Cells(temInt, 2).Value)) & "," & JsNumberLiteral(CStr(Sheet.Cells(temInt, 3).Value)) & "," & JsNumberLiteral(CStr(Sheet.Cells(temInt, 4).Value)) & "]"
-                processWin.ProgressBar.Value = temInt
+                myData = myData & ",[" & JsNumberLiteral(Sheet.Cells(row, 2).Value) & "," & JsNumberLiteral(Sheet.Cells(row, 3).Value) & "," & JsNumberLiteral(Sheet.Cells(row, 4).Value) & "]"
+                processWin.ProgressBar.Value = row
                 ' Lets the progress window repaint while the worksheet is read.
                 Application.DoEvents()
             Next
             ' Drops the leading comma. If DataNum is below 5, nothing was appended, Right gets
             ' length -1 and throws, and the Catch reports it.
-            Projovalues = "var data = [" & Microsoft.VisualBasic.Right(Projovalues, Projovalues.Length - 1) & "];"
+            myData = "var data = [" & Microsoft.VisualBasic.Right(myData, myData.Length - 1) & "];"
 
             If Microsoft.VisualBasic.Left(SSymbolType, 1) = "z" Then
                 ' Line breaks become spaces because the symbol is written inside a single-quoted
@@ -75,17 +75,17 @@ Partial Public Class AddinModule
             symbolRotate: " & SSymbolAngle & ",
             name:'Data',data:data}"
             End If
-            mySeires = "series : [" & mySymbol & "]"
+            mySeries = "series : [" & mySymbol & "]"
 
             ' Only the title and subtitle text from A1 and B2 are escaped; every setting value is
             ' inserted as it stands.
-            myY = "title: {show: " & TitleShow & ", text: '" & JsStringEncode(CStr(Sheet.Range("A1").Text)) & "',subtext: '" & JsStringEncode(CStr(Sheet.Range("B2").Text)) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
+            myTitle = "title: {show: " & TitleShow & ", text: '" & JsStringEncode(Sheet.Range("A1").Text) & "',subtext: '" & JsStringEncode(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
             fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
             myGrid = "grid: {y: '" & View_LeftUpY & "%', x: '" & View_LeftUpX & "%',x2: '" & View_RightBottomX & "%',y2: '" & View_RightBottomY & "%'},"
             myTool = "toolbox: {show : " & ToolShow & ",orient: '" & Tool_PosType & "',x: '" & Tool_PosX & "',y: '" & Tool_PosY & "',feature : {dataZoom: {show: " & ToolZoom & "},magicType : {show: " & ToolMagic & ", type: ['line', 'bar', 'stack', 'tiled']},restore : {show: " & ToolRestore & "}}},"
 
             myZoom = "dataZoom: [{show: " & ZoomShow & ",type: 'slider',xAxisIndex: 0},{show: " & ZoomShow & ",type: 'slider',yAxisIndex: 0}],"
-            myMove = "animationDuration : " & AnimationTime & ", animationEasing: '" & AnimationType & "',animation: " & InitialAnimation & ","
+            myAnimation = "animationDuration : " & AnimationTime & ", animationEasing: '" & AnimationType & "',animation: " & InitialAnimation & ","
             ' The visualMap block is emitted only when it is shown; otherwise it adds nothing to
             ' the option.
             If VisualMapShow = True Then
@@ -97,16 +97,16 @@ Partial Public Class AddinModule
             Else
                 myVisual = ""
             End If
-            myOption = "option = {" & myY & myTool & myPath & myGrid & myZoom & myVisual & myMove & "tooltip: {trigger: 'axis'}," & myXAxis & myYAxis & mySeires & "};"
+            myOption = "option = {" & myTitle & myTool & myPath & myGrid & myZoom & myVisual & myAnimation & "tooltip: {trigger: 'axis'}," & myXAxis & myYAxis & mySeries & "};"
             ' The data variable is placed before the option text that refers to it as data.
-            myGole = myChart & Projovalues & myOption & "myChart.setOption(option); "
-            strHtmlCode = myGole
+            myScript = myChart & myData & myOption & "myChart.setOption(option); "
+            strHtmlCode = myScript
             ' The chart goes to the separate window when the ribbon button is pressed, otherwise
             ' to the side pane.
             If Btn_ChartWin.Pressed Then
-                ChartWin.WebBrowser.EvalScript(myGole)
+                ChartWin.WebBrowser.EvalScript(myScript)
             Else
-                ChartsPane.WebBrowser.EvalScript(myGole)
+                ChartsPane.WebBrowser.EvalScript(myScript)
             End If
             processWin.Close()
         Catch ex As Exception
