@@ -1,9 +1,6 @@
 Partial Public Class AddinModule
     Inherits AddinExpress.MSO.ADXAddinModule
 
-#Region " Charts Var "
-#End Region
-
 #Region " 各类别图表函数 "
     Private Sub ChartsMaker_Polar_A()
         Try

@@ -22,9 +22,6 @@ Partial Public Class AddinModule
 
     Private components As System.ComponentModel.IContainer
 
-#Region "BindingBlock"
-#End Region
-
 #Region " Add-in Express automatic code "
 
     ' Required by Add-in Express - do not modify

@@ -17,9 +17,9 @@ Public Class ChartWin
         ' ### 2. Add your LicenseKey in the code ###
         EO.WebBrowser.Runtime.AddLicense("YOUR-LICENSE-KEY")
         ' ### 3. Prevent Cross Domain Browser Http Responses ###
-        Dim be As BrowserOptions = New BrowserOptions
-        be.EnableWebSecurity = False
-        EngineOptions.Default.SetDefaultBrowserOptions(be)
+        Dim browserOptions As BrowserOptions = New BrowserOptions
+        browserOptions.EnableWebSecurity = False
+        EngineOptions.Default.SetDefaultBrowserOptions(browserOptions)
 
 
         WebBrowser.Url = "C:\DataCharts\Charts.html"
