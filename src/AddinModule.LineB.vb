@@ -29,7 +29,7 @@ Partial Public Class AddinModule
             Dim legendStr As String = Right(legendtmpStr, legendtmpStr.Length - 1)
             legendStr = "legend: {show : " & LegendShow & " , data:[" & legendStr & "],selectedMode: '" & LegendSelectType & "',x: '" & Legend_PosX & "',y: '" & Legend_PosY & "',orient: '" & Legend_PosType & "',padding: " & LegendPadding & ",itemWidth: " & LegendWidth & ",itemHeight: " & LegendHeight & ",itemGap: " & LegendGap & ",textStyle: {fontSize: " & LegendFontSize & "}},"
 
-            Dim XValueStr, xAxisStr, yAxisStr, seriesStr, TitleStr, GridStr, ToolBoxStr, dataZoomStr, AnimationStr, VisualMapStr As String: Dim tmpStr As String
+            Dim XValueStr, xAxisStr, yAxisStr, seriesItems, TitleStr, GridStr, ToolBoxStr, dataZoomStr, AnimationStr, VisualMapStr As String: Dim tmpStr As String
             XValueStr = ""
             For i As Integer = 5 To DataNum
                 XValueStr = XValueStr & ",'" & JsText(Sheet.Cells(i, 2).Value) & "'"
@@ -67,7 +67,7 @@ Partial Public Class AddinModule
             If AreaShow Then AreaStyleStr = "areaStyle: {normal: {}}," Else AreaStyleStr = ""
             If Left(SymbolType, 1) = "z" Then SymbolType = "path://" & My.Computer.FileSystem.ReadAllText("C:\DataCharts\symbols\" & SymbolType & ".txt").Replace(vbCrLf, " ").Replace(vbLf, " ")
 
-            seriesStr = ""
+            seriesItems = ""
             For i As Integer = 3 To DataCol
                 tmpStr = ""
                 For j As Integer = 5 To DataNum
@@ -79,7 +79,7 @@ Partial Public Class AddinModule
                 Next
                 processWin.ProgressBar.Value = i
                 tmpStr = Right(tmpStr, tmpStr.Length - 1)
-                seriesStr = seriesStr & ",
+                seriesItems = seriesItems & ",
 {type:'" & ChartType & "'," & stackStr & "symbol: '" & SymbolType & "',symbolSize: " & symbolSize & ",
             smooth: " & LineCurve & ",itemStyle: {normal: {borderWidth: " & SymbolFrame & ",lineStyle: { width: " & LineWidth & "},label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
             symbolRotate: " & SymbolAngle & ",step: 'start',
@@ -87,9 +87,9 @@ Partial Public Class AddinModule
                 System.Windows.Forms.Application.DoEvents()
             Next
 
-            seriesStr = Right(seriesStr, seriesStr.Length - 1)
-            Dim datastr As String = "series : [
-" & seriesStr & "]"
+            seriesItems = Right(seriesItems, seriesItems.Length - 1)
+            Dim seriesStr As String = "series : [
+" & seriesItems & "]"
 
             TitleStr = "title: {show: " & TitleShow & ", text: '" & JsText(Sheet.Range("A1").Text) & "',subtext: '" & JsText(Sheet.Range("B2").Text) & "',x: '" & Title_PosX & "', y: '" & Title_PosY & "',padding: " & TitlePadding & ",itemGap: " & TitleItemGap & ",textStyle: {
             fontSize: " & TitleTextSize & "},subtextStyle: {fontSize: " & TitleSubTextSize & "}},"
@@ -111,7 +111,7 @@ Partial Public Class AddinModule
             End If
             ' Each fragment ends with its own comma, and the series part comes last without one.
             ' VisualMapStr is empty when the visual map is hidden.
-            Dim optionstr As String = "option = {" & TitleStr & ToolBoxStr & legendStr & GridStr & dataZoomStr & VisualMapStr & AnimationStr & "tooltip: {trigger: 'axis'}," & xAxisStr & yAxisStr & datastr & "};"
+            Dim optionstr As String = "option = {" & TitleStr & ToolBoxStr & legendStr & GridStr & dataZoomStr & VisualMapStr & AnimationStr & "tooltip: {trigger: 'axis'}," & xAxisStr & yAxisStr & seriesStr & "};"
 
             ' myChart is prefixed to the script, which assigns option and then applies it with
             ' myChart.setOption. strHtmlCode keeps the last script that was built.

@@ -91,7 +91,6 @@ Partial Public Class AddinModule
             Dim grid As String
             Dim visualMap As String
             Dim animation As String
-            Dim gridCoordinateOption As String
             title = "" & _
             "title: {show: " & TitleShow & ", " & _
             "text: '" & JsEscape(Sheet.Range("A1").Text) & "',subtext: '" & JsEscape(Sheet.Range("B2").Text) & "'," & _
@@ -108,7 +107,6 @@ Partial Public Class AddinModule
             "x2: '" & View_RightBottomX & "%'," & _
             "y2: '" & View_RightBottomY & "%'" & _
             "}," '网格
-            gridCoordinateOption = ""
             animation = "" & _
             "animationDuration : " & AnimationTime & ", " & _
             "animationEasing: '" & AnimationType & "'," & _
@@ -119,30 +117,28 @@ Partial Public Class AddinModule
                         "visualMap: {show: " & VisualMapShow & "," & _
                         "type: 'continuous'," & _
                         "calculable: true," & _
-                        "min: " & CStr(VisualMapMinValue) & "," & _
-                        "max: " & CStr(VisualMapMaxValue) & "," & _
+                        "min: " & VisualMapMinValue & "," & _
+                        "max: " & VisualMapMaxValue & "," & _
                         "text:['" & VisualMapTopLabel & "','" & VisualMapBottomLabel & "']" & _
                         "},"
                 Else
                     visualMap = "" & _
                         "visualMap: {show: " & VisualMapShow & "," & _
                         "type: 'piecewise'," & _
-                        "min: " & CStr(VisualMapMinValue) & "," & _
-                        "max: " & CStr(VisualMapMaxValue) & "," & _
-                        "splitNumber: " & CStr(VisualMapSplitNum) & "" & _
+                        "min: " & VisualMapMinValue & "," & _
+                        "max: " & VisualMapMaxValue & "," & _
+                        "splitNumber: " & VisualMapSplitNum & "" & _
                         "},"
                 End If
             Else
                 visualMap = ""
             End If
             Dim chartOption As String
-            ' Every fragment ends in a comma and series comes last. Empty fragments, such as
-            ' visualMap when hidden and gridCoordinateOption here, drop out without breaking the
-            ' object literal.
+            ' Every fragment ends in a comma and series comes last. An empty visualMap, when
+            ' hidden, drops out without breaking the object literal.
             chartOption = "" & _
             "option = {" & _
             title & _
-            gridCoordinateOption & _
             legend & _
             grid & _
             visualMap & _

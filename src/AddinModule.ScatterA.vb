@@ -48,10 +48,10 @@ Partial Public Class AddinModule
             Dim myData As String = ""
             ' Data rows start at row 5 and run through row DataNum, reading columns B, C and D;
             ' the progress bar's range matches because its Maximum is DataNum.
-            For row = 5 To DataNum
+            For rowNum = 5 To DataNum
                 ' The third value becomes data[2], which the series uses as the bubble size.
-                myData = myData & ",[" & JsNumberLiteral(Sheet.Cells(row, 2).Value) & "," & JsNumberLiteral(Sheet.Cells(row, 3).Value) & "," & JsNumberLiteral(Sheet.Cells(row, 4).Value) & "]"
-                processWin.ProgressBar.Value = row
+                myData = myData & ",[" & JsNumberLiteral(Sheet.Cells(rowNum, 2).Value) & "," & JsNumberLiteral(Sheet.Cells(rowNum, 3).Value) & "," & JsNumberLiteral(Sheet.Cells(rowNum, 4).Value) & "]"
+                processWin.ProgressBar.Value = rowNum
                 ' Lets the progress window repaint while the worksheet is read.
                 Application.DoEvents()
             Next
