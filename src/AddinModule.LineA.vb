@@ -32,8 +32,8 @@ Partial Public Class AddinModule
             '生成 legend 代码
             '-------------------------------------------------------------------------
             legendtmpStr = ""
-            For IBT = 3 To colCount
-                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, IBT).Text) & "'"
+            For colNum = 3 To colCount
+                legendtmpStr = legendtmpStr & ",'" & JsText(Sheet.Cells(4, colNum).Text) & "'"
             Next
             ' Drops the leading comma. With no series columns the length is -1, Right throws, and
             ' the Catch shows the error box.
@@ -51,9 +51,9 @@ Partial Public Class AddinModule
             str = ""
             ' DataNum is the last data row, not a count, and category labels sit in column B from
             ' row 5. For example, DataNum 14 gives 10 categories.
-            For IBV As Integer = 5 To DataNum
-                str = str & ",'" & JsText(Sheet.Cells(IBV, 2).Value) & "'"
-                processWin.ProgressBar.Value = IBV
+            For rowNum As Integer = 5 To DataNum
+                str = str & ",'" & JsText(Sheet.Cells(rowNum, 2).Value) & "'"
+                processWin.ProgressBar.Value = rowNum
                 ' DoEvents lets the progress window repaint and keeps Excel responding while the
                 ' loop runs.
                 Application.DoEvents()
@@ -115,21 +115,21 @@ Partial Public Class AddinModule
             '生成series代码
             '-------------------------------------------------------------------------
             str = ""
-            For IBN = 3 To colCount
+            For colNum = 3 To colCount
                 str_data = ""
-                For IBV As Integer = 5 To DataNum
+                For rowNum As Integer = 5 To DataNum
                     ' .Value is the stored value, so the cell's number format (separators,
                     ' percent, a column too narrow) does not change what JsDataValue sees.
-                    str_data = str_data & "," & JsDataValue(Sheet.Cells(IBV, IBN).Value)
+                    str_data = str_data & "," & JsDataValue(Sheet.Cells(rowNum, colNum).Value)
                     Application.DoEvents()
                 Next
                 str_data = Right(str_data, str_data.Length - 1)
-                processWin.ProgressBar.Value = IBN
+                processWin.ProgressBar.Value = colNum
                 str = str & ",
 {type:'" & ChartType & "'," & stackStr & "symbol: '" & SymbolType & "',symbolSize: " & symbolSize & ",
             smooth: " & LineCurve & ",itemStyle: {normal: {borderWidth: " & SymbolFrame & ",lineStyle: { width: " & LineWidth & "},label: {textStyle: {fontSize: " & LableFontSize & "},show: " & DataLableShow & ",position: '" & DataLablePos & "'}}},
             symbolRotate: " & SymbolAngle & ",
-            name:'" & JsText(Sheet.Cells(4, IBN).text) & "'," & AreaStr & "data:[" & str_data & "]}"
+            name:'" & JsText(Sheet.Cells(4, colNum).text) & "'," & AreaStr & "data:[" & str_data & "]}"
                 Application.DoEvents()
             Next
             ' As with the legend, no series columns makes Right throw here.
